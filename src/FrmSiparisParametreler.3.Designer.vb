@@ -1,0 +1,4 @@
+Partial Class FrmSiparisParametreler
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class
