@@ -99,10 +99,10 @@ Public Class FrmCrmParametreler
                     sorgu.Parameters.Clear()
 
 
-                    Dim manage As New Obredex.Data.TTech.Manage.ManageParameters(sorgu)
-                    Dim FonParate As New List(Of Obredex.Data.TTech.Models.ModelParameters)
+                    Dim manage As New Obredex.Data.PrileZo.Manage.ManageParameters(sorgu)
+                    Dim FonParate As New List(Of Obredex.Data.PrileZo.Models.ModelParameters)
                     If tabGenel.PageVisible = True Then
-                        FonParate.Add(New Obredex.Data.TTech.Models.ModelParameters() With {
+                        FonParate.Add(New Obredex.Data.PrileZo.Models.ModelParameters() With {
                                               .SABITMODUL = modul,
                                               .SABITINT = If(chkDepartmanAktiviteGor.Checked = True, 1, 0),
                                               .SABITKONU = 1})

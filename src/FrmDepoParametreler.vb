@@ -66,7 +66,7 @@ Public Class FrmDepoParametreler
                     If 28 = CInt(ReaderInfo("SABITKONU").ToString) Then chkTakipNoPartiKoduOlsun.Checked = If(ReaderInfo("SABITINT").ToString = 1, True, False)
                     If 29 = CInt(ReaderInfo("SABITKONU").ToString) Then chkPartiKoduZorunlu.Checked = If(ReaderInfo("SABITINT").ToString = 1, True, False)
                     If 27 = CInt(ReaderInfo("SABITKONU").ToString) Then txtDepoTalepTakipNo.Text = CInt(ReaderInfo("SABITINT").ToString)
-                    If 27 = CInt(ReaderInfo("SABITKONU").ToString) Then RgAlisSiparisMiktarFarki.SelectedIndex = CInt(ReaderInfo("SABITINT").ToString)
+                    If 30 = CInt(ReaderInfo("SABITKONU").ToString) Then RgAlisSiparisMiktarFarki.SelectedIndex = CInt(ReaderInfo("SABITINT").ToString)
                 End If
                 If 1001 = CInt(ReaderInfo("SABITKONU").ToString) Then txtAnaDepoKodu.Text = ReaderInfo("SABITSTR").ToString
                 ' Stored 0 or 1 is used as an index. This works because radio item i has value i:
@@ -201,7 +201,7 @@ Public Class FrmDepoParametreler
                         ListParameters.Add(New ModelParameters With {.SABITMODUL = modul, .SABITINT = If(chkPartiKoduZorunlu.Checked = True, 1, 0), .SABITKONU = 29})
                         ListParameters.Add(New ModelParameters With {.SABITMODUL = modul, .SABITINT = If(chkTakipNoPartiKoduOlsun.Checked = True, 1, 0), .SABITKONU = 28})
                         ListParameters.Add(New ModelParameters With {.SABITMODUL = modul, .SABITINT = If(txtDepoTalepTakipNo.Text = "", 0, CInt(txtDepoTalepTakipNo.Text)), .SABITKONU = 27})
-                        ListParameters.Add(New ModelParameters With {.SABITMODUL = modul, .SABITINT = RgAlisSiparisMiktarFarki.SelectedIndex, .SABITKONU = 27})
+                        ListParameters.Add(New ModelParameters With {.SABITMODUL = modul, .SABITINT = RgAlisSiparisMiktarFarki.SelectedIndex, .SABITKONU = 30})
                     End If
                     ListParameters.Add(New ModelParameters With {.SABITMODUL = modul, .SABITSTR = txtAnaDepoKodu.Text, .SABITKONU = 1001, .SABITKULKOD = KulKod})
                     ' Saved from EditValue but loaded through SelectedIndex. The two match only

@@ -16,5 +16,50 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Server=127.0.0.1,14330;Database=ELNOTIX;User Id=sa;Password=x")>  _
+        Public ReadOnly Property ConnectionString() As String
+            Get
+                Return CType(Me("ConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("ADMIN")>  _
+        Public ReadOnly Property KulKod() As String
+            Get
+                Return CType(Me("KulKod"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("ELNOTIX")>  _
+        Public ReadOnly Property SirketName() As String
+            Get
+                Return CType(Me("SirketName"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("ELNOMASTER")>  _
+        Public ReadOnly Property MasterName() As String
+            Get
+                Return CType(Me("MasterName"),String)
+            End Get
+        End Property
     End Class
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.ElnoTix.My.MySettings
+            Get
+                Return Global.ElnoTix.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace

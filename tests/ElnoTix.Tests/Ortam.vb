@@ -1,0 +1,139 @@
+Imports System.Data.SqlClient
+Imports System.Diagnostics
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The SQL Server stand-in, started once for the test run on a free loopback port with a fresh data
+''' folder and the schema, and the sign-in the program's start does.
+''' </summary>
+Public NotInheritable Class Ortam
+    Private Shared Sunucu As Process
+    Public Shared BaglantiMetni As String
+
+    Private Shared Sub Baslat()
+        If Sunucu IsNot Nothing Then Return
+        Dim dinleyici As New TcpListener(IPAddress.Loopback, 0)
+        dinleyici.Start()
+        Dim port = CType(dinleyici.LocalEndpoint, IPEndPoint).Port
+        dinleyici.Stop()
+        Dim klasor = Path.GetDirectoryName(GetType(Ortam).Assembly.Location)
+        Dim veri = Path.Combine(Path.GetTempPath(), "elnotix-test-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(veri)
+        Sunucu = Process.Start(New ProcessStartInfo("mono", String.Format("""{0}"" {1} ""{2}"" ""{3}""",
+            Path.Combine(klasor, "SqlServerStub.exe"), port, veri, Path.Combine(klasor, "ElnoTix.sql"))) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True})
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If Not Sunucu.HasExited Then Sunucu.Kill()
+        Do
+            Dim satir = Sunucu.StandardOutput.ReadLine()
+            If satir Is Nothing Then Throw New InvalidOperationException("SQL Server stand-in did not start")
+            If satir.StartsWith("ready") Then Exit Do
+        Loop
+        BaglantiMetni = "Server=127.0.0.1," & port & ";Database=ELNOTIX;User Id=sa;Password=x"
+    End Sub
+
+    ''' <summary>Empties the settings tables and signs the user in as the start does.</summary>
+    Public Shared Sub Giris(Optional kulKod As String = "ADMIN")
+        Baslat()
+        Calistir("DELETE FROM ELNOTIX..TSABITLER")
+        Calistir("DELETE FROM ELNOTIX..BASLIKTANIM")
+        Assert.True(Program.Giris(BaglantiMetni, kulKod, "ELNOTIX", "ELNOMASTER"))
+    End Sub
+
+    Public Shared Function Calistir(sql As String, ParamArray degerler() As Object) As Integer
+        Using b As New SqlConnection(BaglantiMetni), k = Komut(b, sql, degerler)
+            Return k.ExecuteNonQuery()
+        End Using
+    End Function
+
+    Public Shared Function Tablo(sql As String, ParamArray degerler() As Object) As DataTable
+        Using b As New SqlConnection(BaglantiMetni), k = Komut(b, sql, degerler)
+            Dim t As New DataTable
+            t.Load(k.ExecuteReader)
+            Return t
+        End Using
+    End Function
+
+    Private Shared Function Komut(b As SqlConnection, sql As String, degerler() As Object) As SqlCommand
+        b.Open()
+        Dim k As New SqlCommand(sql, b)
+        For i = 0 To degerler.Length - 1
+            k.Parameters.AddWithValue("@p" & i, degerler(i))
+        Next
+        Return k
+    End Function
+
+    ''' <summary>TSABITLER rows of a module as "KULKOD|KONU|INT|STR|DBL", ordered.</summary>
+    Public Shared Function Satirlar(modul As Integer) As List(Of String)
+        Dim t = Tablo("SELECT SABITKULKOD, SABITKONU, SABITINT, SABITSTR, SABITDBL FROM ELNOTIX..TSABITLER WHERE SABITMODUL=@p0 ORDER BY SABITKULKOD, SABITKONU", modul)
+        Return t.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray.Select(Function(v) v.ToString))).ToList
+    End Function
+End Class
+
+''' <summary>
+''' Answers the dialogs that open on the test's thread while it is in use, in order, each with its
+''' action, and keeps the text each dialog showed. A dialog with no answer left is cancelled.
+''' </summary>
+Public Class Diyaloglar
+    Implements IDisposable
+    Private ReadOnly Cevaplar As Queue(Of Action(Of Form))
+    Private ReadOnly Zamanlayici As New Timer With {.Interval = 30}
+    Private ReadOnly Yanitlanan As New HashSet(Of Form)
+    Public ReadOnly Metinler As New List(Of String)
+
+    Public Sub New(ParamArray cevaplar() As Action(Of Form))
+        Me.Cevaplar = New Queue(Of Action(Of Form))(cevaplar)
+        AddHandler Zamanlayici.Tick, AddressOf Bak
+        Zamanlayici.Start()
+    End Sub
+
+    Private Sub Bak(sender As Object, e As EventArgs)
+        For Each frm In Application.OpenForms.Cast(Of Form).ToList
+            If Not frm.Modal OrElse Not frm.Visible OrElse Yanitlanan.Contains(frm) Then Continue For
+            Yanitlanan.Add(frm)
+            Metinler.Add(String.Join(" ", Tum(frm).OfType(Of Label).Select(Function(l) l.Text)))
+            If Cevaplar.Count > 0 Then Cevaplar.Dequeue()(frm) Else Dugme(DialogResult.Cancel)(frm)
+        Next
+    End Sub
+
+    ''' <summary>Presses the dialog's button that gives this result.</summary>
+    Public Shared Function Dugme(sonuc As DialogResult) As Action(Of Form)
+        Return Sub(frm)
+                   Dim b = Tum(frm).OfType(Of Button).FirstOrDefault(Function(x) x.DialogResult = sonuc)
+                   If b IsNot Nothing Then b.PerformClick() Else frm.DialogResult = sonuc
+               End Sub
+    End Function
+
+    Public Shared ReadOnly Tamam As Action(Of Form) = Dugme(DialogResult.OK)
+    Public Shared ReadOnly Iptal As Action(Of Form) = Dugme(DialogResult.Cancel)
+
+    ''' <summary>Chooses the list dialog's row whose cells hold this value, then presses OK.</summary>
+    Public Shared Function Sec(deger As String) As Action(Of Form)
+        Return Sub(frm)
+                   Dim grid = Tum(frm).OfType(Of DataGridView).First
+                   Dim satir = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) r.Cells.Cast(Of DataGridViewCell).Any(Function(c) c.Value IsNot Nothing AndAlso c.Value.ToString = deger))
+                   grid.CurrentCell = satir.Cells(0)
+                   Tamam(frm)
+               End Sub
+    End Function
+
+    ''' <summary>The rows the list dialog shows, each as its cells joined by "|".</summary>
+    Public Shared Function Listele(hedef As List(Of String)) As Action(Of Form)
+        Return Sub(frm)
+                   Dim grid = Tum(frm).OfType(Of DataGridView).First
+                   hedef.AddRange(grid.Rows.Cast(Of DataGridViewRow).Select(Function(r) String.Join("|", r.Cells.Cast(Of DataGridViewCell).Select(Function(c) c.Value))))
+                   Iptal(frm)
+               End Sub
+    End Function
+
+    Public Shared Function Tum(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control).SelectMany(Function(x) {x}.Concat(Tum(x)))
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Zamanlayici.Dispose()
+    End Sub
+End Class
