@@ -1,3 +1,4 @@
+Imports ObredexCommon
 Imports ObredexCommon.Obredex.Enums
 
 ''' <summary>
@@ -44,7 +45,7 @@ Public Class FrmAnaMenu
 
     ''' <summary>Creates the screen listed at the index and shows it.</summary>
     Public Function EkranAc(index As Integer) As Form
-        Dim frm = Ekranlar(index).Value()
+        Dim frm = Ekranlar(index).Value.Invoke()
         frm.Show()
         Return frm
     End Function

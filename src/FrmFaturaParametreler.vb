@@ -224,26 +224,26 @@ Public Class FrmFaturaParametreler
     ''' Both account fields share this handler; the sender decides which field receives the first
     ''' selected account code.
     ''' </summary>
-    Private Sub txtAlisDefaultCari_ButtonClick(sender As Object, e As Controls.ButtonPressedEventArgs) Handles txtAlisDefaultCari.ButtonClick, txtSatisDefaultCari.ButtonClick
+    Private Sub txtAlisDefaultCari_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtAlisDefaultCari.ButtonClick, txtSatisDefaultCari.ButtonClick
         Dim frm As New ObredexCariForms.FrmListCarKart(True)
         frm.ShowDialog()
         If frm.DialogResult = Windows.Forms.DialogResult.OK Then
             TryCast(sender, ButtonEdit).Text = frm.Result(0).CarKod
         End If
     End Sub
-    Private Sub txtAlisFisTipi_ButtonClick(sender As Object, e As Controls.ButtonPressedEventArgs) Handles txtAlisFisTipi.ButtonClick
+    Private Sub txtAlisFisTipi_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtAlisFisTipi.ButtonClick
         Dim frm As New ObredexFaturaForms.FrmFatFisTipList
         If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
             TryCast(sender, ButtonEdit).Text = frm.Result(0).FisTipNo
         End If
     End Sub
-    Private Sub txtSatisFisTipi_ButtonClick(sender As Object, e As Controls.ButtonPressedEventArgs) Handles txtSatisFisTipi.ButtonClick
+    Private Sub txtSatisFisTipi_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtSatisFisTipi.ButtonClick
         Dim frm As New ObredexFaturaForms.FrmFatFisTipList
         If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
             TryCast(sender, ButtonEdit).Text = frm.Result(0).FisTipNo
         End If
     End Sub
-    Private Sub txtFisOzelKod1_ButtonClick(sender As Object, e As Controls.ButtonPressedEventArgs) Handles txtFisOzelKod1.ButtonClick, txtFisOzelKod2.ButtonClick, txtFisOzelKod3.ButtonClick
+    Private Sub txtFisOzelKod1_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtFisOzelKod1.ButtonClick, txtFisOzelKod2.ButtonClick, txtFisOzelKod3.ButtonClick
         Try
             ' The editor's Tag (1, 2 or 3 in the designer) selects which special code the list
             ' shows, so the Tags must match the field order.

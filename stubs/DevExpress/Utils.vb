@@ -96,10 +96,10 @@ Namespace DevExpress.Utils
 
         Friend Changed As Action
 
-        Public Sub AddRange(items As T())
-            For Each item In items
-                Items.Add(item)
-                OnItemAdded(item)
+        Public Sub AddRange(values As T())
+            For Each value As T In values
+                Items.Add(value)
+                OnItemAdded(value)
             Next
             Changed?.Invoke()
         End Sub

@@ -23,6 +23,10 @@ Namespace DevExpress.XtraEditors.Controls
 
     ''' <summary>A button on the right of a ButtonEdit; pressing it raises the editor's ButtonClick.</summary>
     Public Class EditorButton
+        Public Sub New()
+            Me.New(ButtonPredefines.Ellipsis)
+        End Sub
+
         Public Sub New(kind As ButtonPredefines)
             Me.Kind = kind
         End Sub

@@ -36,11 +36,23 @@ Namespace DevExpress.XtraEditors
             End Try
         End Sub
 
+        Private Function PressShortcut(keyData As Keys) As Boolean
+            Return BarManagers.Any(Function(manager) manager.PressShortcut(keyData))
+        End Function
+
         Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
-            For Each manager In BarManagers
-                If manager.PressShortcut(keyData) Then Return True
-            Next
-            Return MyBase.ProcessCmdKey(msg, keyData)
+            Return PressShortcut(keyData) OrElse MyBase.ProcessCmdKey(msg, keyData)
+        End Function
+
+        ''' <summary>
+        ''' A key that reaches a control without the message loop's pre-processing (Application.DoEvents
+        ''' under Mono) still presses its bar item.
+        ''' </summary>
+        Protected Overrides Function ProcessKeyPreview(ByRef m As Message) As Boolean
+            Const WM_KEYDOWN = &H100, WM_SYSKEYDOWN = &H104
+            If (m.Msg = WM_KEYDOWN OrElse m.Msg = WM_SYSKEYDOWN) AndAlso
+               PressShortcut(CType(m.WParam.ToInt32() And Keys.KeyCode, Keys) Or ModifierKeys) Then Return True
+            Return MyBase.ProcessKeyPreview(m)
         End Function
     End Class
 
@@ -372,14 +384,8 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             MyBase.New(New RepositoryItemSpinEdit)
-            Dim spin As New Panel With {.Dock = DockStyle.Right, .Width = 16}
-            Dim down As New Button With {.Text = "▼", .Dock = DockStyle.Fill, .TabStop = False, .Padding = Padding.Empty}
-            Dim up As New Button With {.Text = "▲", .Dock = DockStyle.Top, .TabStop = False, .Padding = Padding.Empty}
-            spin.Controls.Add(down)
-            spin.Controls.Add(up)
-            AddHandler spin.Resize, Sub() up.Height = spin.Height \ 2
-            AddHandler up.Click, Sub() Spin(1)
-            AddHandler down.Click, Sub() Spin(-1)
+            Dim arrows As New SpinButtons With {.Dock = DockStyle.Right, .Width = 16}
+            AddHandler arrows.MouseDown, Sub(sender, e) Spin(If(e.Y < arrows.Height \ 2, 1, -1))
             AddHandler Box.KeyDown,
                 Sub(sender, e)
                     If e.KeyData = Keys.Up OrElse e.KeyData = Keys.Down Then
@@ -387,7 +393,7 @@ Namespace DevExpress.XtraEditors
                         e.Handled = True
                     End If
                 End Sub
-            Me.Controls.Add(spin)
+            Me.Controls.Add(arrows)
             EditValue = 0D
         End Sub
 
@@ -400,6 +406,22 @@ Namespace DevExpress.XtraEditors
         Private Sub Spin(delta As Integer)
             EditValue = CDec(EditValue) + delta
         End Sub
+
+        ''' <summary>The up (upper half) and down (lower half) arrows.</summary>
+        Private Class SpinButtons
+            Inherits Control
+
+            Public Sub New()
+                SetStyle(ControlStyles.Selectable, False)
+                SetStyle(ControlStyles.ResizeRedraw, True)
+            End Sub
+
+            Protected Overrides Sub OnPaint(e As PaintEventArgs)
+                Dim half = Height \ 2
+                ControlPaint.DrawScrollButton(e.Graphics, 0, 0, Width, half, ScrollButton.Up, ButtonState.Normal)
+                ControlPaint.DrawScrollButton(e.Graphics, 0, half, Width, Height - half, ScrollButton.Down, ButtonState.Normal)
+            End Sub
+        End Class
 
         Friend Overrides Function Normalize(value As Object) As Object
             If value Is Nothing OrElse TypeOf value Is DBNull Then Return 0D
@@ -426,7 +448,7 @@ Namespace DevExpress.XtraEditors
     Public Class LookUpEdit
         Inherits BaseEdit
 
-        Private ReadOnly List As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
+        Private ReadOnly Choices As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
         Private _value As Object
         Private _filling As Boolean
 
@@ -434,8 +456,8 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             Properties.Owner = Me
-            Host(List)
-            AddHandler List.SelectedIndexChanged, AddressOf ListSelected
+            Host(Choices)
+            AddHandler Choices.SelectedIndexChanged, AddressOf ListSelected
             Size = New Size(100, 20)
         End Sub
 
@@ -465,14 +487,14 @@ Namespace DevExpress.XtraEditors
 
         Public Overrides Property Text As String
             Get
-                Return If(List Is Nothing, MyBase.Text, List.Text)
+                Return If(Choices Is Nothing, MyBase.Text, Choices.Text)
             End Get
             Set(value As String)
-                If List Is Nothing Then
+                If Choices Is Nothing Then
                     MyBase.Text = value
                     Return
                 End If
-                Dim row = List.Items.Cast(Of Row)().FirstOrDefault(Function(r) r.Display = value)
+                Dim row = Choices.Items.Cast(Of Row)().FirstOrDefault(Function(r) r.Display = value)
                 EditValue = row?.Value
             End Set
         End Property
@@ -480,15 +502,15 @@ Namespace DevExpress.XtraEditors
         Private Sub ShowValue()
             _filling = True
             Try
-                List.SelectedIndex = List.Items.Cast(Of Row)().ToList().FindIndex(Function(r) Values.Same(r.Value, _value))
+                Choices.SelectedIndex = Choices.Items.Cast(Of Row)().ToList().FindIndex(Function(r) Values.Same(r.Value, _value))
             Finally
                 _filling = False
             End Try
         End Sub
 
         Private Sub ListSelected(sender As Object, e As EventArgs)
-            If _filling OrElse List.SelectedIndex < 0 Then Return
-            Dim value = DirectCast(List.SelectedItem, Row).Value
+            If _filling OrElse Choices.SelectedIndex < 0 Then Return
+            Dim value = DirectCast(Choices.SelectedItem, Row).Value
             If Values.Same(value, _value) Then Return
             _value = value
             OnTextChanged(EventArgs.Empty)
@@ -498,12 +520,12 @@ Namespace DevExpress.XtraEditors
         Friend Overrides Sub ApplyProperties()
             _filling = True
             Try
-                List.Items.Clear()
+                Choices.Items.Clear()
                 Dim source = Properties.DataSource
                 If TypeOf source Is IListSource Then source = DirectCast(source, IListSource).GetList()
                 If TypeOf source Is IEnumerable Then
                     For Each item In DirectCast(source, IEnumerable)
-                        List.Items.Add(New Row With {
+                        Choices.Items.Add(New Row With {
                             .Value = Member(item, Properties.ValueMember),
                             .Display = System.Convert.ToString(Member(item, Properties.DisplayMember), CultureInfo.CurrentCulture)})
                     Next

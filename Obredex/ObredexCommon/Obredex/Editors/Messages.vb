@@ -21,12 +21,12 @@ Namespace ObredexCommon.Obredex.Editors
         End Sub
 
         ''' <summary>Tells the user; isError shows it as an error, otherwise as information.</summary>
-        Public Sub Mesaj(text As String, isError As Boolean)
+        Public Sub Mesaj(text As String, Optional isError As Boolean = False)
             Goster(text, If(isError, MesajTuru.Hata, MesajTuru.Bilgi), False)
         End Sub
 
         ''' <summary>Asks the user: OK for "Tamam", Cancel for "İptal" or a closed window.</summary>
-        Public Function Sor(text As String, isWarning As Boolean) As DialogResult
+        Public Function Sor(text As String, Optional isWarning As Boolean = False) As DialogResult
             Return Goster(text, If(isWarning, MesajTuru.Uyari, MesajTuru.Soru), True)
         End Function
 

@@ -41,20 +41,6 @@ Namespace ObredexCommon.Obredex.Data.Eta
             End Try
             Return False
         End Function
-
-        ''' <summary>
-        ''' FrmFaturaParametreler imports both DevExpress.XtraEditors and this namespace and types its
-        ''' ButtonClick handlers' argument as Controls.ButtonPressedEventArgs, which VB binds to this
-        ''' class rather than to the namespace DevExpress.XtraEditors.Controls. The editor's arguments
-        ''' widen to this type, so those handlers still handle the editors' ButtonClick.
-        ''' </summary>
-        Public Class ButtonPressedEventArgs
-            Inherits EventArgs
-
-            Public Shared Widening Operator CType(e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) As ButtonPressedEventArgs
-                Return New ButtonPressedEventArgs
-            End Operator
-        End Class
     End Class
 
 End Namespace

@@ -12,7 +12,7 @@ Namespace ObredexCommon.Obredex.Data.PrileZo.Repository
 
         Public Sub New(command As SqlCommand, lookUp As DevExpress.XtraEditors.LookUpEdit)
             Try
-                Dim Tablo As New DataTable("TESLIMATTIP")
+                Dim Tablo As New DataTable
                 Using Baglan As New SqlConnection(command.Connection.ConnectionString)
                     Using Sorgu As New SqlCommand("SELECT TESTIPNO, TESTIPAD FROM " & Islemler.SirketName & "..TESLIMATTIP ORDER BY TESTIPNO", Baglan)
                         Using Da As New SqlDataAdapter(Sorgu)
