@@ -43,6 +43,13 @@ Public NotInheritable Class Ortam
         Assert.True(Program.Giris(BaglantiMetni, kulKod, "ELNOTIX", "ELNOMASTER"))
     End Sub
 
+    ''' <summary>Opens the screen listed under this caption as the main window does.</summary>
+    Public Shared Function Ac(Of T As Form)(baslik As String) As T
+        Using menu As New FrmAnaMenu
+            Return CType(menu.EkranAc(menu.lstEkranlar.Items.IndexOf(baslik)), T)
+        End Using
+    End Function
+
     Public Shared Function Calistir(sql As String, ParamArray degerler() As Object) As Integer
         Using b As New SqlConnection(BaglantiMetni), k = Komut(b, sql, degerler)
             Return k.ExecuteNonQuery()
