@@ -17,6 +17,7 @@ Public Class FrmKasaParametrelerTestleri
     End Sub
 
     Private Shared Sub KullaniciGiris()
+        Ortam.Giris()
         Ortam.Calistir("DELETE FROM ELNOMASTER..KULKART WHERE KULKOD=@p0", "KULL")
         Ortam.Calistir("INSERT INTO ELNOMASTER..KULKART (KULKOD, KULAD, KULADMIN) VALUES (@p0, @p1, 0)", "KULL", "Kullanıcı")
         Ortam.Giris("KULL")
