@@ -363,10 +363,9 @@ Public Class FrmFaturaParametreler
     End Sub
 
     ''' <summary>
-    ''' Only the three mandatory special-code boxes are wired here. Toggling the four invoice boxes
-    ''' alone does not set Bekle.
+    ''' Toggling any of the general tab's check boxes marks the form as changed.
     ''' </summary>
-    Private Sub chcAlisFaturaMiktarsiz_CheckedChanged(sender As Object, e As EventArgs) Handles chkFisOzelKod3Zorunlu.CheckedChanged, chkFisOzelKod2Zorunlu.CheckedChanged, chkFisOzelKod1Zorunlu.CheckedChanged
+    Private Sub chcAlisFaturaMiktarsiz_CheckedChanged(sender As Object, e As EventArgs) Handles chkFisOzelKod3Zorunlu.CheckedChanged, chkFisOzelKod2Zorunlu.CheckedChanged, chkFisOzelKod1Zorunlu.CheckedChanged, chcAlisFaturaMiktarsiz.CheckedChanged, chcAlisFaturaBedelsizGiris.CheckedChanged, chcSatisFaturaMiktarsiz.CheckedChanged, chcSatisFaturaBedelsiz.CheckedChanged
         Try
             Bekle = True
         Catch ex As Exception
