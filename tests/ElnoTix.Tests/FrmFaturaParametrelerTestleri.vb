@@ -175,22 +175,24 @@ Public Class FrmFaturaParametrelerTestleri
         Kodlar()
         Satir("ADMIN", 1037, 0, "C1")
         Dim frm = Ac()
-        For Each durum In {
-            New With {.Hazirla = CType(Sub() frm.txtAlisDefaultCari.Text = "YOK", Action), .Mesaj = "Cari Kodu Bulunamadı : YOK"},
-            New With {.Hazirla = CType(Sub() frm.txtSatisFisTipi.Text = "9", Action), .Mesaj = "Geçersiz Satış Fiş Tipi Girdiniz ..."},
-            New With {.Hazirla = CType(Sub()
-                                           frm.dtDonemBasi.EditValue = #2/1/2024#
-                                           frm.dtDonemSonu.EditValue = #1/1/2024#
-                                       End Sub, Action), .Mesaj = "Dönem Başı Tarihi Dönem Sonu Tarihinden İleri Bir Tarih Olamaz ..."}}
-            frm.Yeni()
-            durum.Hazirla.Invoke()
-            Using d As New Diyaloglar(Diyaloglar.Tamam)
-                frm.btnKaydet.PerformClick()
-                Assert.Equal({durum.Mesaj}, d.Metinler)
-            End Using
-            Assert.Equal({"ADMIN|1037|0|C1|0"}, Ortam.Satirlar(Modul))
-        Next
+        frm.txtAlisDefaultCari.Text = "YOK"
+        Durur(frm, "Cari Kodu Bulunamadı : YOK")
+        frm.Yeni()
+        frm.txtSatisFisTipi.Text = "9"
+        Durur(frm, "Geçersiz Satış Fiş Tipi Girdiniz ...")
+        frm.Yeni()
+        frm.dtDonemBasi.EditValue = #2/1/2024#
+        frm.dtDonemSonu.EditValue = #1/1/2024#
+        Durur(frm, "Dönem Başı Tarihi Dönem Sonu Tarihinden İleri Bir Tarih Olamaz ...")
         Kapat(frm)
+    End Sub
+
+    Private Shared Sub Durur(frm As FrmFaturaParametreler, mesaj As String)
+        Using d As New Diyaloglar(Diyaloglar.Tamam)
+            frm.btnKaydet.PerformClick()
+            Assert.Equal({mesaj}, d.Metinler)
+        End Using
+        Assert.Equal({"ADMIN|1037|0|C1|0"}, Ortam.Satirlar(Modul))
     End Sub
 
 End Class
