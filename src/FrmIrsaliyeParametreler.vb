@@ -451,7 +451,7 @@ Public Class FrmIrsaliyeParametreler
             Msg.Hata(ex)
         End Try
     End Sub
-    Private Sub chcAlisIrsaliyeMiktarsiz_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkFisOzelKod1Zorunlu.CheckedChanged, chkFisOzelKod2Zorunlu.CheckedChanged, chkFisOzelKod3Zorunlu.CheckedChanged
+    Private Sub chcAlisIrsaliyeMiktarsiz_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkFisOzelKod1Zorunlu.CheckedChanged, chkFisOzelKod2Zorunlu.CheckedChanged, chkFisOzelKod3Zorunlu.CheckedChanged, chcAlisIrsaliyeMiktarsiz.CheckedChanged, chcAlisIrsaliyeBedelsizGiris.CheckedChanged, chcSatisIrsaliyeMiktarsiz.CheckedChanged, chcSatisIrsaliyeBedelsiz.CheckedChanged
         Try
             Bekle = True
         Catch ex As Exception
