@@ -134,9 +134,9 @@ Partial Public Class FrmSiparisParametreler
     ''' <summary>
     ''' Any text change in these editors marks the form as changed. Values set in code also raise
     ''' TextChanged when the text really changes, so Yeni and the reset button can set the flag as
-    ''' well. Editors not listed here never set it.
+    ''' well.
     ''' </summary>
-    Private Sub dtDonemBasi_TextChanged(sender As Object, e As EventArgs) Handles dtDonemBasi.TextChanged, dtDonemSonu.TextChanged, txtAlisFisTipi.TextChanged, txtSatisFisTipi.TextChanged, txtAlisDefaultCari.TextChanged, txtSatisDefaultCari.TextChanged, txtFisOzelKod1.TextChanged, txtFisOzelKod2.TextChanged, txtFisOzelKod3.TextChanged, txtFisAciklama1.TextChanged, txtFisAciklama2.TextChanged, txtFisAciklama3.TextChanged, txtSatisSipNoTakip.TextChanged, txtAlisSipNoTakip.TextChanged
+    Private Sub dtDonemBasi_TextChanged(sender As Object, e As EventArgs) Handles dtDonemBasi.TextChanged, dtDonemSonu.TextChanged, txtAlisFisTipi.TextChanged, txtSatisFisTipi.TextChanged, txtAlisDefaultCari.TextChanged, txtSatisDefaultCari.TextChanged, txtFisOzelKod1.TextChanged, txtFisOzelKod2.TextChanged, txtFisOzelKod3.TextChanged, txtFisAciklama1.TextChanged, txtFisAciklama2.TextChanged, txtFisAciklama3.TextChanged, txtSatisSipNoTakip.TextChanged, txtAlisSipNoTakip.TextChanged, txtPlasiyerKodu.TextChanged
         Try
             Bekle = True
         Catch ex As Exception
@@ -148,7 +148,7 @@ Partial Public Class FrmSiparisParametreler
     ''' Radio groups mark the form as changed through EditValueChanged, so picking a different item
     ''' counts as an edit.
     ''' </summary>
-    Private Sub RgbDonemOncesiIslem_EditValueChanged(sender As Object, e As EventArgs) Handles RgbDonemOncesiIslem.EditValueChanged, RgbDonemSonrasiIslem.EditValueChanged
+    Private Sub RgbDonemOncesiIslem_EditValueChanged(sender As Object, e As EventArgs) Handles RgbDonemOncesiIslem.EditValueChanged, RgbDonemSonrasiIslem.EditValueChanged, RbgAlisEvrakKontrol.EditValueChanged, RbgSatisEvrakKontrol.EditValueChanged, rbgIhracKayitli.EditValueChanged
         Try
             Bekle = True
         Catch ex As Exception
@@ -158,10 +158,9 @@ Partial Public Class FrmSiparisParametreler
     End Sub
 
     ''' <summary>
-    ''' Toggling any listed check box marks the form as changed. Check boxes not listed here never
-    ''' set Bekle.
+    ''' Toggling any of the check boxes marks the form as changed.
     ''' </summary>
-    Private Sub chcAlisSiparisMiktarsiz_CheckedChanged(sender As Object, e As EventArgs) Handles chcAlisSiparisMiktarsiz.CheckedChanged, chcAlisSiparisFinans.CheckedChanged, chcSatisSiparisFinans.CheckedChanged, chcSatisSiparisMiktarsiz.CheckedChanged, chcAlisSiparisBedelsizGiris.CheckedChanged, chcSatisSiparisBedelsiz.CheckedChanged, chkAlisSiparisTerminTarihi.CheckedChanged, chkSatisSiparisTerminTarihi.CheckedChanged, chkFisOzelKod1Zorunlu.CheckedChanged, chkFisOzelKod2Zorunlu.CheckedChanged, chkFisOzelKod3Zorunlu.CheckedChanged
+    Private Sub chcAlisSiparisMiktarsiz_CheckedChanged(sender As Object, e As EventArgs) Handles chcAlisSiparisMiktarsiz.CheckedChanged, chcAlisSiparisFinans.CheckedChanged, chcSatisSiparisFinans.CheckedChanged, chcSatisSiparisMiktarsiz.CheckedChanged, chcAlisSiparisBedelsizGiris.CheckedChanged, chcSatisSiparisBedelsiz.CheckedChanged, chkAlisSiparisTerminTarihi.CheckedChanged, chkSatisSiparisTerminTarihi.CheckedChanged, chkFisOzelKod1Zorunlu.CheckedChanged, chkFisOzelKod2Zorunlu.CheckedChanged, chkFisOzelKod3Zorunlu.CheckedChanged, chcSatisSiparisPartiGiris.CheckedChanged, chcSatisSiparisOdemePlaniZorunlu.CheckedChanged, chcNumuneOnayiZorunlu.CheckedChanged, chkFisOzelKod1Giris.CheckedChanged, chkFisOzelKod2Giris.CheckedChanged, chkFisOzelKod3Giris.CheckedChanged, chkIhracKayitliZorunlu.CheckedChanged, chkPlasiyerKoduZorunlu.CheckedChanged
         Try
             Bekle = True
         Catch ex As Exception
