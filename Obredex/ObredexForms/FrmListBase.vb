@@ -91,6 +91,7 @@ Namespace ObredexForms
         ''' <summary>The selected row (else the current one) becomes Result and the dialog closes with OK.</summary>
         Private Sub Sec()
             Try
+                DialogResult = DialogResult.None ' btnTamam's OK stands only once a row is chosen
                 Dim Satir As DataGridViewRow = If(grdListe.SelectedRows.Count > 0, grdListe.SelectedRows(0), grdListe.CurrentRow)
                 Dim Kayit = TryCast(Satir?.DataBoundItem, DataRowView)
                 If Kayit Is Nothing Then DialogResult = DialogResult.None : Exit Sub
