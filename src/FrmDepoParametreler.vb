@@ -26,7 +26,7 @@ Public Class FrmDepoParametreler
     Dim KulKod As String = Islemler.KulKod
     Dim Komut As New SqlCommand
     ''' <summary>
-    ''' Unsaved-changes flag. Edits to the main, counter, reserve and goods depot codes and to the
+    ''' Unsaved-changes flag. Edits to any of the nine depot codes and to the
     ''' two radio groups set it. A load or a successful save clears it.
     ''' </summary>
     Dim Bekle As Boolean = False
@@ -253,7 +253,7 @@ Public Class FrmDepoParametreler
         End Try
     End Sub
 
-    Private Sub txtAnaDepoKodu_TextChanged(sender As Object, e As EventArgs) Handles txtMalSartliKabulDepoKodu.TextChanged, txtMalRedDepoKodu.TextChanged, txtMalKabulDepoKodu.TextChanged, txtRezerveDepoKodu.TextChanged, txtKarsiDepoKodu.TextChanged, txtAnaDepoKodu.TextChanged
+    Private Sub txtAnaDepoKodu_TextChanged(sender As Object, e As EventArgs) Handles txtMalSartliKabulDepoKodu.TextChanged, txtMalRedDepoKodu.TextChanged, txtKaliteSartliKabulDepoKodu.TextChanged, txtKaliteRedDepoKodu.TextChanged, txtKaliteKabulDepoKodu.TextChanged, txtMalKabulDepoKodu.TextChanged, txtRezerveDepoKodu.TextChanged, txtKarsiDepoKodu.TextChanged, txtAnaDepoKodu.TextChanged
         Try
             Bekle = True
         Catch ex As Exception
