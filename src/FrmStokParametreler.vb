@@ -321,7 +321,7 @@ Public Class FrmStokParametreler
         End Try
     End Sub
 
-    Private Sub chkFisOzelKod1Zorunlu_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkFisOzelKod1Zorunlu.CheckedChanged, chkFisOzelKod2Zorunlu.CheckedChanged, chkFisOzelKod3Zorunlu.CheckedChanged
+    Private Sub chkFisOzelKod1Zorunlu_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles chkFisOzelKod1Zorunlu.CheckedChanged, chkFisOzelKod2Zorunlu.CheckedChanged, chkFisOzelKod3Zorunlu.CheckedChanged, chkAlisStokFisiMiktarsizGiris.CheckedChanged, chkAlisStokFisiBedelsizGiris.CheckedChanged, chkSatisStokFisiMiktarsizGiris.CheckedChanged, chkSatisStokFisiBedelsizGiris.CheckedChanged
 
         Try
             Bekle = True
