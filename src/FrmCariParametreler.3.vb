@@ -314,7 +314,7 @@ Partial Public Class FrmCariParametreler
 
     ''' <summary>
     ''' This single handler covers the two date boxes and every caption text box. The checkboxes and
-    ''' radio groups are not in this list, so changing only those does not set Bekle.
+    ''' radio groups are not in this list; their own handlers set Bekle.
     ''' </summary>
     Private Sub dtDonemBasi_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _
         dtDonemBasi.TextChanged, dtDonemSonu.TextChanged, txtFisOzelKod3.TextChanged, txtFisOzelKod2.TextChanged,
