@@ -26,8 +26,7 @@ Public Class FrmDepoParametreler
     Dim KulKod As String = Islemler.KulKod
     Dim Komut As New SqlCommand
     ''' <summary>
-    ''' Unsaved-changes flag. Edits to any of the nine depot codes and to the
-    ''' two radio groups set it. A load or a successful save clears it.
+    ''' Unsaved-changes flag. An edit to any editor sets it. A load or a successful save clears it.
     ''' </summary>
     Dim Bekle As Boolean = False
     ''' <summary>
@@ -253,7 +252,7 @@ Public Class FrmDepoParametreler
         End Try
     End Sub
 
-    Private Sub txtAnaDepoKodu_TextChanged(sender As Object, e As EventArgs) Handles txtMalSartliKabulDepoKodu.TextChanged, txtMalRedDepoKodu.TextChanged, txtKaliteSartliKabulDepoKodu.TextChanged, txtKaliteRedDepoKodu.TextChanged, txtKaliteKabulDepoKodu.TextChanged, txtMalKabulDepoKodu.TextChanged, txtRezerveDepoKodu.TextChanged, txtKarsiDepoKodu.TextChanged, txtAnaDepoKodu.TextChanged
+    Private Sub txtAnaDepoKodu_TextChanged(sender As Object, e As EventArgs) Handles txtMalSartliKabulDepoKodu.TextChanged, txtMalRedDepoKodu.TextChanged, txtKaliteSartliKabulDepoKodu.TextChanged, txtKaliteRedDepoKodu.TextChanged, txtKaliteKabulDepoKodu.TextChanged, txtMalKabulDepoKodu.TextChanged, txtRezerveDepoKodu.TextChanged, txtKarsiDepoKodu.TextChanged, txtAnaDepoKodu.TextChanged, txtDepoTalepTakipNo.TextChanged, chkOtoBirimDonusum.CheckedChanged, chkPartiKoduZorunlu.CheckedChanged, chkTakipNoPartiKoduOlsun.CheckedChanged
         Try
             Bekle = True
         Catch ex As Exception
@@ -261,7 +260,7 @@ Public Class FrmDepoParametreler
         End Try
     End Sub
 
-    Private Sub rgAnaDepoBosOlabilir_EditValueChanged(sender As Object, e As System.EventArgs) Handles rgKarsiDepoBosOlabilir.EditValueChanged, rgAnaDepoBosOlabilir.EditValueChanged
+    Private Sub rgAnaDepoBosOlabilir_EditValueChanged(sender As Object, e As System.EventArgs) Handles rgKarsiDepoBosOlabilir.EditValueChanged, rgAnaDepoBosOlabilir.EditValueChanged, RgAlisSiparisMiktarFarki.EditValueChanged
         Try
             Bekle = True
         Catch ex As Exception

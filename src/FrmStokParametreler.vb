@@ -310,7 +310,7 @@ Public Class FrmStokParametreler
     ''' Only the editors listed here and in the two handlers below mark the form as changed.
     ''' </summary>
     Private Sub dtDonemBasi_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtDonemBasi.TextChanged, dtDonemSonu.TextChanged, txtFisAciklama1.TextChanged, txtFisAciklama2.TextChanged, txtFisAciklama3.TextChanged,
-        txtFisOzelKod1.TextChanged, txtFisOzelKod2.TextChanged, txtFisOzelKod3.TextChanged
+        txtFisOzelKod1.TextChanged, txtFisOzelKod2.TextChanged, txtFisOzelKod3.TextChanged, txtPDMKasaAdi.TextChanged, txtPDMKullaniciAdi.TextChanged, txtPDMKullaniciSifre.TextChanged
 
         Try
             Bekle = True
@@ -348,7 +348,7 @@ Public Class FrmStokParametreler
         End Try
     End Sub
 
-    Private Sub RbgAlisEvrakKontrol_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RgbDonemOncesiIslem.EditValueChanged, RgbDonemSonrasiIslem.EditValueChanged
+    Private Sub RbgAlisEvrakKontrol_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RgbDonemOncesiIslem.EditValueChanged, RgbDonemSonrasiIslem.EditValueChanged, chkDepoKartBakiyeKontrol.EditValueChanged
         Try
             Bekle = True
         Catch ex As Exception
