@@ -46,7 +46,7 @@ Namespace ObredexForms
             End With
             AddHandler grdListe.CellDoubleClick, Sub(s, e) If e.RowIndex >= 0 Then Sec()
 
-            Dim btnTamam As New Button With {.Name = "btnTamam", .Text = "Tamam", .Size = New Size(80, 26), .Location = New Point(344, 344), .Anchor = AnchorStyles.Bottom Or AnchorStyles.Right}
+            Dim btnTamam As New Button With {.Name = "btnTamam", .Text = "Tamam", .Size = New Size(80, 26), .Location = New Point(344, 344), .Anchor = AnchorStyles.Bottom Or AnchorStyles.Right, .DialogResult = DialogResult.OK}
             Dim btnIptal As New Button With {.Name = "btnIptal", .Text = "İptal", .Size = New Size(80, 26), .Location = New Point(432, 344), .Anchor = AnchorStyles.Bottom Or AnchorStyles.Right, .DialogResult = DialogResult.Cancel}
             AddHandler btnTamam.Click, Sub() Sec()
 
@@ -93,7 +93,7 @@ Namespace ObredexForms
             Try
                 Dim Satir As DataGridViewRow = If(grdListe.SelectedRows.Count > 0, grdListe.SelectedRows(0), grdListe.CurrentRow)
                 Dim Kayit = TryCast(Satir?.DataBoundItem, DataRowView)
-                If Kayit Is Nothing Then Exit Sub
+                If Kayit Is Nothing Then DialogResult = DialogResult.None : Exit Sub
                 Result.Clear()
                 Result.Add(Donustur(Kayit.Row))
                 DialogResult = DialogResult.OK
