@@ -369,7 +369,7 @@ Public Class FrmTeklifParametreler
         End Try
     End Sub
 
-    Private Sub chkAlisTeklifMiktarsizGiris_CheckedChanged(sender As Object, e As EventArgs) Handles chkPlasiyerKoduZorunlu.CheckedChanged, chcSatisTeklifOdemePlaniZorunlu.ChangeUICues, chkPlasiyerKayitİzinVerme.CheckedChanged, chkPlasiyerErisimKisit.CheckedChanged, chkSatisTeklifMiktarsizGiris.CheckedChanged, chkSatisTeklifBedelsizGiris.CheckedChanged, chkSatinalmaTalepOlustur.CheckedChanged, chkFisOzelKod3Zorunlu.CheckedChanged, chkFisOzelKod2Zorunlu.CheckedChanged, chkFisOzelKod1Zorunlu.CheckedChanged, chkAlisTeklifMiktarsizGiris.CheckedChanged, chkAlisTeklifBedelsizGiris.CheckedChanged
+    Private Sub chkAlisTeklifMiktarsizGiris_CheckedChanged(sender As Object, e As EventArgs) Handles chkPlasiyerKoduZorunlu.CheckedChanged, chcSatisTeklifOdemePlaniZorunlu.CheckedChanged, chkPlasiyerKayitİzinVerme.CheckedChanged, chkPlasiyerErisimKisit.CheckedChanged, chkSatisTeklifMiktarsizGiris.CheckedChanged, chkSatisTeklifBedelsizGiris.CheckedChanged, chkSatinalmaTalepOlustur.CheckedChanged, chkFisOzelKod3Zorunlu.CheckedChanged, chkFisOzelKod2Zorunlu.CheckedChanged, chkFisOzelKod1Zorunlu.CheckedChanged, chkAlisTeklifMiktarsizGiris.CheckedChanged, chkAlisTeklifBedelsizGiris.CheckedChanged, chkFisOzelKod1Giris.CheckedChanged, chkFisOzelKod2Giris.CheckedChanged, chkFisOzelKod3Giris.CheckedChanged, chkIhracKayitliZorunlu.CheckedChanged, chkYurtDisiKdvVarMi.CheckedChanged
         Try
             Bekle = True
         Catch ex As Exception
@@ -393,7 +393,7 @@ Public Class FrmTeklifParametreler
         End Try
     End Sub
 
-    Private Sub RbgAlisEvrakKontrol_EditValueChanged(sender As Object, e As EventArgs) Handles rbgIhracKayitli.EditValueChanged, RgbDonemSonrasiIslem.EditValueChanged, RgbDonemOncesiIslem.EditValueChanged
+    Private Sub RbgAlisEvrakKontrol_EditValueChanged(sender As Object, e As EventArgs) Handles rbgIhracKayitli.EditValueChanged, RgbDonemSonrasiIslem.EditValueChanged, RgbDonemOncesiIslem.EditValueChanged, RbgEvrakKontrol.EditValueChanged, txtTeslimatSekli.EditValueChanged
         Try
             Bekle = True
         Catch ex As Exception
