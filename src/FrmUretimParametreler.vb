@@ -172,12 +172,11 @@ Public Class FrmUretimParametreler
                         .SABITINT = CInt(RgbDonemSonrasiIslem.EditValue),
                         .SABITKONU = 4
                     })
-                        ' The text is assigned to the integer SABITINT, so it must hold a whole
-                        ' number.
+                        ' Val turns the text into the integer SABITINT; an empty box is 0.
                         Params.Add(New Obredex.Data.PrileZo.Models.ModelParameters With
                     {
                         .SABITMODUL = modul,
-                        .SABITINT = txtIsEmriTakipNo.Text,
+                        .SABITINT = Val(txtIsEmriTakipNo.Text),
                         .SABITKONU = 30
                     })
 
@@ -189,21 +188,21 @@ Public Class FrmUretimParametreler
                 {
                     .SABITKULKOD = KulKod,
                     .SABITMODUL = modul,
-                    .SABITINT = txtIsEmriAcmaFisTipi.Text,
+                    .SABITINT = Val(txtIsEmriAcmaFisTipi.Text),
                     .SABITKONU = 1003
                 })
                     Params.Add(New Obredex.Data.PrileZo.Models.ModelParameters With
                 {
                     .SABITKULKOD = KulKod,
                     .SABITMODUL = modul,
-                    .SABITINT = txtIsEmriKapamaFisTipi.Text,
+                    .SABITINT = Val(txtIsEmriKapamaFisTipi.Text),
                     .SABITKONU = 1004
                 })
                     Params.Add(New Obredex.Data.PrileZo.Models.ModelParameters With
                 {
                     .SABITKULKOD = KulKod,
                     .SABITMODUL = modul,
-                    .SABITINT = txtUretimEmirAcmaFisTipi.Text,
+                    .SABITINT = Val(txtUretimEmirAcmaFisTipi.Text),
                     .SABITKONU = 1005
                 })
 
@@ -283,9 +282,9 @@ Public Class FrmUretimParametreler
     End Sub
 
     ''' <summary>
-    ''' Both date editors share this handler, so a change to either one marks the form as changed.
+    ''' The date editors and the code boxes share this handler, so a change to any marks the form as changed.
     ''' </summary>
-    Private Sub dtDonemBasi_TextChanged(sender As Object, e As EventArgs) Handles dtDonemSonu.TextChanged, dtDonemBasi.TextChanged
+    Private Sub dtDonemBasi_TextChanged(sender As Object, e As EventArgs) Handles dtDonemSonu.TextChanged, dtDonemBasi.TextChanged, txtIsEmriTakipNo.TextChanged, txtIsEmriAcmaFisTipi.TextChanged, txtIsEmriKapamaFisTipi.TextChanged, txtUretimEmirAcmaFisTipi.TextChanged
         Try
             Bekle = True
         Catch ex As Exception
