@@ -307,17 +307,16 @@ Public Class FrmYerlesimTeklifParametreler
         End Try
     End Sub
     ''' <summary>
-    ''' Only the three code boxes and the three Zorunlu check boxes set Bekle. Changes to prices,
-    ''' the Giris boxes or the withholding code close without a prompt.
+    ''' A change to any editor sets Bekle, so closing with unsaved changes asks.
     ''' </summary>
-    Private Sub dtDonemBasi_TextChanged(sender As Object, e As EventArgs) Handles txtFisOzelKod3.TextChanged, txtFisOzelKod2.TextChanged, txtFisOzelKod1.TextChanged
+    Private Sub dtDonemBasi_TextChanged(sender As Object, e As EventArgs) Handles txtFisOzelKod3.TextChanged, txtFisOzelKod2.TextChanged, txtFisOzelKod1.TextChanged, txtTevfikatKod.TextChanged, txtlazerfiyat.TextChanged, txtBukumFiyat.TextChanged, txtOksijenFiyat.TextChanged, txtFirefiyat.TextChanged
         Try
             Bekle = True
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
     End Sub
-    Private Sub chkAlisTeklifMiktarsizGiris_CheckedChanged(sender As Object, e As EventArgs) Handles chkFisOzelKod3Zorunlu.CheckedChanged, chkFisOzelKod1Zorunlu.CheckedChanged, chkFisOzelKod2Zorunlu.CheckedChanged
+    Private Sub chkAlisTeklifMiktarsizGiris_CheckedChanged(sender As Object, e As EventArgs) Handles chkFisOzelKod3Zorunlu.CheckedChanged, chkFisOzelKod1Zorunlu.CheckedChanged, chkFisOzelKod2Zorunlu.CheckedChanged, chkFisOzelKod1Giris.CheckedChanged, chkFisOzelKod2Giris.CheckedChanged, chkFisOzelKod3Giris.CheckedChanged
         Try
             Bekle = True
         Catch ex As Exception
