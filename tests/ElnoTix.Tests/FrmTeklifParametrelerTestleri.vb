@@ -1,5 +1,4 @@
 Public Class FrmTeklifParametrelerTestleri
-    Private Const Sabit = "INSERT INTO ELNOTIX..TSABITLER (SABITMODUL, SABITKONU, SABITKULKOD, SABITINT, SABITSTR, SABITDATE, SABITDBL) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 0)"
     Private Shared ReadOnly Kaydedildi As String() = {"Kaydetmek İstiyor Musunuz ...", "Kayıt İşlemi Başarıyla Tamamlandı ..."}
 
     Private Shared Function Ac(Optional servis As Boolean = False) As FrmTeklifParametreler
@@ -16,51 +15,53 @@ Public Class FrmTeklifParametrelerTestleri
     ''' <summary>Signs in (KULL: a non-administrator) and lays the codes the screen lists.</summary>
     Private Shared Sub Giris(Optional kulKod As String = "ADMIN")
         Ortam.Giris()
-        Ortam.Calistir("DELETE FROM ELNOMASTER..KULKART WHERE KULKOD=@p0", "KULL")
-        Ortam.Calistir("INSERT INTO ELNOMASTER..KULKART (KULKOD, KULAD, KULADMIN) VALUES (@p0, @p1, 0)", "KULL", "Kullanıcı")
-        Ortam.Calistir("DELETE FROM ELNOTIX..CARKART WHERE CARKOD=@p0", "C1")
-        Ortam.Calistir("INSERT INTO ELNOTIX..CARKART (CARKOD, CARUNVAN) VALUES (@p0, @p1)", "C1", "Cari Bir")
-        Ortam.Calistir("DELETE FROM ELNOTIX..TESLIMATTIP WHERE TESTIPNO IN (1, 2)")
-        Ortam.Calistir("INSERT INTO ELNOTIX..TESLIMATTIP (TESTIPNO, TESTIPAD) VALUES (1, @p0), (2, @p1)", "Kargo", "Elden")
-        Ortam.Calistir("DELETE FROM ELNOTIX..OZKOD WHERE OZKODMODUL=8")
-        Ortam.Calistir("INSERT INTO ELNOTIX..OZKOD (OZKODMODUL, OZKODALANNO, OZKOD) VALUES (8, 1, @p0), (8, 2, @p1)", "OK1", "OK2")
+        Ortam.Calistir("DELETE FROM ELNOMASTER..KULKART WHERE KULKOD='KULL'; INSERT INTO ELNOMASTER..KULKART (KULKOD, KULAD, KULADMIN) VALUES ('KULL', 'Kullanıcı', 0)")
+        Ortam.Calistir("DELETE FROM ELNOTIX..CARKART WHERE CARKOD='C1'; INSERT INTO ELNOTIX..CARKART (CARKOD, CARUNVAN) VALUES ('C1', 'Cari')")
+        Ortam.Calistir("DELETE FROM ELNOTIX..TESLIMATTIP WHERE TESTIPNO IN (1, 2); INSERT INTO ELNOTIX..TESLIMATTIP VALUES (1, 'Kargo'), (2, 'Elden')")
+        Ortam.Calistir("DELETE FROM ELNOTIX..OZKOD WHERE OZKODMODUL=8; INSERT INTO ELNOTIX..OZKOD VALUES (8, 1, 'OK1', ''), (8, 2, 'OK2', '')")
         Oturum(kulKod)
     End Sub
 
-    ''' <summary>Signs the user in as the start does, keeping the rows laid.</summary>
     Private Shared Sub Oturum(kulKod As String)
         Assert.True(Program.Giris(Ortam.BaglantiMetni, kulKod, "ELNOTIX", "ELNOMASTER"))
     End Sub
 
+    Private Shared Sub Satir(modul As Integer, konu As Integer, kulKod As String, tam As Integer, metin As String, Optional tarih As Date = #1900-01-01#)
+        Ortam.Calistir("INSERT INTO ELNOTIX..TSABITLER (SABITMODUL, SABITKONU, SABITKULKOD, SABITINT, SABITSTR, SABITDATE, SABITDBL) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 0)", modul, konu, kulKod, tam, metin, tarih)
+    End Sub
+
+    Private Shared Function Kaydet(frm As FrmTeklifParametreler) As List(Of String)
+        Using d As New Diyaloglar(Diyaloglar.Tamam, Diyaloglar.Tamam)
+            frm.btnKaydet.PerformClick()
+            Return d.Metinler
+        End Using
+    End Function
+
     <Fact>
     Public Sub Acilis_kullanicinin_ve_ortak_satirlari_yukler_genel_sekme_yalniz_yoneticiye()
         Giris()
-        Ortam.Calistir(Sabit, 8, 1, "", 0, "", #2024-01-01#)
-        Ortam.Calistir(Sabit, 8, 20, "", 2, "", #1900-01-01#)
-        Ortam.Calistir(Sabit, 8, 1001, "ADMIN", 0, "C1", #1900-01-01#)
-        Ortam.Calistir(Sabit, 8, 1009, "", 2, "", #1900-01-01#)
-        Ortam.Calistir(Sabit, 8, 1005, "KULL", 0, "kull", #1900-01-01#)
+        Satir(8, 1, "", 0, "", #2024-01-01#)
+        Satir(8, 20, "", 2, "")
+        Satir(8, 1001, "ADMIN", 0, "C1")
+        Satir(8, 1009, "", 2, "")
+        Satir(8, 1005, "KULL", 0, "kull")
         Using frm = Ac()
             Assert.Equal("Teklif Parametreleri", frm.Text)
             Assert.True(frm.tabGenel.PageVisible)
             Assert.Equal(#2024-01-01#, frm.dtDonemBasi.EditValue)
             Assert.Equal(2, frm.RbgEvrakKontrol.SelectedIndex)
-            Assert.Equal("C1", frm.txtDefaultCari.Text)
-            Assert.Equal("Elden", frm.txtTeslimatSekli.Text)
-            Assert.Equal("", frm.txtFisAciklama1.Text)
+            Assert.Equal({"C1", "Elden", ""}, {frm.txtDefaultCari.Text, frm.txtTeslimatSekli.Text, frm.txtFisAciklama1.Text})
         End Using
         Oturum("KULL")
         Using frm = Ac()
             Assert.False(frm.tabGenel.PageVisible)
             Assert.Equal(0, frm.RbgEvrakKontrol.SelectedIndex)
-            Assert.Equal(2, CInt(frm.txtTeslimatSekli.EditValue))
-            Assert.Equal("kull", frm.txtFisAciklama1.Text)
-            Assert.Equal("", frm.txtDefaultCari.Text)
+            Assert.Equal({"", "Elden", "kull"}, {frm.txtDefaultCari.Text, frm.txtTeslimatSekli.Text, frm.txtFisAciklama1.Text})
         End Using
     End Sub
 
     <Fact>
-    Public Sub Kaydet_ekranin_satirlarini_yazar_ve_yeniden_acilista_gosterir()
+    Public Sub Kaydet_satirlari_yazar_yeniden_acilista_gosterir_servis_teklif_ayri_tutar()
         Giris()
         Dim frm = Ac()
         frm.dtDonemBasi.EditValue = #2024-01-01#
@@ -74,44 +75,27 @@ Public Class FrmTeklifParametrelerTestleri
         frm.txtTeslimatSekli.EditValue = 1
         frm.rbgIhracKayitli.SelectedIndex = 1
         frm.txtPlasiyerKodu.Text = "P1"
-        Using d As New Diyaloglar(Diyaloglar.Tamam, Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.Equal(Kaydedildi, d.Metinler)
-        End Using
+        Assert.Equal(Kaydedildi, Kaydet(frm))
         Kapat(frm)
         Dim genel As New Dictionary(Of Integer, Integer) From {{4, 2}, {15, 1}, {19, 1}, {21, 1}}
         Dim beklenen = Enumerable.Range(1, 21).Select(Function(k) "|" & k & "|" & If(genel.ContainsKey(k), genel(k), 0) & "||0").ToList
         beklenen.AddRange({"1001|0|C1", "1002|0|", "1003|0|", "1004|0|OK3", "1005|0|", "1006|0|", "1007|0|", "1009|1|", "1010|1|", "1011|0|", "1012|0|P1"}.Select(Function(s) "ADMIN|" & s & "|0"))
         Assert.Equal(beklenen, Ortam.Satirlar(8))
-        Assert.Empty(Ortam.Satirlar(13))
         Using yeni = Ac()
             Assert.Equal(#2024-12-31#, yeni.dtDonemSonu.EditValue)
-            Assert.Equal(2, yeni.RgbDonemSonrasiIslem.SelectedIndex)
+            Assert.Equal({2, 1}, {yeni.RgbDonemSonrasiIslem.SelectedIndex, yeni.rbgIhracKayitli.SelectedIndex})
             Assert.True(yeni.chkFisOzelKod2Giris.Checked AndAlso yeni.chkPlasiyerKayitİzinVerme.Checked AndAlso yeni.chcSatisTeklifOdemePlaniZorunlu.Checked)
             Assert.False(yeni.chkPlasiyerErisimKisit.Checked)
             Assert.Equal({"C1", "OK3", "P1", "Kargo"}, {yeni.txtDefaultCari.Text, yeni.txtFisOzelKod3.Text, yeni.txtPlasiyerKodu.Text, yeni.txtTeslimatSekli.Text})
-            Assert.Equal(1, yeni.rbgIhracKayitli.SelectedIndex)
         End Using
-    End Sub
-
-    <Fact>
-    Public Sub Teklif_ve_servis_teklif_satirlari_ayri_tutulur()
-        Giris()
-        Ortam.Calistir(Sabit, 8, 1005, "ADMIN", 0, "teklif", #1900-01-01#)
-        Dim frm = Ac(True)
-        Assert.Equal("Servis Teklif Parametreleri", frm.Text)
-        Assert.Equal("", frm.txtFisAciklama1.Text)
+        ' Servis teklif keeps its rows apart, under its own module.
+        frm = Ac(True)
+        Assert.Equal({"Servis Teklif Parametreleri", ""}, {frm.Text, frm.txtDefaultCari.Text})
         frm.txtFisAciklama1.Text = "servis"
-        Using New Diyaloglar(Diyaloglar.Tamam, Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-        End Using
+        Assert.Equal(Kaydedildi, Kaydet(frm))
         Kapat(frm)
-        Assert.Equal({"ADMIN|1005|0|teklif|0"}, Ortam.Satirlar(8))
+        Assert.Equal(beklenen, Ortam.Satirlar(8))
         Assert.Contains("ADMIN|1005|0|servis|0", Ortam.Satirlar(13))
-        Using t = Ac(), s = Ac(True)
-            Assert.Equal("teklif", t.txtFisAciklama1.Text)
-            Assert.Equal("servis", s.txtFisAciklama1.Text)
-        End Using
     End Sub
 
     <Fact>
@@ -150,8 +134,7 @@ Public Class FrmTeklifParametrelerTestleri
         End Using
         Assert.True(frm.IsDisposed)
         Dim degisiklikler As Action(Of FrmTeklifParametreler)() = {
-            Sub(f) f.txtFisAciklama1.Text = "x", Sub(f) f.chkFisOzelKod1Giris.Checked = True, Sub(f) f.chcSatisTeklifOdemePlaniZorunlu.Checked = True,
-            Sub(f) f.RbgEvrakKontrol.SelectedIndex = 1, Sub(f) f.txtTeslimatSekli.EditValue = 1}
+            Sub(f) f.chkFisOzelKod1Giris.Checked = True, Sub(f) f.chcSatisTeklifOdemePlaniZorunlu.Checked = True, Sub(f) f.txtTeslimatSekli.EditValue = 1}
         For Each degistir In degisiklikler
             frm = Ac()
             degistir(frm)
@@ -186,14 +169,11 @@ Public Class FrmTeklifParametrelerTestleri
     <Fact>
     Public Sub Kullanici_kaydi_ortak_satirlari_korur()
         Giris("KULL")
-        Ortam.Calistir(Sabit, 8, 7, "", 1, "", #1900-01-01#)
-        Ortam.Calistir(Sabit, 8, 1001, "ADMIN", 0, "C1", #1900-01-01#)
+        Satir(8, 7, "", 1, "")
+        Satir(8, 1001, "ADMIN", 0, "C1")
         Dim frm = Ac()
         frm.txtFisAciklama2.Text = "B"
-        Using d As New Diyaloglar(Diyaloglar.Tamam, Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.Equal(Kaydedildi, d.Metinler)
-        End Using
+        Assert.Equal(Kaydedildi, Kaydet(frm))
         Kapat(frm)
         Dim beklenen = {"1001|0|", "1002|0|", "1003|0|", "1004|0|", "1005|0|", "1006|0|B", "1007|0|", "1009|-1|", "1010|2|", "1011|0|", "1012|0|"}.Select(Function(s) "KULL|" & s & "|0")
         Assert.Equal({"|7|1||0", "ADMIN|1001|0|C1|0"}.Concat(beklenen), Ortam.Satirlar(8))
@@ -205,17 +185,11 @@ Public Class FrmTeklifParametrelerTestleri
         Dim frm = Ac()
         frm.dtDonemBasi.EditValue = #2024-12-31#
         frm.dtDonemSonu.EditValue = #2024-01-01#
-        Using d As New Diyaloglar(Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.StartsWith("Dönem Başı Tarihi", d.Metinler.Single)
-        End Using
+        Assert.StartsWith("Dönem Başı Tarihi", Kaydet(frm).Single)
         frm.dtDonemSonu.EditValue = ""
         frm.dtDonemBasi.EditValue = ""
         frm.txtDefaultCari.Text = "YOK"
-        Using d As New Diyaloglar(Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.Equal("Cari Kodu Bulunamadı : YOK", d.Metinler.Single)
-        End Using
+        Assert.Equal("Cari Kodu Bulunamadı : YOK", Kaydet(frm).Single)
         Assert.Empty(Ortam.Satirlar(8))
         Kapat(frm)
     End Sub

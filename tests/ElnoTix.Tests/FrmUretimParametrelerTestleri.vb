@@ -167,10 +167,7 @@ Public Class FrmUretimParametrelerTestleri
         Dim frm = Ac()
         frm.dtDonemBasi.EditValue = #2024-12-31#
         frm.dtDonemSonu.EditValue = #2024-01-01#
-        Using d As New Diyaloglar(Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.StartsWith("Dönem Başı Tarihi", d.Metinler.Single)
-        End Using
+        Assert.StartsWith("Dönem Başı Tarihi", Kaydet(frm).Single)
         Assert.Empty(Ortam.Satirlar(9))
         Kapat(frm)
     End Sub
