@@ -13,7 +13,7 @@ Public Class FrmDepoParametrelerTestleri
         Ortam.Giris(kulKod)
         Ortam.Calistir("DELETE FROM ELNOTIX..DEPKART WHERE DEPKOD IN ('D1', 'D2')")
         Ortam.Calistir("INSERT INTO ELNOTIX..DEPKART (DEPKOD, DEPAD) VALUES ('D1', 'Ana'), ('D2', 'Kalite')")
-        Ortam.Calistir("DELETE FROM ELNOTIX..EVRAKNO WHERE (EVRNOMODUL=@p0 AND EVRSIRANO=5) OR (EVRNOMODUL=3 AND EVRSIRANO=6)", Modul)
+        Ortam.Calistir("DELETE FROM ELNOTIX..EVRAKNO WHERE EVRNOMODUL IN (@p0, 3)", Modul)
         Ortam.Calistir("INSERT INTO ELNOTIX..EVRAKNO (EVRNOMODUL, EVRSIRANO, EVRNOACIKLAMA) VALUES (@p0, 5, 'Talep'), (3, 6, 'Stok')", Modul)
     End Sub
 
