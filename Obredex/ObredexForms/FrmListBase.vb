@@ -94,7 +94,7 @@ Namespace ObredexForms
                 DialogResult = DialogResult.None ' btnTamam's OK stands only once a row is chosen
                 Dim Satir As DataGridViewRow = If(grdListe.SelectedRows.Count > 0, grdListe.SelectedRows(0), grdListe.CurrentRow)
                 Dim Kayit = TryCast(Satir?.DataBoundItem, DataRowView)
-                If Kayit Is Nothing Then DialogResult = DialogResult.None : Exit Sub
+                If Kayit Is Nothing Then Exit Sub
                 Result.Clear()
                 Result.Add(Donustur(Kayit.Row))
                 DialogResult = DialogResult.OK

@@ -24,15 +24,12 @@ Namespace DevExpress.Utils
     Public Enum HorzAlignment
         [Default]
         Near
-        Center
         Far
     End Enum
 
     Public Enum VertAlignment
         [Default]
-        Top
         Center
-        Bottom
     End Enum
 
     Public Enum ToolTipAnchor

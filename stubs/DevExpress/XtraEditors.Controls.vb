@@ -40,7 +40,6 @@ Namespace DevExpress.XtraEditors.Controls
             Me.Caption = caption
             Me.Enabled = enabled
             Me.Visible = visible
-            Me.ImageOptions = imageOptions
             Me.Shortcut = shortcut
         End Sub
 
@@ -48,7 +47,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public ReadOnly Property Caption As String = ""
         Public ReadOnly Property Enabled As Boolean = True
         Public ReadOnly Property Visible As Boolean = True
-        Public ReadOnly Property ImageOptions As EditorButtonImageOptions
         Public ReadOnly Property Shortcut As KeyShortcut
     End Class
 

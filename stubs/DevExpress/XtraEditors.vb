@@ -238,11 +238,7 @@ Namespace DevExpress.XtraEditors
         Friend Overrides Sub ApplyProperties()
             Box.MaxLength = If(Properties.MaxLength > 0, Properties.MaxLength, 32767)
             Box.UseSystemPasswordChar = Properties.UseSystemPasswordChar
-            Select Case Properties.Appearance.TextOptions.HAlignment
-                Case HorzAlignment.Far : Box.TextAlign = HorizontalAlignment.Right
-                Case HorzAlignment.Center : Box.TextAlign = HorizontalAlignment.Center
-                Case Else : Box.TextAlign = HorizontalAlignment.Left
-            End Select
+            Box.TextAlign = If(Properties.Appearance.TextOptions.HAlignment = HorzAlignment.Far, HorizontalAlignment.Right, HorizontalAlignment.Left)
             If _value IsNot Nothing AndAlso Not TypeOf _value Is String Then WriteBox()
             If Not Box.Focused Then ShowNullText()
         End Sub
