@@ -1,18 +1,10 @@
-Imports DevExpress.XtraEditors
-
 Public Class FrmCariParametrelerTestleri
     Private Const Modul = 2
-    Private Shared ReadOnly Bos As New Date(1900, 1, 1)
     Private Shared ReadOnly OrtakKonular As Integer() = {1, 2, 16, 17}.Concat(Enumerable.Range(48, 20)).Concat({76, 77, 80, 81, 82, 83, 84, 85}).ToArray
 
     ''' <summary>Signs in (a user other than ADMIN is no administrator), adds special codes of fields 1 and 6.</summary>
     Private Shared Sub Giris(Optional kulKod As String = "ADMIN")
-        Ortam.Giris()
-        If kulKod <> "ADMIN" Then
-            Ortam.Calistir("DELETE FROM ELNOMASTER..KULKART WHERE KULKOD=@p0", kulKod)
-            Ortam.Calistir("INSERT INTO ELNOMASTER..KULKART (KULKOD, KULAD, KULADMIN) VALUES (@p0, @p0, 0)", kulKod)
-            Ortam.Giris(kulKod)
-        End If
+        If kulKod = "ADMIN" Then Ortam.Giris() Else Ortam.KullaniciGiris(kulKod)
         Ortam.Calistir("DELETE FROM ELNOTIX..OZKOD WHERE OZKOD IN ('KK1', 'FK1')")
         Ortam.Calistir("INSERT INTO ELNOTIX..OZKOD (OZKODMODUL, OZKODALANNO, OZKOD, OZKODACIKLAMA) VALUES (14, 1, 'KK1', 'Kart'), (14, 6, 'FK1', 'Fiş'), (3, 1, 'FK1', 'Stok')")
     End Sub
@@ -21,36 +13,17 @@ Public Class FrmCariParametrelerTestleri
         Return Ortam.Ac(Of FrmCariParametreler)("Cari Parametreleri")
     End Function
 
-    Private Shared Sub Kapat(frm As Form)
-        Using New Diyaloglar(Diyaloglar.Tamam)
-            frm.Close()
-        End Using
-        frm.Dispose()
-    End Sub
-
-    Private Shared Sub Satir(kulKod As String, konu As Integer, sayi As Integer, metin As String, Optional tarih As Date = Nothing)
-        Ortam.Calistir("INSERT INTO ELNOTIX..TSABITLER (SABITMODUL, SABITKONU, SABITKULKOD, SABITINT, SABITSTR, SABITDATE, SABITDBL) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 0)",
-                       Modul, konu, kulKod, sayi, metin, If(tarih = Nothing, Bos, tarih))
-    End Sub
-
     ''' <summary>The rows Kaydet writes (shared ones if ortak), with these SABITINT / SABITSTR values.</summary>
     Private Shared Function Satirlar(ortak As Boolean, kulKod As String, sayilar As Dictionary(Of Integer, Integer), metinler As Dictionary(Of Integer, String)) As List(Of String)
         Return If(ortak, OrtakKonular, {}).Select(Function(k) "|" & k & "|" & If(sayilar.ContainsKey(k), sayilar(k), 0) & "||0").
             Concat(Enumerable.Range(1023, 16).Select(Function(k) kulKod & "|" & k & "|0|" & If(metinler.ContainsKey(k), metinler(k), "") & "|0")).ToList
     End Function
 
-    Private Shared Sub Kaydet(frm As FrmCariParametreler)
-        Using d As New Diyaloglar(Diyaloglar.Tamam, Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.Equal({"Kaydetmek İstiyor Musunuz ...", "Kayıt İşlemi Başarıyla Tamamlandı ..."}, d.Metinler)
-        End Using
-    End Sub
-
     <Fact>
     Public Sub Acilis_kullanici_ve_ortak_satirlari_yukler_genel_sekme_yalniz_yoneticiye()
         Giris()
-        Satir("", 1, 0, "", #1/1/2024#) : Satir("", 2, 0, "", Bos) : Satir("", 16, 1, "") : Satir("", 52, 1, "") : Satir("", 82, 1, "")
-        Satir("ADMIN", 1023, 0, "FK1") : Satir("ADMIN", 1038, 0, "Not") : Satir("KULL", 1023, 0, "X")
+        Ortam.Ekle(Modul, "", 1, 0, tarih:=#1/1/2024#) : Ortam.Ekle(Modul, "", 2, 0) : Ortam.Ekle(Modul, "", 16, 1) : Ortam.Ekle(Modul, "", 52, 1) : Ortam.Ekle(Modul, "", 82, 1)
+        Ortam.Ekle(Modul, "ADMIN", 1023, 0, "FK1") : Ortam.Ekle(Modul, "ADMIN", 1038, 0, "Not") : Ortam.Ekle(Modul, "KULL", 1023, 0, "X")
         Dim frm = Ac()
         Assert.True(frm.tabGenel.PageVisible)
         Assert.Equal({#1/1/2024#, Nothing}, {frm.dtDonemBasi.EditValue, frm.dtDonemSonu.EditValue})
@@ -58,14 +31,14 @@ Public Class FrmCariParametrelerTestleri
         Assert.True(frm.chkFisAciklama2Zorunlu.Checked AndAlso frm.chkUlkeZorunlu.Checked)
         Assert.False(frm.chkIlZorunlu.Checked)
         Assert.Equal({"FK1", "Not"}, {frm.txtFisOzelKod1.Text, frm.txtKartAciklama5.Text})
-        Kapat(frm)
+        Ortam.Kapat(frm)
         Giris("KULL")
-        Satir("", 82, 1, "") : Satir("KULL", 1023, 0, "X")
+        Ortam.Ekle(Modul, "", 82, 1) : Ortam.Ekle(Modul, "KULL", 1023, 0, "X")
         frm = Ac()
         Assert.False(frm.tabGenel.PageVisible)
         Assert.False(frm.chkUlkeZorunlu.Checked)
         Assert.Equal("X", frm.txtFisOzelKod1.Text)
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
@@ -80,8 +53,8 @@ Public Class FrmCariParametrelerTestleri
         frm.chkSektorKoduZorunlu.Checked = True
         frm.txtKartOzelKod2.Text = "KK1"
         frm.txtFisAciklama1.Text = "Not"
-        Kaydet(frm)
-        Kapat(frm)
+        Assert.Equal({Ortam.Kaydedilsin, Ortam.Kaydedildi}, Ortam.Kaydet(frm.btnKaydet))
+        Ortam.Kapat(frm)
         Assert.Equal(Satirlar(True, "ADMIN", New Dictionary(Of Integer, Integer) From {{17, 2}, {53, 1}, {66, 1}, {85, 1}},
                               New Dictionary(Of Integer, String) From {{1030, "KK1"}, {1026, "Not"}}), Ortam.Satirlar(Modul))
         Assert.Equal(#12/31/2024#, Ortam.Tablo("SELECT SABITDATE FROM ELNOTIX..TSABITLER WHERE SABITMODUL=@p0 AND SABITKONU=2", Modul).Rows(0)(0))
@@ -91,13 +64,13 @@ Public Class FrmCariParametrelerTestleri
         Assert.True(frm.chkFisAciklama3Zorunlu.Checked AndAlso frm.chkOdemeSekliZorunlu.Checked AndAlso frm.chkSektorKoduZorunlu.Checked)
         Assert.False(frm.chkOdemeGunuZorunlu.Checked)
         Assert.Equal({"KK1", "Not"}, {frm.txtKartOzelKod2.Text, frm.txtFisAciklama1.Text})
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
     Public Sub Varsayilan_onaydan_sonra_secili_sekmeyi_temizler()
         Giris()
-        Satir("", 54, 1, "") : Satir("ADMIN", 1029, 0, "KK1") : Satir("ADMIN", 1028, 0, "Not")
+        Ortam.Ekle(Modul, "", 54, 1) : Ortam.Ekle(Modul, "ADMIN", 1029, 0, "KK1") : Ortam.Ekle(Modul, "ADMIN", 1028, 0, "Not")
         Dim frm = Ac()
         frm.XtraTabControl1.SelectedTabPage = frm.tabKullaniciParametreleri
         Using New Diyaloglar(Diyaloglar.Iptal, Diyaloglar.Tamam)
@@ -107,7 +80,7 @@ Public Class FrmCariParametrelerTestleri
         End Using
         Assert.Equal({"", ""}, {frm.txtKartOzelKod1.Text, frm.txtFisAciklama3.Text})
         Assert.True(frm.chkKartOzelKod1Zorunlu.Checked)
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
@@ -132,37 +105,34 @@ Public Class FrmCariParametrelerTestleri
         Dim frm = Ac()
         Dim kodlar As New List(Of String)
         Using New Diyaloglar(Diyaloglar.Listele(kodlar), Diyaloglar.Sec("FK1"))
-            frm.txtKartOzelKod1.PerformClick(frm.txtKartOzelKod1.Properties.Buttons(0))
-            frm.txtFisOzelKod1.PerformClick(frm.txtFisOzelKod1.Properties.Buttons(0))
+            Ortam.Dugme(frm.txtKartOzelKod1)
+            Ortam.Dugme(frm.txtFisOzelKod1)
         End Using
         Assert.Equal({"KK1|Kart"}, kodlar)
         Assert.Equal({"", "FK1"}, {frm.txtKartOzelKod1.Text, frm.txtFisOzelKod1.Text})
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
     Public Sub Donem_basi_sonundan_ilerideyse_kayit_durur_ve_hicbir_sey_yazilmaz()
         Giris()
-        Satir("", 16, 1, "")
+        Ortam.Ekle(Modul, "", 16, 1)
         Dim frm = Ac()
         frm.dtDonemBasi.EditValue = #2/1/2024#
         frm.dtDonemSonu.EditValue = #1/31/2024#
-        Using d As New Diyaloglar(Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.Equal({"Dönem Başı Tarihi Dönem Sonu Tarihinden İleri Bir Tarih Olamaz ..."}, d.Metinler)
-        End Using
+        Assert.Equal({Ortam.TersDonem}, Ortam.Bas(frm.btnKaydet, Diyaloglar.Tamam))
         Assert.Equal({"|16|1||0"}, Ortam.Satirlar(Modul))
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
     Public Sub Yonetici_olmayanin_kaydi_ortak_satirlari_korur()
         Giris("KULL")
-        Satir("", 1, 0, "", #1/1/2024#) : Satir("", 60, 1, "") : Satir("KULL", 1037, 0, "Eski")
+        Ortam.Ekle(Modul, "", 1, 0, tarih:=#1/1/2024#) : Ortam.Ekle(Modul, "", 60, 1) : Ortam.Ekle(Modul, "KULL", 1037, 0, "Eski")
         Dim frm = Ac()
         frm.txtKartAciklama1.Text = "Yeni"
-        Kaydet(frm)
-        Kapat(frm)
+        Assert.Equal({Ortam.Kaydedilsin, Ortam.Kaydedildi}, Ortam.Kaydet(frm.btnKaydet))
+        Ortam.Kapat(frm)
         Assert.Equal({"|1|0||0", "|60|1||0"}.Concat(Satirlar(False, "KULL", New Dictionary(Of Integer, Integer),
                       New Dictionary(Of Integer, String) From {{1034, "Yeni"}, {1037, "Eski"}})), Ortam.Satirlar(Modul))
     End Sub

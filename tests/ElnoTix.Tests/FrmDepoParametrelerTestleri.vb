@@ -1,16 +1,9 @@
-Imports DevExpress.XtraEditors
-
 Public Class FrmDepoParametrelerTestleri
     Private Const Modul = 11
 
     ''' <summary>Signs in (a user other than ADMIN is no administrator), adds depots D1, D2 and tracking number 5.</summary>
     Private Shared Sub Giris(Optional kulKod As String = "ADMIN")
-        If kulKod <> "ADMIN" Then
-            Ortam.Giris()
-            Ortam.Calistir("DELETE FROM ELNOMASTER..KULKART WHERE KULKOD=@p0", kulKod)
-            Ortam.Calistir("INSERT INTO ELNOMASTER..KULKART (KULKOD, KULAD, KULADMIN) VALUES (@p0, @p0, 0)", kulKod)
-        End If
-        Ortam.Giris(kulKod)
+        If kulKod = "ADMIN" Then Ortam.Giris() Else Ortam.KullaniciGiris(kulKod)
         Ortam.Calistir("DELETE FROM ELNOTIX..DEPKART WHERE DEPKOD IN ('D1', 'D2')")
         Ortam.Calistir("INSERT INTO ELNOTIX..DEPKART (DEPKOD, DEPAD) VALUES ('D1', 'Ana'), ('D2', 'Kalite')")
         Ortam.Calistir("DELETE FROM ELNOTIX..EVRAKNO WHERE EVRNOMODUL IN (@p0, 3)", Modul)
@@ -21,27 +14,12 @@ Public Class FrmDepoParametrelerTestleri
         Return Ortam.Ac(Of FrmDepoParametreler)("Depo Parametreleri")
     End Function
 
-    Private Shared Sub Kapat(frm As Form)
-        Using New Diyaloglar(Diyaloglar.Tamam)
-            frm.Close()
-        End Using
-        frm.Dispose()
-    End Sub
-
-    Private Shared Sub Satir(kulKod As String, konu As Integer, sayi As Integer, metin As String)
-        Ortam.Calistir("INSERT INTO ELNOTIX..TSABITLER (SABITMODUL, SABITKONU, SABITKULKOD, SABITINT, SABITSTR, SABITDBL) VALUES (@p0, @p1, @p2, @p3, @p4, 0)", Modul, konu, kulKod, sayi, metin)
-    End Sub
-
-    Private Shared Sub Dugme(edit As ButtonEdit)
-        edit.PerformClick(edit.Properties.Buttons(0))
-    End Sub
-
     <Fact>
     Public Sub Acilis_kullanici_ve_ortak_satirlari_yukler_genel_sekme_yalniz_yoneticiye()
         Giris()
-        Satir("", 26, 1, "") : Satir("", 27, 5, "") : Satir("", 30, 2, "")
-        Satir("ADMIN", 1001, 0, "D1") : Satir("ADMIN", 1003, 1, "") : Satir("ADMIN", 1011, 0, "D2")
-        Satir("KULL", 1001, 0, "D2")
+        Ortam.Ekle(Modul, "", 26, 1) : Ortam.Ekle(Modul, "", 27, 5) : Ortam.Ekle(Modul, "", 30, 2)
+        Ortam.Ekle(Modul, "ADMIN", 1001, 0, "D1") : Ortam.Ekle(Modul, "ADMIN", 1003, 1) : Ortam.Ekle(Modul, "ADMIN", 1011, 0, "D2")
+        Ortam.Ekle(Modul, "KULL", 1001, 0, "D2")
         Dim frm = Ac()
         Assert.True(frm.tabGenel.PageVisible)
         Assert.True(frm.chkOtoBirimDonusum.Checked)
@@ -49,14 +27,14 @@ Public Class FrmDepoParametrelerTestleri
         Assert.Equal(2, frm.RgAlisSiparisMiktarFarki.SelectedIndex)
         Assert.Equal({"D1", "D2"}, {frm.txtAnaDepoKodu.Text, frm.txtKaliteSartliKabulDepoKodu.Text})
         Assert.Equal(1, frm.rgAnaDepoBosOlabilir.SelectedIndex)
-        Kapat(frm)
+        Ortam.Kapat(frm)
         Giris("KULL")
-        Satir("", 26, 1, "") : Satir("KULL", 1001, 0, "D2")
+        Ortam.Ekle(Modul, "", 26, 1) : Ortam.Ekle(Modul, "KULL", 1001, 0, "D2")
         frm = Ac()
         Assert.False(frm.tabGenel.PageVisible)
         Assert.False(frm.chkOtoBirimDonusum.Checked)
         Assert.Equal("D2", frm.txtAnaDepoKodu.Text)
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
@@ -69,12 +47,10 @@ Public Class FrmDepoParametrelerTestleri
         frm.txtAnaDepoKodu.Text = "D1"
         frm.rgKarsiDepoBosOlabilir.SelectedIndex = 1
         frm.txtKaliteRedDepoKodu.Text = "D2"
-        Using d As New Diyaloglar(Diyaloglar.Tamam, Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.Equal(2, d.Metinler.Count)
-            Assert.Contains("Başarıyla", d.Metinler(1))
-        End Using
-        Kapat(frm)
+        Dim metinler = Ortam.Kaydet(frm.btnKaydet)
+        Assert.Equal(2, metinler.Count)
+        Assert.Contains("Başarıyla", metinler(1))
+        Ortam.Kapat(frm)
         Assert.Equal({"|26|0||0", "|27|5||0", "|28|0||0", "|29|1||0", "|30|1||0",
                       "ADMIN|1001|0|D1|0", "ADMIN|1002|0||0", "ADMIN|1003|0||0", "ADMIN|1004|1||0", "ADMIN|1005|0||0", "ADMIN|1006|0||0",
                       "ADMIN|1007|0||0", "ADMIN|1008|0||0", "ADMIN|1009|0|D2|0", "ADMIN|1010|0||0", "ADMIN|1011|0||0"}, Ortam.Satirlar(Modul))
@@ -82,12 +58,12 @@ Public Class FrmDepoParametrelerTestleri
         Assert.True(frm.chkPartiKoduZorunlu.Checked)
         Assert.Equal({"5", "D1", "D2"}, {frm.txtDepoTalepTakipNo.Text, frm.txtAnaDepoKodu.Text, frm.txtKaliteRedDepoKodu.Text})
         Assert.Equal({1, 1}, {frm.RgAlisSiparisMiktarFarki.SelectedIndex, frm.rgKarsiDepoBosOlabilir.SelectedIndex})
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
     <Fact>
     Public Sub Varsayilan_onaydan_sonra_secili_sekmeyi_temizler()
         Giris()
-        Satir("", 26, 1, "") : Satir("ADMIN", 1001, 0, "D1") : Satir("ADMIN", 1004, 1, "")
+        Ortam.Ekle(Modul, "", 26, 1) : Ortam.Ekle(Modul, "ADMIN", 1001, 0, "D1") : Ortam.Ekle(Modul, "ADMIN", 1004, 1)
         Dim frm = Ac()
         frm.XtraTabControl1.SelectedTabPage = frm.tabKullanici
         Using New Diyaloglar(Diyaloglar.Iptal, Diyaloglar.Tamam)
@@ -97,7 +73,7 @@ Public Class FrmDepoParametrelerTestleri
         End Using
         Assert.Equal({"", "0"}, {frm.txtAnaDepoKodu.Text, frm.rgKarsiDepoBosOlabilir.SelectedIndex.ToString})
         Assert.True(frm.chkOtoBirimDonusum.Checked)
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
@@ -122,47 +98,38 @@ Public Class FrmDepoParametrelerTestleri
         Dim frm = Ac()
         Dim evraklar As New List(Of String)
         Using New Diyaloglar(Diyaloglar.Sec("D2"), Diyaloglar.Listele(evraklar), Diyaloglar.Sec("5"))
-            Dugme(frm.txtMalSartliKabulDepoKodu)
-            Dugme(frm.txtDepoTalepTakipNo)
-            Dugme(frm.txtDepoTalepTakipNo)
+            Ortam.Dugme(frm.txtMalSartliKabulDepoKodu)
+            Ortam.Dugme(frm.txtDepoTalepTakipNo)
+            Ortam.Dugme(frm.txtDepoTalepTakipNo)
         End Using
         Assert.Equal("D2", frm.txtMalSartliKabulDepoKodu.Text)
         Assert.Equal({"5|Talep"}, evraklar)
         Assert.Equal("5", frm.txtDepoTalepTakipNo.Text)
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
     Public Sub Olmayan_depo_kodu_ya_da_takip_no_kaydi_durdurur_ve_hicbir_sey_yazmaz()
         Giris()
-        Satir("", 27, 5, "") : Satir("ADMIN", 1001, 0, "D1")
+        Ortam.Ekle(Modul, "", 27, 5) : Ortam.Ekle(Modul, "ADMIN", 1001, 0, "D1")
         Dim frm = Ac()
         frm.txtKaliteRedDepoKodu.Text = "YOK"
-        Using d As New Diyaloglar(Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.Equal({"Depo Kodu Bulunamadı : YOK"}, d.Metinler)
-        End Using
+        Assert.Equal({"Depo Kodu Bulunamadı : YOK"}, Ortam.Bas(frm.btnKaydet, Diyaloglar.Tamam))
         frm.txtKaliteRedDepoKodu.Text = ""
         frm.txtDepoTalepTakipNo.Text = "6"
-        Using d As New Diyaloglar(Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.Equal({"Geçersiz Alış Siparişi Takip No Girdiniz ..."}, d.Metinler)
-        End Using
+        Assert.Equal({"Geçersiz Alış Siparişi Takip No Girdiniz ..."}, Ortam.Bas(frm.btnKaydet, Diyaloglar.Tamam))
         Assert.Equal({"|27|5||0", "ADMIN|1001|0|D1|0"}, Ortam.Satirlar(Modul))
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
     Public Sub Yonetici_olmayanin_kaydi_ortak_satirlari_korur()
         Giris("KULL")
-        Satir("", 26, 1, "") : Satir("", 27, 5, "") : Satir("KULL", 1005, 0, "D2")
+        Ortam.Ekle(Modul, "", 26, 1) : Ortam.Ekle(Modul, "", 27, 5) : Ortam.Ekle(Modul, "KULL", 1005, 0, "D2")
         Dim frm = Ac()
         frm.txtAnaDepoKodu.Text = "D1"
-        Using d As New Diyaloglar(Diyaloglar.Tamam, Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.Equal(2, d.Metinler.Count)
-        End Using
-        Kapat(frm)
+        Assert.Equal(2, Ortam.Kaydet(frm.btnKaydet).Count)
+        Ortam.Kapat(frm)
         Assert.Equal({"|26|1||0", "|27|5||0", "KULL|1001|0|D1|0", "KULL|1002|0||0", "KULL|1003|0||0", "KULL|1004|0||0", "KULL|1005|0|D2|0",
                       "KULL|1006|0||0", "KULL|1007|0||0", "KULL|1008|0||0", "KULL|1009|0||0", "KULL|1010|0||0", "KULL|1011|0||0"}, Ortam.Satirlar(Modul))
     End Sub

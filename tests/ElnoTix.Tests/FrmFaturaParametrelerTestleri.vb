@@ -5,65 +5,41 @@ Public Class FrmFaturaParametrelerTestleri
         Return Ortam.Ac(Of FrmFaturaParametreler)("Fatura Parametreleri")
     End Function
 
-    Private Shared Sub Kapat(frm As Form)
-        Using New Diyaloglar(Diyaloglar.Tamam)
-            frm.Close()
-        End Using
-        frm.Dispose()
-    End Sub
-
-    Private Shared Sub Satir(kul As String, konu As Integer, int As Integer, Optional str As String = "", Optional tarih As Date = #1/1/1900#)
-        Ortam.Calistir("INSERT INTO ELNOTIX..TSABITLER (SABITMODUL, SABITKONU, SABITKULKOD, SABITINT, SABITSTR, SABITDATE, SABITDBL) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 0)", Modul, konu, kul, int, str, tarih)
-    End Sub
-
-    Private Shared Sub Kullanici()
-        Ortam.Calistir("DELETE FROM ELNOMASTER..KULKART WHERE KULKOD=@p0", "KULL")
-        Ortam.Calistir("INSERT INTO ELNOMASTER..KULKART (KULKOD, KULAD, KULADMIN) VALUES (@p0, @p1, 0)", "KULL", "Kullanıcı")
-        Ortam.Giris("KULL")
-    End Sub
-
-    Private Shared Sub Kodlar()
-        Ortam.Calistir("DELETE FROM ELNOTIX..CARKART")
-        Ortam.Calistir("DELETE FROM ELNOMASTER..FATGENFISTIP")
-        Ortam.Calistir("INSERT INTO ELNOTIX..CARKART (CARKOD, CARUNVAN) VALUES ('C1', 'Alıcı'), ('C2', 'Satıcı')")
-        Ortam.Calistir("INSERT INTO ELNOMASTER..FATGENFISTIP (FATGENFTNO, FATGENFTAD) VALUES (3, 'Alış'), (4, 'Satış')")
-    End Sub
-
     <Fact>
     Public Sub Acilis_kullanicinin_ve_ortak_satirlari_yukler_genel_sekme_yalniz_yoneticiye()
         Ortam.Giris()
-        Satir("", 1, 0, tarih:=#1/2/2024#)
-        Satir("", 26, 2)
-        Satir("", 84, 1)
-        Satir("", 1038, 0, "ORTAK")
-        Satir("ADMIN", 1037, 0, "C1")
-        Satir("ADMIN", 1035, 3)
-        Satir("KULL", 1032, 0, "BASKASI")
+        Ortam.Ekle(Modul, "", 1, 0, tarih:=#1/2/2024#)
+        Ortam.Ekle(Modul, "", 26, 2)
+        Ortam.Ekle(Modul, "", 84, 1)
+        Ortam.Ekle(Modul, "", 1038, 0, "ORTAK")
+        Ortam.Ekle(Modul, "ADMIN", 1037, 0, "C1")
+        Ortam.Ekle(Modul, "ADMIN", 1035, 3)
+        Ortam.Ekle(Modul, "KULL", 1032, 0, "BASKASI")
         Dim frm = Ac()
         Assert.True(frm.tabGenel.PageVisible)
         Assert.Equal(#1/2/2024#, frm.dtDonemBasi.EditValue)
         Assert.Equal(2, frm.RgbDonemOncesiIslem.SelectedIndex)
         Assert.True(frm.chcAlisFaturaMiktarsiz.Checked)
         Assert.Equal({"C1", "ORTAK", "3", ""}, {frm.txtAlisDefaultCari.Text, frm.txtSatisDefaultCari.Text, frm.txtAlisFisTipi.Text, frm.txtFisAciklama1.Text})
-        Kapat(frm)
+        Ortam.Kapat(frm)
 
-        Kullanici()
-        Satir("", 84, 1)
-        Satir("", 1038, 0, "ORTAK")
-        Satir("KULL", 1032, 0, "BENIM")
+        Ortam.KullaniciGiris()
+        Ortam.Ekle(Modul, "", 84, 1)
+        Ortam.Ekle(Modul, "", 1038, 0, "ORTAK")
+        Ortam.Ekle(Modul, "KULL", 1032, 0, "BENIM")
         frm = Ac()
         Assert.False(frm.tabGenel.PageVisible)
         Assert.Null(frm.dtDonemBasi.EditValue)
         Assert.False(frm.chcAlisFaturaMiktarsiz.Checked)
         Assert.Equal({"", "ORTAK", "BENIM"}, {frm.txtAlisDefaultCari.Text, frm.txtSatisDefaultCari.Text, frm.txtFisAciklama1.Text})
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
     Public Sub Kaydet_satirlari_yazar_ve_yeniden_acinca_gosterir()
         Ortam.Giris()
-        Kodlar()
-        Satir("KULL", 1032, 0, "BASKASI")
+        Ortam.CariVeFisTipleri("FAT")
+        Ortam.Ekle(Modul, "KULL", 1032, 0, "BASKASI")
         Dim frm = Ac()
         frm.dtDonemBasi.EditValue = #1/1/2024#
         frm.dtDonemSonu.EditValue = #12/31/2024#
@@ -75,11 +51,8 @@ Public Class FrmFaturaParametrelerTestleri
         frm.txtFisOzelKod3.Text = "OK3"
         frm.txtFisAciklama1.Text = "Açıklama"
         frm.RbgSatisEvrakKontrol.SelectedIndex = 2
-        Using d As New Diyaloglar(Diyaloglar.Tamam, Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.Equal({"Kaydetmek İstiyor Musunuz ...", "Kayıt İşlemi Başarıyla Tamamlandı ..."}, d.Metinler)
-        End Using
-        Kapat(frm)
+        Assert.Equal({Ortam.Kaydedilsin, Ortam.Kaydedildi}, Ortam.Kaydet(frm.btnKaydet))
+        Ortam.Kapat(frm)
         Assert.Equal({"|1|0||0", "|2|0||0", "|26|0||0", "|27|1||0", "|81|0||0", "|82|1||0", "|83|0||0", "|84|0||0", "|85|0||0", "|86|0||0", "|87|1||0",
                       "ADMIN|1013|0||0", "ADMIN|1014|0||0", "ADMIN|1015|0|OK3|0", "ADMIN|1032|0|Açıklama|0", "ADMIN|1033|0||0", "ADMIN|1034|0||0",
                       "ADMIN|1035|3||0", "ADMIN|1036|0||0", "ADMIN|1037|0||0", "ADMIN|1038|0|C2|0", "ADMIN|1039|0||0", "ADMIN|1040|2||0",
@@ -90,29 +63,24 @@ Public Class FrmFaturaParametrelerTestleri
         Assert.Equal({1, 2}, {frm.RgbDonemSonrasiIslem.SelectedIndex, frm.RbgSatisEvrakKontrol.SelectedIndex})
         Assert.Equal({True, True, False}, {frm.chcSatisFaturaBedelsiz.Checked, frm.chkFisOzelKod2Zorunlu.Checked, frm.chcAlisFaturaMiktarsiz.Checked})
         Assert.Equal({"3", "C2", "OK3", "Açıklama"}, {frm.txtAlisFisTipi.Text, frm.txtSatisDefaultCari.Text, frm.txtFisOzelKod3.Text, frm.txtFisAciklama1.Text})
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
     Public Sub Varsayilan_onaydan_sonra_secili_sekmeyi_temizler()
         Ortam.Giris()
-        Satir("", 84, 1)
-        Satir("ADMIN", 1037, 0, "C1")
-        Satir("ADMIN", 1039, 1)
+        Ortam.Ekle(Modul, "", 84, 1)
+        Ortam.Ekle(Modul, "ADMIN", 1037, 0, "C1")
+        Ortam.Ekle(Modul, "ADMIN", 1039, 1)
         Dim frm = Ac()
         frm.XtraTabControl1.SelectedTabPage = frm.tabKullanici
-        Using d As New Diyaloglar(Diyaloglar.Iptal)
-            frm.btnVarsayılan.PerformClick()
-        End Using
+        Ortam.Bas(frm.btnVarsayılan, Diyaloglar.Iptal)
         Assert.Equal("C1", frm.txtAlisDefaultCari.Text)
-        Using d As New Diyaloglar(Diyaloglar.Tamam)
-            frm.btnVarsayılan.PerformClick()
-            Assert.Equal({"Ayarlarını Sıfırlamak İstiyor Musunuz ..."}, d.Metinler)
-        End Using
+        Assert.Equal({Ortam.Sifirlansin}, Ortam.Bas(frm.btnVarsayılan, Diyaloglar.Tamam))
         Assert.Equal("", frm.txtAlisDefaultCari.Text)
         Assert.Equal(0, frm.RbgAlisEvrakKontrol.SelectedIndex)
         Assert.True(frm.chcAlisFaturaMiktarsiz.Checked)
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
@@ -120,50 +88,42 @@ Public Class FrmFaturaParametrelerTestleri
         Ortam.Giris()
         Dim frm = Ac()
         frm.chcAlisFaturaMiktarsiz.Checked = True
-        Using d As New Diyaloglar(Diyaloglar.Iptal)
-            frm.btnKapat.PerformClick()
-            Assert.Equal({"Kaydedilmemiş Değişiklikler Var. Kaydetmeden Çıkmak İstiyor Musunuz ..."}, d.Metinler)
-        End Using
+        Assert.Equal({Ortam.Kaydedilmemis}, Ortam.Bas(frm.btnKapat, Diyaloglar.Iptal))
         Assert.True(frm.Visible)
-        Using d As New Diyaloglar(Diyaloglar.Tamam)
-            frm.btnKapat.PerformClick()
-            Assert.Single(d.Metinler)
-        End Using
+        Assert.Single(Ortam.Bas(frm.btnKapat, Diyaloglar.Tamam))
         Assert.True(frm.IsDisposed)
     End Sub
 
     <Fact>
     Public Sub Secim_listeleri_alani_doldurur()
         Ortam.Giris()
-        Kodlar()
+        Ortam.CariVeFisTipleri("FAT")
         Ortam.Calistir("DELETE FROM ELNOTIX..OZKOD")
         Ortam.Calistir("INSERT INTO ELNOTIX..OZKOD (OZKODMODUL, OZKODALANNO, OZKOD) VALUES (5, 2, 'F2'), (5, 1, 'F1'), (6, 2, 'I2')")
         Dim frm = Ac()
         Dim ozkodlar As New List(Of String)
         Using d As New Diyaloglar(Diyaloglar.Sec("C2"), Diyaloglar.Sec("4"), Diyaloglar.Listele(ozkodlar), Diyaloglar.Sec("F2"))
-            frm.txtSatisDefaultCari.PerformClick(frm.txtSatisDefaultCari.Properties.Buttons(0))
-            frm.txtSatisFisTipi.PerformClick(frm.txtSatisFisTipi.Properties.Buttons(0))
-            frm.txtFisOzelKod2.PerformClick(frm.txtFisOzelKod2.Properties.Buttons(0))
-            frm.txtFisOzelKod2.PerformClick(frm.txtFisOzelKod2.Properties.Buttons(0))
+            Ortam.Dugme(frm.txtSatisDefaultCari)
+            Ortam.Dugme(frm.txtSatisFisTipi)
+            Ortam.Dugme(frm.txtFisOzelKod2)
+            Ortam.Dugme(frm.txtFisOzelKod2)
             Assert.Equal(4, d.Metinler.Count)
         End Using
         Assert.Equal({"F2|"}, ozkodlar)
         Assert.Equal({"C2", "4", "F2", ""}, {frm.txtSatisDefaultCari.Text, frm.txtSatisFisTipi.Text, frm.txtFisOzelKod2.Text, frm.txtAlisDefaultCari.Text})
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
     Public Sub Yonetici_olmayanin_kaydi_ortak_satirlari_korur()
-        Kullanici()
-        Kodlar()
-        Satir("", 84, 1)
-        Satir("ADMIN", 1037, 0, "C1")
+        Ortam.KullaniciGiris()
+        Ortam.CariVeFisTipleri("FAT")
+        Ortam.Ekle(Modul, "", 84, 1)
+        Ortam.Ekle(Modul, "ADMIN", 1037, 0, "C1")
         Dim frm = Ac()
         frm.txtFisAciklama2.Text = "K"
-        Using New Diyaloglar(Diyaloglar.Tamam, Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-        End Using
-        Kapat(frm)
+        Ortam.Kaydet(frm.btnKaydet)
+        Ortam.Kapat(frm)
         Assert.Equal({"|84|1||0", "ADMIN|1037|0|C1|0",
                       "KULL|1013|0||0", "KULL|1014|0||0", "KULL|1015|0||0", "KULL|1032|0||0", "KULL|1033|0|K|0", "KULL|1034|0||0",
                       "KULL|1035|0||0", "KULL|1036|0||0", "KULL|1037|0||0", "KULL|1038|0||0", "KULL|1039|0||0", "KULL|1040|0||0"}, Ortam.Satirlar(Modul))
@@ -172,8 +132,8 @@ Public Class FrmFaturaParametrelerTestleri
     <Fact>
     Public Sub Olmayan_cari_fis_tipi_ve_ters_donem_kaydi_durdurur()
         Ortam.Giris()
-        Kodlar()
-        Satir("ADMIN", 1037, 0, "C1")
+        Ortam.CariVeFisTipleri("FAT")
+        Ortam.Ekle(Modul, "ADMIN", 1037, 0, "C1")
         Dim frm = Ac()
         frm.txtAlisDefaultCari.Text = "YOK"
         Durur(frm, "Cari Kodu Bulunamadı : YOK")
@@ -183,15 +143,12 @@ Public Class FrmFaturaParametrelerTestleri
         frm.Yeni()
         frm.dtDonemBasi.EditValue = #2/1/2024#
         frm.dtDonemSonu.EditValue = #1/1/2024#
-        Durur(frm, "Dönem Başı Tarihi Dönem Sonu Tarihinden İleri Bir Tarih Olamaz ...")
-        Kapat(frm)
+        Durur(frm, Ortam.TersDonem)
+        Ortam.Kapat(frm)
     End Sub
 
     Private Shared Sub Durur(frm As FrmFaturaParametreler, mesaj As String)
-        Using d As New Diyaloglar(Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.Equal({mesaj}, d.Metinler)
-        End Using
+        Assert.Equal({mesaj}, Ortam.Bas(frm.btnKaydet, Diyaloglar.Tamam))
         Assert.Equal({"ADMIN|1037|0|C1|0"}, Ortam.Satirlar(Modul))
     End Sub
 

@@ -1,13 +1,9 @@
 Public Class FrmSatinalmaParametrelerTestleri
-    Private Const Kaydedilsin = "Kaydetmek İstiyor Musunuz ...", Kaydedildi = "Kayıt İşlemi Başarıyla Tamamlandı ..."
+    Private Const Modul = 106
 
     Private Shared Function Ac() As FrmSatinalmaParametreler
         Return Ortam.Ac(Of FrmSatinalmaParametreler)("Satınalma Parametreleri")
     End Function
-
-    Private Shared Sub Ekle(kul As String, konu As Integer, int As Integer)
-        Ortam.Calistir("INSERT INTO ELNOTIX..TSABITLER (SABITMODUL, SABITKONU, SABITKULKOD, SABITINT, SABITSTR, SABITDATE, SABITDBL) VALUES (106, @p0, @p1, @p2, '', '1900-01-01', 0)", konu, kul, int)
-    End Sub
 
     Private Shared Sub Baslik(itemNo As Integer, ad As String, vade As Integer, Optional kul As String = "")
         Ortam.Calistir("INSERT INTO ELNOTIX..BASLIKTANIM (BASTANMODUL, BASTANKONU, BASTANITEMNO, BASTANSTR, BASTANINT, BASTANKULKOD) VALUES (106, 1, @p0, @p1, @p2, @p3)", itemNo, ad, vade, kul)
@@ -18,24 +14,10 @@ Public Class FrmSatinalmaParametrelerTestleri
         Return t.Rows.Cast(Of DataRow).Select(Function(r) String.Join("|", r.ItemArray)).ToList
     End Function
 
-    Private Shared Sub Kaydet(frm As FrmSatinalmaParametreler)
-        Using d As New Diyaloglar(Diyaloglar.Tamam, Diyaloglar.Tamam)
-            frm.BarButtonItem1.PerformClick()
-            Assert.Equal({Kaydedilsin, Kaydedildi}, d.Metinler)
-        End Using
-    End Sub
-
-    Private Shared Sub KullaniciGiris()
-        Ortam.Giris()
-        Ortam.Calistir("DELETE FROM ELNOMASTER..KULKART WHERE KULKOD=@p0", "KULL")
-        Ortam.Calistir("INSERT INTO ELNOMASTER..KULKART (KULKOD, KULAD, KULADMIN) VALUES (@p0, @p1, 0)", "KULL", "Kullanıcı")
-        Ortam.Giris("KULL")
-    End Sub
-
     <Fact>
     Public Sub Acilis_anahtarlari_yoneticiye_basliklari_herkese_yukler()
         Ortam.Giris()
-        Ekle("", 4, 1) : Ekle("", 6, 1) : Baslik(2, "Liste", 30) : Baslik(5, "", 0) : Baslik(3, "Başkası", 9, "BASKA")
+        Ortam.Ekle(Modul, "", 4, 1) : Ortam.Ekle(Modul, "", 6, 1) : Baslik(2, "Liste", 30) : Baslik(5, "", 0) : Baslik(3, "Başkası", 9, "BASKA")
         Dim frm = Ac()
         Assert.True(frm.tabGenel.PageVisible)
         Assert.Equal({True, False, True}, {frm.chcStokKontrolKullan.Checked, frm.chcDokumanZorunlu.Checked, frm.chcMiktarDegisiklikIzinVer.Checked})
@@ -43,8 +25,8 @@ Public Class FrmSatinalmaParametrelerTestleri
         Assert.Equal({0D, 30D, 0D}, {frm.txtVade1.EditValue, frm.txtVade2.EditValue, frm.txtVade3.EditValue})
         frm.Close() : frm.Dispose()
 
-        KullaniciGiris()
-        Ekle("", 4, 1) : Baslik(2, "Liste", 30)
+        Ortam.KullaniciGiris()
+        Ortam.Ekle(Modul, "", 4, 1) : Baslik(2, "Liste", 30)
         frm = Ac()
         Assert.False(frm.tabGenel.PageVisible) : Assert.False(frm.chcStokKontrolKullan.Checked)
         Assert.Equal("Liste", frm.txtFiy2.Text)
@@ -54,13 +36,13 @@ Public Class FrmSatinalmaParametrelerTestleri
     <Fact>
     Public Sub Kaydet_anahtarlari_ve_basliklari_yazar_bos_baslik_yeniden_acilinca_Fiyat_N_olur()
         Ortam.Giris()
-        Ekle("BASKA", 4, 0) : Baslik(1, "Eski", 5) : Baslik(3, "Başkası", 9, "BASKA")
+        Ortam.Ekle(Modul, "BASKA", 4, 0) : Baslik(1, "Eski", 5) : Baslik(3, "Başkası", 9, "BASKA")
         Dim frm = Ac()
         frm.chcStokKontrolKullan.Checked = True : frm.chcMiktarDegisiklikIzinVer.Checked = True
         frm.txtFiy1.Text = "Peşin" : frm.txtFiy3.Text = "" : frm.txtFiy10.Text = "Son"
         frm.txtVade2.Text = "30" : frm.txtVade10.Text = "90"
-        Kaydet(frm)
-        Assert.Equal({"|4|1||0", "|5|0||0", "|6|1||0", "BASKA|4|0||0"}, Ortam.Satirlar(106))
+        Assert.Equal({Ortam.Kaydedilsin, Ortam.Kaydedildi}, Ortam.Kaydet(frm.BarButtonItem1))
+        Assert.Equal({"|4|1||0", "|5|0||0", "|6|1||0", "BASKA|4|0||0"}, Ortam.Satirlar(Modul))
         Assert.Equal({"1|Peşin|5|", "2|Fiyat 2|30|", "3||0|", "4|Fiyat 4|0|", "5|Fiyat 5|0|", "6|Fiyat 6|0|", "7|Fiyat 7|0|",
                       "8|Fiyat 8|0|", "9|Fiyat 9|0|", "10|Son|90|", "3|Başkası|9|BASKA"}, Basliklar())
         frm.Close() : frm.Dispose()
@@ -77,20 +59,17 @@ Public Class FrmSatinalmaParametrelerTestleri
         Ortam.Giris()
         Dim frm = Ac()
         frm.txtFiy1.Text = "Değişti"
-        Using d As New Diyaloglar()
-            frm.BarButtonItem2.PerformClick()
-            Assert.True(frm.IsDisposed) : Assert.Empty(d.Metinler)
-        End Using
+        Assert.Empty(Ortam.Bas(frm.BarButtonItem2)) : Assert.True(frm.IsDisposed)
     End Sub
 
     <Fact>
     Public Sub Yonetici_olmayanin_kaydi_ortak_anahtarlari_korur()
-        KullaniciGiris()
-        Ekle("", 4, 1) : Ekle("", 5, 1) : Ekle("", 6, 0)
+        Ortam.KullaniciGiris()
+        Ortam.Ekle(Modul, "", 4, 1) : Ortam.Ekle(Modul, "", 5, 1) : Ortam.Ekle(Modul, "", 6, 0)
         Dim frm = Ac()
         frm.txtFiy1.Text = "Peşin"
-        Kaydet(frm)
-        Assert.Equal({"|4|1||0", "|5|1||0", "|6|0||0"}, Ortam.Satirlar(106))
+        Assert.Equal({Ortam.Kaydedilsin, Ortam.Kaydedildi}, Ortam.Kaydet(frm.BarButtonItem1))
+        Assert.Equal({"|4|1||0", "|5|1||0", "|6|0||0"}, Ortam.Satirlar(Modul))
         Assert.Equal("1|Peşin|0|", Basliklar().First)
         frm.Close() : frm.Dispose()
     End Sub

@@ -5,23 +5,6 @@ Public Class FrmSiparisParametrelerTestleri
         Return Ortam.Ac(Of FrmSiparisParametreler)("Sipariş Parametreleri")
     End Function
 
-    Private Shared Sub Kapat(frm As Form)
-        Using New Diyaloglar(Diyaloglar.Tamam)
-            frm.Close()
-        End Using
-        frm.Dispose()
-    End Sub
-
-    Private Shared Sub Satir(kul As String, konu As Integer, int As Integer, Optional str As String = "", Optional tarih As Date = #1/1/1900#)
-        Ortam.Calistir("INSERT INTO ELNOTIX..TSABITLER (SABITMODUL, SABITKONU, SABITKULKOD, SABITINT, SABITSTR, SABITDATE, SABITDBL) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 0)", Modul, konu, kul, int, str, tarih)
-    End Sub
-
-    Private Shared Sub Kullanici()
-        Ortam.Calistir("DELETE FROM ELNOMASTER..KULKART WHERE KULKOD=@p0", "KULL")
-        Ortam.Calistir("INSERT INTO ELNOMASTER..KULKART (KULKOD, KULAD, KULADMIN) VALUES (@p0, @p1, 0)", "KULL", "Kullanıcı")
-        Ortam.Giris("KULL")
-    End Sub
-
     ''' <summary>Accounts, order slip types (tip 1 purchase, 2 sales; ACKAPA 1 open) and tracking numbers (0 the default series).</summary>
     Private Shared Sub Kodlar()
         For Each tablo In {"ELNOTIX..CARKART", "ELNOMASTER..SIPGENFISTIP", "ELNOTIX..EVRAKNO", "ELNOTIX..OZKOD"}
@@ -36,29 +19,29 @@ Public Class FrmSiparisParametrelerTestleri
     <Fact>
     Public Sub Acilis_kullanicinin_ve_ortak_satirlari_yukler_genel_sekme_yalniz_yoneticiye()
         Ortam.Giris()
-        Satir("", 2, 0, tarih:=#3/4/2024#)
-        Satir("", 8, 5)
-        Satir("", 61, 1)
-        Satir("", 1029, 0, "ORTAK")
-        Satir("ADMIN", 1027, 3)
-        Satir("ADMIN", 1030, 1)
-        Satir("KULL", 1031, 0, "BASKASI")
+        Ortam.Ekle(Modul, "", 2, 0, tarih:=#3/4/2024#)
+        Ortam.Ekle(Modul, "", 8, 5)
+        Ortam.Ekle(Modul, "", 61, 1)
+        Ortam.Ekle(Modul, "", 1029, 0, "ORTAK")
+        Ortam.Ekle(Modul, "ADMIN", 1027, 3)
+        Ortam.Ekle(Modul, "ADMIN", 1030, 1)
+        Ortam.Ekle(Modul, "KULL", 1031, 0, "BASKASI")
         Dim frm = Ac()
         Assert.True(frm.tabGenel.PageVisible)
         Assert.Equal(#3/4/2024#, frm.dtDonemSonu.EditValue)
         Assert.True(frm.chcAlisSiparisFinans.Checked)
         Assert.Equal({"5", "3", "ORTAK", ""}, {frm.txtAlisSipNoTakip.Text, frm.txtAlisFisTipi.Text, frm.txtSatisDefaultCari.Text, frm.txtPlasiyerKodu.Text})
         Assert.Equal(1, frm.rbgIhracKayitli.SelectedIndex)
-        Kapat(frm)
+        Ortam.Kapat(frm)
 
-        Kullanici()
-        Satir("", 8, 5)
-        Satir("", 1029, 0, "ORTAK")
-        Satir("KULL", 1031, 0, "BENIM")
+        Ortam.KullaniciGiris()
+        Ortam.Ekle(Modul, "", 8, 5)
+        Ortam.Ekle(Modul, "", 1029, 0, "ORTAK")
+        Ortam.Ekle(Modul, "KULL", 1031, 0, "BENIM")
         frm = Ac()
         Assert.False(frm.tabGenel.PageVisible)
         Assert.Equal({"0", "ORTAK", "BENIM"}, {frm.txtAlisSipNoTakip.Text, frm.txtSatisDefaultCari.Text, frm.txtPlasiyerKodu.Text})
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
@@ -79,11 +62,8 @@ Public Class FrmSiparisParametrelerTestleri
         frm.txtFisAciklama3.Text = "A3"
         frm.rbgIhracKayitli.SelectedIndex = 1
         frm.txtPlasiyerKodu.Text = "ADMIN"
-        Using d As New Diyaloglar(Diyaloglar.Tamam, Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.Equal({"Kaydetmek İstiyor Musunuz ...", "Kayıt İşlemi Başarıyla Tamamlandı ..."}, d.Metinler)
-        End Using
-        Kapat(frm)
+        Assert.Equal({Ortam.Kaydedilsin, Ortam.Kaydedildi}, Ortam.Kaydet(frm.btnKaydet))
+        Ortam.Kapat(frm)
         Dim degisen As New Dictionary(Of Integer, Integer) From {{4, 1}, {8, 5}, {54, 1}, {60, 2}, {65, 1}}
         Dim genel = {1, 2, 3, 4, 8, 9}.Concat(Enumerable.Range(45, 21)).Select(Function(k) "|" & k & "|" & If(degisen.ContainsKey(k), degisen(k), 0) & "||0")
         Dim kullanici = {"ADMIN|1007|0||0", "ADMIN|1008|0||0", "ADMIN|1009|0||0", "ADMIN|1023|0||0", "ADMIN|1024|0||0", "ADMIN|1025|0|A3|0",
@@ -96,24 +76,21 @@ Public Class FrmSiparisParametrelerTestleri
         Assert.Equal({True, True, False}, {frm.chkIhracKayitliZorunlu.Checked, frm.chcNumuneOnayiZorunlu.Checked, frm.chcSatisSiparisFinans.Checked})
         Assert.Equal({"5", "0", "4", "0", "C1", "A3", "ADMIN"}, {frm.txtAlisSipNoTakip.Text, frm.txtSatisSipNoTakip.Text, frm.txtSatisFisTipi.Text,
                      frm.txtAlisFisTipi.Text, frm.txtAlisDefaultCari.Text, frm.txtFisAciklama3.Text, frm.txtPlasiyerKodu.Text})
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
     Public Sub Varsayilan_onaydan_sonra_secili_sekmeyi_temizler()
         Ortam.Giris()
-        Satir("", 54, 1)
-        Satir("ADMIN", 1030, 1)
-        Satir("ADMIN", 1031, 0, "ADMIN")
+        Ortam.Ekle(Modul, "", 54, 1)
+        Ortam.Ekle(Modul, "ADMIN", 1030, 1)
+        Ortam.Ekle(Modul, "ADMIN", 1031, 0, "ADMIN")
         Dim frm = Ac()
         frm.XtraTabControl1.SelectedTabPage = frm.tabKullanici
-        Using d As New Diyaloglar(Diyaloglar.Tamam)
-            frm.btnVarsayılan.PerformClick()
-            Assert.Equal({"Ayarlarını Sıfırlamak İstiyor Musunuz ..."}, d.Metinler)
-        End Using
+        Assert.Equal({Ortam.Sifirlansin}, Ortam.Bas(frm.btnVarsayılan, Diyaloglar.Tamam))
         Assert.Equal({"", "2"}, {frm.txtPlasiyerKodu.Text, frm.rbgIhracKayitli.SelectedIndex.ToString})
         Assert.True(frm.chkIhracKayitliZorunlu.Checked)
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
@@ -123,15 +100,9 @@ Public Class FrmSiparisParametrelerTestleri
                                                                           Sub(f) f.rbgIhracKayitli.SelectedIndex = 0, Sub(f) f.chcNumuneOnayiZorunlu.Checked = True}
             Dim frm = Ac()
             degistir(frm)
-            Using d As New Diyaloglar(Diyaloglar.Iptal)
-                frm.btnKapat.PerformClick()
-                Assert.Equal({"Kaydedilmemiş Değişiklikler Var. Kaydetmeden Çıkmak İstiyor Musunuz ..."}, d.Metinler)
-            End Using
+            Assert.Equal({Ortam.Kaydedilmemis}, Ortam.Bas(frm.btnKapat, Diyaloglar.Iptal))
             Assert.True(frm.Visible)
-            Using d As New Diyaloglar(Diyaloglar.Tamam)
-                frm.btnKapat.PerformClick()
-                Assert.Single(d.Metinler)
-            End Using
+            Assert.Single(Ortam.Bas(frm.btnKapat, Diyaloglar.Tamam))
             Assert.True(frm.IsDisposed)
         Next
     End Sub
@@ -144,28 +115,26 @@ Public Class FrmSiparisParametrelerTestleri
         Dim satisTipleri As New List(Of String)
         Using d As New Diyaloglar(Diyaloglar.Sec("C2"), Diyaloglar.Listele(satisTipleri), Diyaloglar.Sec("3"), Diyaloglar.Sec("S1"), Diyaloglar.Sec("5"), Diyaloglar.Sec("ADMIN"))
             For Each alan In {frm.txtSatisDefaultCari, frm.txtSatisFisTipi, frm.txtAlisFisTipi, frm.txtFisOzelKod1, frm.txtSatisSipNoTakip, frm.txtPlasiyerKodu}
-                alan.PerformClick(alan.Properties.Buttons(0))
+                Ortam.Dugme(alan)
             Next
             Assert.Equal(6, d.Metinler.Count)
         End Using
         Assert.Equal({"4|Satış"}, satisTipleri)
         Assert.Equal({"C2", "0", "3", "S1", "5", "ADMIN"}, {frm.txtSatisDefaultCari.Text, frm.txtSatisFisTipi.Text, frm.txtAlisFisTipi.Text,
                      frm.txtFisOzelKod1.Text, frm.txtSatisSipNoTakip.Text, frm.txtPlasiyerKodu.Text})
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
     Public Sub Yonetici_olmayanin_kaydi_ortak_satirlari_korur()
-        Kullanici()
+        Ortam.KullaniciGiris()
         Kodlar()
-        Satir("", 54, 1)
-        Satir("ADMIN", 1031, 0, "ADMIN")
+        Ortam.Ekle(Modul, "", 54, 1)
+        Ortam.Ekle(Modul, "ADMIN", 1031, 0, "ADMIN")
         Dim frm = Ac()
         frm.txtFisAciklama2.Text = "K"
-        Using New Diyaloglar(Diyaloglar.Tamam, Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-        End Using
-        Kapat(frm)
+        Ortam.Kaydet(frm.btnKaydet)
+        Ortam.Kapat(frm)
         Assert.Equal({"|54|1||0", "ADMIN|1031|0|ADMIN|0", "KULL|1007|0||0", "KULL|1008|0||0", "KULL|1009|0||0", "KULL|1023|0||0", "KULL|1024|0|K|0", "KULL|1025|0||0",
                       "KULL|1026|0||0", "KULL|1027|0||0", "KULL|1028|0||0", "KULL|1029|0||0", "KULL|1030|2||0", "KULL|1031|0||0"}, Ortam.Satirlar(Modul))
     End Sub
@@ -174,7 +143,7 @@ Public Class FrmSiparisParametrelerTestleri
     Public Sub Olmayan_takip_no_fis_tipi_cari_ve_ters_donem_kaydi_durdurur()
         Ortam.Giris()
         Kodlar()
-        Satir("ADMIN", 1031, 0, "ADMIN")
+        Ortam.Ekle(Modul, "ADMIN", 1031, 0, "ADMIN")
         Dim frm = Ac()
         frm.txtSatisSipNoTakip.Text = "6"
         Durur(frm, "Geçersiz Satış Siparişi Takip No Girdiniz ...")
@@ -187,15 +156,12 @@ Public Class FrmSiparisParametrelerTestleri
         frm.Yeni()
         frm.dtDonemBasi.EditValue = #2/1/2024#
         frm.dtDonemSonu.EditValue = #1/1/2024#
-        Durur(frm, "Dönem Başı Tarihi Dönem Sonu Tarihinden İleri Bir Tarih Olamaz ...")
-        Kapat(frm)
+        Durur(frm, Ortam.TersDonem)
+        Ortam.Kapat(frm)
     End Sub
 
     Private Shared Sub Durur(frm As FrmSiparisParametreler, mesaj As String)
-        Using d As New Diyaloglar(Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.Equal({mesaj}, d.Metinler)
-        End Using
+        Assert.Equal({mesaj}, Ortam.Bas(frm.btnKaydet, Diyaloglar.Tamam))
         Assert.Equal({"ADMIN|1031|0|ADMIN|0"}, Ortam.Satirlar(Modul))
     End Sub
 

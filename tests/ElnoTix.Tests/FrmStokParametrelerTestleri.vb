@@ -1,17 +1,9 @@
-Imports DevExpress.XtraEditors
-
 Public Class FrmStokParametrelerTestleri
     Private Const Modul = 3
-    Private Shared ReadOnly Bos As New Date(1900, 1, 1)
 
     ''' <summary>Signs in (a user other than ADMIN is no administrator) and adds special codes of fields 6 and 7.</summary>
     Private Shared Sub Giris(Optional kulKod As String = "ADMIN")
-        Ortam.Giris()
-        If kulKod <> "ADMIN" Then
-            Ortam.Calistir("DELETE FROM ELNOMASTER..KULKART WHERE KULKOD=@p0", kulKod)
-            Ortam.Calistir("INSERT INTO ELNOMASTER..KULKART (KULKOD, KULAD, KULADMIN) VALUES (@p0, @p0, 0)", kulKod)
-            Ortam.Giris(kulKod)
-        End If
+        If kulKod = "ADMIN" Then Ortam.Giris() Else Ortam.KullaniciGiris(kulKod)
         Ortam.Calistir("DELETE FROM ELNOTIX..OZKOD WHERE OZKOD IN ('SK1', 'SK2')")
         Ortam.Calistir("INSERT INTO ELNOTIX..OZKOD (OZKODMODUL, OZKODALANNO, OZKOD, OZKODACIKLAMA) VALUES (@p0, 6, 'SK1', 'Bir'), (@p0, 7, 'SK2', 'İki'), (2, 6, 'SK2', 'Cari')", Modul)
     End Sub
@@ -20,30 +12,11 @@ Public Class FrmStokParametrelerTestleri
         Return Ortam.Ac(Of FrmStokParametreler)("Stok Parametreleri")
     End Function
 
-    Private Shared Sub Kapat(frm As Form)
-        Using New Diyaloglar(Diyaloglar.Tamam)
-            frm.Close()
-        End Using
-        frm.Dispose()
-    End Sub
-
-    Private Shared Sub Satir(kulKod As String, konu As Integer, sayi As Integer, metin As String, Optional tarih As Date = Nothing)
-        Ortam.Calistir("INSERT INTO ELNOTIX..TSABITLER (SABITMODUL, SABITKONU, SABITKULKOD, SABITINT, SABITSTR, SABITDATE, SABITDBL) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 0)",
-                       Modul, konu, kulKod, sayi, metin, If(tarih = Nothing, Bos, tarih))
-    End Sub
-
-    Private Shared Sub Kaydet(frm As FrmStokParametreler, ParamArray beklenen() As String)
-        Using d As New Diyaloglar(Diyaloglar.Tamam, Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.Equal(beklenen, d.Metinler.ToArray)
-        End Using
-    End Sub
-
     <Fact>
     Public Sub Acilis_kullanici_ve_ortak_satirlari_yukler_genel_sekme_yalniz_yoneticiye()
         Giris()
-        Satir("", 1, 0, "", #1/1/2024#) : Satir("", 2, 0, "", Bos) : Satir("", 10, 2, "") : Satir("", 87, 1, "") : Satir("", 13, 1, "") : Satir("", 112, 0, "pdm")
-        Satir("ADMIN", 1026, 0, "SK1") : Satir("ADMIN", 1031, 0, "Not") : Satir("KULL", 1026, 0, "SK2")
+        Ortam.Ekle(Modul, "", 1, 0, tarih:=#1/1/2024#) : Ortam.Ekle(Modul, "", 2, 0) : Ortam.Ekle(Modul, "", 10, 2) : Ortam.Ekle(Modul, "", 87, 1) : Ortam.Ekle(Modul, "", 13, 1) : Ortam.Ekle(Modul, "", 112, 0, "pdm")
+        Ortam.Ekle(Modul, "ADMIN", 1026, 0, "SK1") : Ortam.Ekle(Modul, "ADMIN", 1031, 0, "Not") : Ortam.Ekle(Modul, "KULL", 1026, 0, "SK2")
         Dim frm = Ac()
         Assert.True(frm.tabGenel.PageVisible)
         Assert.Equal(#1/1/2024#, frm.dtDonemBasi.EditValue)
@@ -51,14 +24,14 @@ Public Class FrmStokParametrelerTestleri
         Assert.Equal({2, 1}, {frm.RgbDonemOncesiIslem.SelectedIndex, frm.chkDepoKartBakiyeKontrol.SelectedIndex})
         Assert.True(frm.chkAlisStokFisiBedelsizGiris.Checked)
         Assert.Equal({"pdm", "SK1", "Not"}, {frm.txtPDMKullaniciAdi.Text, frm.txtFisOzelKod1.Text, frm.txtFisAciklama3.Text})
-        Kapat(frm)
+        Ortam.Kapat(frm)
         Giris("KULL")
-        Satir("", 87, 1, "") : Satir("KULL", 1026, 0, "SK2")
+        Ortam.Ekle(Modul, "", 87, 1) : Ortam.Ekle(Modul, "KULL", 1026, 0, "SK2")
         frm = Ac()
         Assert.False(frm.tabGenel.PageVisible)
         Assert.False(frm.chkAlisStokFisiBedelsizGiris.Checked)
         Assert.Equal("SK2", frm.txtFisOzelKod1.Text)
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
@@ -74,8 +47,8 @@ Public Class FrmStokParametrelerTestleri
         frm.txtPDMKasaAdi.Text = "Kasa "
         frm.txtFisOzelKod3.Text = "SK2"
         frm.txtFisAciklama1.Text = "Not"
-        Kaydet(frm, "Kaydetmek İstiyor Musunuz ...", "Kayıt İşlemi Başarıyla Tamamlandı ...")
-        Kapat(frm)
+        Assert.Equal({Ortam.Kaydedilsin, Ortam.Kaydedildi}, Ortam.Kaydet(frm.btnKaydet))
+        Ortam.Kapat(frm)
         Assert.Equal({"|1|0||0", "|2|0||0", "|10|0||0", "|11|1||0", "|13|2||0", "|83|0||0", "|84|1||0", "|85|0||0", "|86|0||0", "|87|0||0",
                       "|88|1||0", "|89|0||0", "|111|0|Kasa|0", "|112|0||0", "|113|0||0",
                       "ADMIN|1026|0||0", "ADMIN|1027|0||0", "ADMIN|1028|0|SK2|0", "ADMIN|1029|0|Not|0", "ADMIN|1030|0||0", "ADMIN|1031|0||0"}, Ortam.Satirlar(Modul))
@@ -85,13 +58,13 @@ Public Class FrmStokParametrelerTestleri
         Assert.Equal({1, 2}, {frm.RgbDonemSonrasiIslem.SelectedIndex, frm.chkDepoKartBakiyeKontrol.SelectedIndex})
         Assert.True(frm.chkFisOzelKod2Zorunlu.Checked AndAlso frm.chkSatisStokFisiMiktarsizGiris.Checked)
         Assert.Equal({"Kasa", "SK2", "Not"}, {frm.txtPDMKasaAdi.Text, frm.txtFisOzelKod3.Text, frm.txtFisAciklama1.Text})
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
     Public Sub Varsayilan_onaydan_sonra_secili_sekmeyi_temizler()
         Giris()
-        Satir("", 1, 0, "", #1/1/2024#) : Satir("", 83, 1, "") : Satir("", 11, 2, "") : Satir("ADMIN", 1027, 0, "SK2")
+        Ortam.Ekle(Modul, "", 1, 0, tarih:=#1/1/2024#) : Ortam.Ekle(Modul, "", 83, 1) : Ortam.Ekle(Modul, "", 11, 2) : Ortam.Ekle(Modul, "ADMIN", 1027, 0, "SK2")
         Dim frm = Ac()
         Using New Diyaloglar(Diyaloglar.Iptal, Diyaloglar.Tamam)
             frm.btnVarsayilan.PerformClick()
@@ -102,7 +75,7 @@ Public Class FrmStokParametrelerTestleri
         Assert.False(frm.chkFisOzelKod1Zorunlu.Checked)
         Assert.Equal(0, frm.RgbDonemSonrasiIslem.SelectedIndex)
         Assert.Equal("SK2", frm.txtFisOzelKod2.Text)
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
@@ -127,37 +100,34 @@ Public Class FrmStokParametrelerTestleri
         Dim frm = Ac()
         Dim kodlar As New List(Of String)
         Using New Diyaloglar(Diyaloglar.Listele(kodlar), Diyaloglar.Sec("SK2"))
-            frm.txtFisOzelKod1.PerformClick(frm.txtFisOzelKod1.Properties.Buttons(0))
-            frm.txtFisOzelKod2.PerformClick(frm.txtFisOzelKod2.Properties.Buttons(0))
+            Ortam.Dugme(frm.txtFisOzelKod1)
+            Ortam.Dugme(frm.txtFisOzelKod2)
         End Using
         Assert.Equal({"SK1|Bir"}, kodlar)
         Assert.Equal({"", "SK2"}, {frm.txtFisOzelKod1.Text, frm.txtFisOzelKod2.Text})
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
     Public Sub Donem_basi_sonundan_ilerideyse_kayit_durur_ve_hicbir_sey_yazilmaz()
         Giris()
-        Satir("", 10, 1, "")
+        Ortam.Ekle(Modul, "", 10, 1)
         Dim frm = Ac()
         frm.dtDonemBasi.EditValue = #2/1/2024#
         frm.dtDonemSonu.EditValue = #1/31/2024#
-        Using d As New Diyaloglar(Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Assert.Equal({"Dönem Başı Tarihi Dönem Sonu Tarihinden İleri Bir Tarih Olamaz ..."}, d.Metinler)
-        End Using
+        Assert.Equal({Ortam.TersDonem}, Ortam.Bas(frm.btnKaydet, Diyaloglar.Tamam))
         Assert.Equal({"|10|1||0"}, Ortam.Satirlar(Modul))
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
     Public Sub Yonetici_olmayanin_kaydi_ortak_satirlari_korur()
         Giris("KULL")
-        Satir("", 1, 0, "", #1/1/2024#) : Satir("", 84, 1, "") : Satir("KULL", 1030, 0, "Eski")
+        Ortam.Ekle(Modul, "", 1, 0, tarih:=#1/1/2024#) : Ortam.Ekle(Modul, "", 84, 1) : Ortam.Ekle(Modul, "KULL", 1030, 0, "Eski")
         Dim frm = Ac()
         frm.txtFisOzelKod1.Text = "SK1"
-        Kaydet(frm, "Kaydetmek İstiyor Musunuz ...", "Kayıt İşlemi Başarıyla Tamamlandı ...")
-        Kapat(frm)
+        Assert.Equal({Ortam.Kaydedilsin, Ortam.Kaydedildi}, Ortam.Kaydet(frm.btnKaydet))
+        Ortam.Kapat(frm)
         Assert.Equal({"|1|0||0", "|84|1||0", "KULL|1026|0|SK1|0", "KULL|1027|0||0", "KULL|1028|0||0", "KULL|1029|0||0", "KULL|1030|0|Eski|0", "KULL|1031|0||0"}, Ortam.Satirlar(Modul))
     End Sub
 End Class

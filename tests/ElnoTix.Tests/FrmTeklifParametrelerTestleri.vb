@@ -1,50 +1,26 @@
 Public Class FrmTeklifParametrelerTestleri
-    Private Shared ReadOnly Kaydedildi As String() = {"Kaydetmek İstiyor Musunuz ...", "Kayıt İşlemi Başarıyla Tamamlandı ..."}
-
     Private Shared Function Ac(Optional servis As Boolean = False) As FrmTeklifParametreler
         Return Ortam.Ac(Of FrmTeklifParametreler)(If(servis, "Servis Teklif Parametreleri", "Teklif Parametreleri"))
     End Function
 
-    Private Shared Sub Kapat(frm As Form)
-        Using New Diyaloglar(Diyaloglar.Tamam)
-            frm.Close()
-        End Using
-        frm.Dispose()
-    End Sub
-
     ''' <summary>Signs in (KULL: a non-administrator) and lays the codes the screen lists.</summary>
     Private Shared Sub Giris(Optional kulKod As String = "ADMIN")
         Ortam.Giris()
-        Ortam.Calistir("DELETE FROM ELNOMASTER..KULKART WHERE KULKOD='KULL'; INSERT INTO ELNOMASTER..KULKART (KULKOD, KULAD, KULADMIN) VALUES ('KULL', 'Kullanıcı', 0)")
+        Ortam.Kullanici()
         Ortam.Calistir("DELETE FROM ELNOTIX..CARKART WHERE CARKOD='C1'; INSERT INTO ELNOTIX..CARKART (CARKOD, CARUNVAN) VALUES ('C1', 'Cari')")
         Ortam.Calistir("DELETE FROM ELNOTIX..TESLIMATTIP WHERE TESTIPNO IN (1, 2); INSERT INTO ELNOTIX..TESLIMATTIP VALUES (1, 'Kargo'), (2, 'Elden')")
         Ortam.Calistir("DELETE FROM ELNOTIX..OZKOD WHERE OZKODMODUL=8; INSERT INTO ELNOTIX..OZKOD VALUES (8, 1, 'OK1', ''), (8, 2, 'OK2', '')")
-        Oturum(kulKod)
+        Ortam.Oturum(kulKod)
     End Sub
-
-    Private Shared Sub Oturum(kulKod As String)
-        Assert.True(Program.Giris(Ortam.BaglantiMetni, kulKod, "ELNOTIX", "ELNOMASTER"))
-    End Sub
-
-    Private Shared Sub Satir(modul As Integer, konu As Integer, kulKod As String, tam As Integer, metin As String, Optional tarih As Date = #1900-01-01#)
-        Ortam.Calistir("INSERT INTO ELNOTIX..TSABITLER (SABITMODUL, SABITKONU, SABITKULKOD, SABITINT, SABITSTR, SABITDATE, SABITDBL) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 0)", modul, konu, kulKod, tam, metin, tarih)
-    End Sub
-
-    Private Shared Function Kaydet(frm As FrmTeklifParametreler) As List(Of String)
-        Using d As New Diyaloglar(Diyaloglar.Tamam, Diyaloglar.Tamam)
-            frm.btnKaydet.PerformClick()
-            Return d.Metinler
-        End Using
-    End Function
 
     <Fact>
     Public Sub Acilis_kullanicinin_ve_ortak_satirlari_yukler_genel_sekme_yalniz_yoneticiye()
         Giris()
-        Satir(8, 1, "", 0, "", #2024-01-01#)
-        Satir(8, 20, "", 2, "")
-        Satir(8, 1001, "ADMIN", 0, "C1")
-        Satir(8, 1009, "", 2, "")
-        Satir(8, 1005, "KULL", 0, "kull")
+        Ortam.Ekle(8, "", 1, 0, tarih:=#2024-01-01#)
+        Ortam.Ekle(8, "", 20, 2)
+        Ortam.Ekle(8, "ADMIN", 1001, 0, "C1")
+        Ortam.Ekle(8, "", 1009, 2)
+        Ortam.Ekle(8, "KULL", 1005, 0, "kull")
         Using frm = Ac()
             Assert.Equal("Teklif Parametreleri", frm.Text)
             Assert.True(frm.tabGenel.PageVisible)
@@ -52,7 +28,7 @@ Public Class FrmTeklifParametrelerTestleri
             Assert.Equal(2, frm.RbgEvrakKontrol.SelectedIndex)
             Assert.Equal({"C1", "Elden", ""}, {frm.txtDefaultCari.Text, frm.txtTeslimatSekli.Text, frm.txtFisAciklama1.Text})
         End Using
-        Oturum("KULL")
+        Ortam.Oturum("KULL")
         Using frm = Ac()
             Assert.False(frm.tabGenel.PageVisible)
             Assert.Equal(0, frm.RbgEvrakKontrol.SelectedIndex)
@@ -75,8 +51,8 @@ Public Class FrmTeklifParametrelerTestleri
         frm.txtTeslimatSekli.EditValue = 1
         frm.rbgIhracKayitli.SelectedIndex = 1
         frm.txtPlasiyerKodu.Text = "P1"
-        Assert.Equal(Kaydedildi, Kaydet(frm))
-        Kapat(frm)
+        Assert.Equal({Ortam.Kaydedilsin, Ortam.Kaydedildi}, Ortam.Kaydet(frm.btnKaydet))
+        Ortam.Kapat(frm)
         Dim genel As New Dictionary(Of Integer, Integer) From {{4, 2}, {15, 1}, {19, 1}, {21, 1}}
         Dim beklenen = Enumerable.Range(1, 21).Select(Function(k) "|" & k & "|" & If(genel.ContainsKey(k), genel(k), 0) & "||0").ToList
         beklenen.AddRange({"1001|0|C1", "1002|0|", "1003|0|", "1004|0|OK3", "1005|0|", "1006|0|", "1007|0|", "1009|1|", "1010|1|", "1011|0|", "1012|0|P1"}.Select(Function(s) "ADMIN|" & s & "|0"))
@@ -92,8 +68,8 @@ Public Class FrmTeklifParametrelerTestleri
         frm = Ac(True)
         Assert.Equal({"Servis Teklif Parametreleri", ""}, {frm.Text, frm.txtDefaultCari.Text})
         frm.txtFisAciklama1.Text = "servis"
-        Assert.Equal(Kaydedildi, Kaydet(frm))
-        Kapat(frm)
+        Assert.Equal({Ortam.Kaydedilsin, Ortam.Kaydedildi}, Ortam.Kaydet(frm.btnKaydet))
+        Ortam.Kapat(frm)
         Assert.Equal(beklenen, Ortam.Satirlar(8))
         Assert.Contains("ADMIN|1005|0|servis|0", Ortam.Satirlar(13))
     End Sub
@@ -106,46 +82,32 @@ Public Class FrmTeklifParametrelerTestleri
         frm.txtFisAciklama1.Text = "A"
         frm.txtTeslimatSekli.EditValue = 2
         frm.XtraTabControl1.SelectedTabPage = frm.tabKullaniciParametreleri
-        Using New Diyaloglar(Diyaloglar.Iptal)
-            frm.btnVarsayilan.PerformClick()
-        End Using
+        Ortam.Bas(frm.btnVarsayilan, Diyaloglar.Iptal)
         Assert.Equal("A", frm.txtFisAciklama1.Text)
-        Using New Diyaloglar(Diyaloglar.Tamam)
-            frm.btnVarsayilan.PerformClick()
-        End Using
+        Ortam.Bas(frm.btnVarsayilan, Diyaloglar.Tamam)
         Assert.Equal("", frm.txtFisAciklama1.Text)
         Assert.Equal(-1, frm.txtTeslimatSekli.EditValue)
         Assert.True(frm.chkFisOzelKod1Giris.Checked)
         frm.XtraTabControl1.SelectedTabPage = frm.tabGenel
-        Using New Diyaloglar(Diyaloglar.Tamam)
-            frm.btnVarsayilan.PerformClick()
-        End Using
+        Ortam.Bas(frm.btnVarsayilan, Diyaloglar.Tamam)
         Assert.False(frm.chkFisOzelKod1Giris.Checked)
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
     <Fact>
     Public Sub Kapat_degisiklik_varsa_sorar_iptal_pencereyi_tutar_tamam_kapatir()
         Giris()
         Dim frm = Ac()
-        Using d As New Diyaloglar()
-            frm.btnKapat.PerformClick()
-            Assert.Empty(d.Metinler)
-        End Using
+        Assert.Empty(Ortam.Bas(frm.btnKapat))
         Assert.True(frm.IsDisposed)
         Dim degisiklikler As Action(Of FrmTeklifParametreler)() = {
             Sub(f) f.chkFisOzelKod1Giris.Checked = True, Sub(f) f.chcSatisTeklifOdemePlaniZorunlu.Checked = True, Sub(f) f.txtTeslimatSekli.EditValue = 1}
         For Each degistir In degisiklikler
             frm = Ac()
             degistir(frm)
-            Using d As New Diyaloglar(Diyaloglar.Iptal)
-                frm.btnKapat.PerformClick()
-                Assert.StartsWith("Kaydedilmemiş", d.Metinler.Single)
-            End Using
+            Assert.StartsWith("Kaydedilmemiş", Ortam.Bas(frm.btnKapat, Diyaloglar.Iptal).Single)
             Assert.True(frm.Visible)
-            Using New Diyaloglar(Diyaloglar.Tamam)
-                frm.btnKapat.PerformClick()
-            End Using
+            Ortam.Bas(frm.btnKapat, Diyaloglar.Tamam)
             Assert.True(frm.IsDisposed)
         Next
     End Sub
@@ -156,25 +118,25 @@ Public Class FrmTeklifParametrelerTestleri
         Using frm = Ac()
             Using New Diyaloglar(Diyaloglar.Sec("C1"), Diyaloglar.Sec("OK2"), Diyaloglar.Sec("ADMIN"))
                 For Each b In {frm.txtDefaultCari, frm.txtFisOzelKod2, frm.txtPlasiyerKodu}
-                    b.PerformClick(b.Properties.Buttons(0))
+                    Ortam.Dugme(b)
                 Next
             End Using
             Assert.Equal({"C1", "OK2", "ADMIN"}, {frm.txtDefaultCari.Text, frm.txtFisOzelKod2.Text, frm.txtPlasiyerKodu.Text})
             frm.txtTeslimatSekli.Text = "Kargo"
             Assert.Equal(1, CInt(frm.txtTeslimatSekli.EditValue))
-            Kapat(frm)
+            Ortam.Kapat(frm)
         End Using
     End Sub
 
     <Fact>
     Public Sub Kullanici_kaydi_ortak_satirlari_korur()
         Giris("KULL")
-        Satir(8, 7, "", 1, "")
-        Satir(8, 1001, "ADMIN", 0, "C1")
+        Ortam.Ekle(8, "", 7, 1)
+        Ortam.Ekle(8, "ADMIN", 1001, 0, "C1")
         Dim frm = Ac()
         frm.txtFisAciklama2.Text = "B"
-        Assert.Equal(Kaydedildi, Kaydet(frm))
-        Kapat(frm)
+        Assert.Equal({Ortam.Kaydedilsin, Ortam.Kaydedildi}, Ortam.Kaydet(frm.btnKaydet))
+        Ortam.Kapat(frm)
         Dim beklenen = {"1001|0|", "1002|0|", "1003|0|", "1004|0|", "1005|0|", "1006|0|B", "1007|0|", "1009|-1|", "1010|2|", "1011|0|", "1012|0|"}.Select(Function(s) "KULL|" & s & "|0")
         Assert.Equal({"|7|1||0", "ADMIN|1001|0|C1|0"}.Concat(beklenen), Ortam.Satirlar(8))
     End Sub
@@ -185,13 +147,13 @@ Public Class FrmTeklifParametrelerTestleri
         Dim frm = Ac()
         frm.dtDonemBasi.EditValue = #2024-12-31#
         frm.dtDonemSonu.EditValue = #2024-01-01#
-        Assert.StartsWith("Dönem Başı Tarihi", Kaydet(frm).Single)
+        Assert.StartsWith("Dönem Başı Tarihi", Ortam.Kaydet(frm.btnKaydet).Single)
         frm.dtDonemSonu.EditValue = ""
         frm.dtDonemBasi.EditValue = ""
         frm.txtDefaultCari.Text = "YOK"
-        Assert.Equal("Cari Kodu Bulunamadı : YOK", Kaydet(frm).Single)
+        Assert.Equal("Cari Kodu Bulunamadı : YOK", Ortam.Kaydet(frm.btnKaydet).Single)
         Assert.Empty(Ortam.Satirlar(8))
-        Kapat(frm)
+        Ortam.Kapat(frm)
     End Sub
 
 End Class

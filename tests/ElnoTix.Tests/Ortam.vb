@@ -3,6 +3,8 @@ Imports System.Diagnostics
 Imports System.IO
 Imports System.Net
 Imports System.Net.Sockets
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraEditors
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -11,6 +13,10 @@ Imports System.Net.Sockets
 ''' folder and the schema, and the sign-in the program's start does.
 ''' </summary>
 Public NotInheritable Class Ortam
+    Public Const Kaydedilsin = "Kaydetmek İstiyor Musunuz ...", Kaydedildi = "Kayıt İşlemi Başarıyla Tamamlandı ...",
+        Kaydedilmemis = "Kaydedilmemiş Değişiklikler Var. Kaydetmeden Çıkmak İstiyor Musunuz ...",
+        Sifirlansin = "Ayarlarını Sıfırlamak İstiyor Musunuz ...", TersDonem = "Dönem Başı Tarihi Dönem Sonu Tarihinden İleri Bir Tarih Olamaz ..."
+
     Private Shared Sunucu As Process
     Public Shared BaglantiMetni As String
 
@@ -40,7 +46,25 @@ Public NotInheritable Class Ortam
         Baslat()
         Calistir("DELETE FROM ELNOTIX..TSABITLER")
         Calistir("DELETE FROM ELNOTIX..BASLIKTANIM")
+        Oturum(kulKod)
+    End Sub
+
+    ''' <summary>Signs the user in as the start does, leaving the tables as they are.</summary>
+    Public Shared Sub Oturum(kulKod As String)
         Assert.True(Program.Giris(BaglantiMetni, kulKod, "ELNOTIX", "ELNOMASTER"))
+    End Sub
+
+    ''' <summary>Lays the KULKART row of a user who is no administrator.</summary>
+    Public Shared Sub Kullanici(Optional kulKod As String = "KULL")
+        Calistir("DELETE FROM ELNOMASTER..KULKART WHERE KULKOD=@p0", kulKod)
+        Calistir("INSERT INTO ELNOMASTER..KULKART (KULKOD, KULAD, KULADMIN) VALUES (@p0, @p1, 0)", kulKod, "Kullanıcı")
+    End Sub
+
+    ''' <summary>Giris, as a user who is no administrator.</summary>
+    Public Shared Sub KullaniciGiris(Optional kulKod As String = "KULL")
+        Giris()
+        Kullanici(kulKod)
+        Giris(kulKod)
     End Sub
 
     ''' <summary>Opens the screen listed under this caption as the main window does.</summary>
@@ -49,6 +73,46 @@ Public NotInheritable Class Ortam
             Return CType(menu.EkranAc(menu.lstEkranlar.Items.IndexOf(baslik)), T)
         End Using
     End Function
+
+    ''' <summary>Closes the screen, answering OK to the unsaved-changes question, and disposes it.</summary>
+    Public Shared Sub Kapat(frm As Form)
+        Using New Diyaloglar(Diyaloglar.Tamam)
+            frm.Close()
+        End Using
+        frm.Dispose()
+    End Sub
+
+    ''' <summary>Presses the bar button, answering the dialogs it opens in order; the texts they showed.</summary>
+    Public Shared Function Bas(dugme As BarItem, ParamArray cevaplar() As Action(Of Form)) As List(Of String)
+        Using d As New Diyaloglar(cevaplar)
+            dugme.PerformClick()
+            Return d.Metinler
+        End Using
+    End Function
+
+    ''' <summary>Presses Kaydet answering OK to the question and the notice; the texts they showed.</summary>
+    Public Shared Function Kaydet(dugme As BarItem) As List(Of String)
+        Return Bas(dugme, Diyaloglar.Tamam, Diyaloglar.Tamam)
+    End Function
+
+    ''' <summary>Presses the editor's (picker) button.</summary>
+    Public Shared Sub Dugme(edit As ButtonEdit)
+        edit.PerformClick(edit.Properties.Buttons(0))
+    End Sub
+
+    ''' <summary>Adds a TSABITLER row.</summary>
+    Public Shared Sub Ekle(modul As Integer, kulKod As String, konu As Integer, int As Integer, Optional str As String = "", Optional tarih As Date = #1/1/1900#, Optional dbl As Double = 0)
+        Calistir("INSERT INTO ELNOTIX..TSABITLER (SABITMODUL, SABITKONU, SABITKULKOD, SABITINT, SABITSTR, SABITDATE, SABITDBL) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6)",
+                 modul, konu, kulKod, int, str, tarih, dbl)
+    End Sub
+
+    ''' <summary>Accounts C1, C2 and slip types 3 (Alış), 4 (Satış) in the ELNOMASTER..{onek}GENFISTIP table.</summary>
+    Public Shared Sub CariVeFisTipleri(onek As String)
+        Calistir("DELETE FROM ELNOTIX..CARKART")
+        Calistir("DELETE FROM ELNOMASTER.." & onek & "GENFISTIP")
+        Calistir("INSERT INTO ELNOTIX..CARKART (CARKOD, CARUNVAN) VALUES ('C1', 'Alıcı'), ('C2', 'Satıcı')")
+        Calistir(String.Format("INSERT INTO ELNOMASTER..{0}GENFISTIP ({0}GENFTNO, {0}GENFTAD) VALUES (3, 'Alış'), (4, 'Satış')", onek))
+    End Sub
 
     Public Shared Function Calistir(sql As String, ParamArray degerler() As Object) As Integer
         Using b As New SqlConnection(BaglantiMetni), k = Komut(b, sql, degerler)
