@@ -56,11 +56,8 @@ Public Class SqlSession
     Private Shared ReadOnly Inv As CultureInfo = CultureInfo.InvariantCulture
 
     Private Shared ReadOnly UseOrCreate As New Regex("^\s*(USE|CREATE\s+DATABASE)\s+\[?(\w+)\]?\s*;?\s*$", RegexOptions.IgnoreCase)
-    Private Shared ReadOnly Qualified As New Regex("\b([A-Za-z_]\w*)\.(?:dbo)?\.(?=[A-Za-z_\[])", RegexOptions.IgnoreCase)
+    Private Shared ReadOnly Qualified As New Regex("\b([A-Za-z_]\w*)\.\.(?=[A-Za-z_\[])", RegexOptions.IgnoreCase)
     Private Shared ReadOnly NoLock As New Regex("\s*WITH\s*\(\s*NOLOCK\s*\)", RegexOptions.IgnoreCase)
-    Private Shared ReadOnly Identity As New Regex("\bIDENTITY\s*\(\s*\d+\s*,\s*\d+\s*\)", RegexOptions.IgnoreCase)
-    Private Shared ReadOnly GetDate As New Regex("\bGETDATE\s*\(\s*\)", RegexOptions.IgnoreCase)
-    Private Shared ReadOnly SelectTop As New Regex("^\s*SELECT\s+TOP\s*\(?\s*(\d+)\s*\)?\s", RegexOptions.IgnoreCase)
     Private Shared ReadOnly Dml As New Regex("(^|;)\s*(INSERT|UPDATE|DELETE)\b", RegexOptions.IgnoreCase)
     Private Shared ReadOnly TypeName As New Regex("^\s*(\w+)\s*(?:\(\s*(\w+)\s*(?:,\s*(\d+)\s*)?\))?")
 
@@ -254,8 +251,8 @@ Public Class SqlSession
 
     ' ---- T-SQL to SQLite ----
 
-    ''' <summary>Rewrites only what the project sends: DB..TABLE / DB.dbo.TABLE, WITH(NOLOCK),
-    ''' IDENTITY(1,1), GETDATE(), SELECT TOP n. String literals are left alone.</summary>
+    ''' <summary>Rewrites only what the project sends: DB..TABLE and WITH(NOLOCK). String literals
+    ''' are left alone.</summary>
     Private Function Translate(sql As String) As String
         Dim text As New StringBuilder
         Dim i = 0
@@ -269,16 +266,11 @@ Public Class SqlSession
             text.Append(sql, quote, close - quote + 1)
             i = close + 1
         End While
-        Dim result = text.ToString()
-        Dim top = SelectTop.Match(result)
-        If top.Success Then result = "SELECT " & result.Substring(top.Length).TrimEnd().TrimEnd(";"c) & " LIMIT " & top.Groups(1).Value
-        Return result
+        Return text.ToString()
     End Function
 
     Private Function TranslateCode(code As String) As String
         code = NoLock.Replace(code, "")
-        code = Identity.Replace(code, "")
-        code = GetDate.Replace(code, "strftime('%Y-%m-%d %H:%M:%f','now','localtime')")
         Return Qualified.Replace(code,
             Function(m)
                 Dim name = m.Groups(1).Value
@@ -362,7 +354,7 @@ Public Class SqlSession
     End Function
 
     ''' <summary>An expression's type from its values: integers (COUNT(*)) INT, reals FLOAT, text in the
-    ''' stored date format (GETDATE()) DATETIME, other text NVARCHAR.</summary>
+    ''' stored date format DATETIME, other text NVARCHAR.</summary>
     Private Shared Function Inferred(name As String, values As IEnumerable(Of Object)) As ColumnInfo
         Dim c As New ColumnInfo With {.Name = name, .Type = SqlType.Int, .Size = 4}
         Dim first = values.FirstOrDefault(Function(v) v IsNot Nothing)
