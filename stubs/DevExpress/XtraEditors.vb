@@ -359,17 +359,22 @@ Namespace DevExpress.XtraEditors
             Return Nothing
         End Function
 
+        ' One calendar popup a box, made at its first use and kept: Mono's run loop goes on using a
+        ' closed popup until the next click, so it is never disposed.
+        Private calendar As MonthCalendar, popup As ToolStripDropDown
+
         Protected Overrides Sub OnButtonPressed(button As EditorButton)
-            Dim calendar As New MonthCalendar With {.MaxSelectionCount = 1}
-            If TypeOf EditValue Is Date Then calendar.SetDate(DirectCast(EditValue, Date))
-            Dim popup As New ToolStripDropDown With {.Padding = Padding.Empty}
-            popup.Items.Add(New ToolStripControlHost(calendar) With {.Margin = Padding.Empty, .Padding = Padding.Empty})
-            AddHandler calendar.DateSelected,
-                Sub(sender, e)
-                    EditValue = e.Start.Date
-                    popup.Close()
-                End Sub
-            AddHandler popup.Closed, Sub() popup.Dispose()
+            If popup Is Nothing Then
+                calendar = New MonthCalendar With {.MaxSelectionCount = 1}
+                popup = New ToolStripDropDown With {.Padding = Padding.Empty}
+                popup.Items.Add(New ToolStripControlHost(calendar) With {.Margin = Padding.Empty, .Padding = Padding.Empty})
+                AddHandler calendar.DateSelected,
+                    Sub(sender, e)
+                        EditValue = e.Start.Date
+                        popup.Close()
+                    End Sub
+            End If
+            calendar.SetDate(If(TypeOf EditValue Is Date, DirectCast(EditValue, Date), Date.Today))
             popup.Show(Me, New Point(0, Height))
         End Sub
     End Class

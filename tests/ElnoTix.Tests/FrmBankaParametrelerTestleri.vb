@@ -49,6 +49,59 @@ Public Class FrmBankaParametrelerTestleri
     End Sub
 
     <Fact>
+    Public Sub Takvimden_iki_kutuya_sirayla_ve_yeniden_gun_secilir_Kaydet_tarihleri_yazar()
+        Ortam.Giris()
+        Dim frm = Ac()
+        frm.dtDonemBasi.EditValue = #1/1/2024# : frm.dtDonemSonu.EditValue = #3/1/2024#
+        Dim metinler As New List(Of String)
+        Dim dongu As New ApplicationContext
+        Dim adimlar As New Queue(Of Action)({
+            Sub() TakvimAc(frm.dtDonemBasi), Sub() GunSec(frm.dtDonemBasi, #1/17/2024#),
+            Sub() TakvimAc(frm.dtDonemSonu), Sub() GunSec(frm.dtDonemSonu, #3/20/2024#),
+            Sub() TakvimAc(frm.dtDonemBasi), Sub() GunSec(frm.dtDonemBasi, #1/10/2024#),
+            Sub() TakvimAc(frm.dtDonemSonu), Sub() GunSec(frm.dtDonemSonu, #3/27/2024#),
+            Sub() metinler.AddRange(Ortam.Kaydet(frm.btnKaydet)),
+            Sub() dongu.ExitThread()})
+        ' The clicks reach the screen through the program's own message loop, as a user's do.
+        Using zamanlayici As New Timer With {.Interval = 400}
+            AddHandler zamanlayici.Tick,
+                Sub()
+                    zamanlayici.Stop()
+                    adimlar.Dequeue()()
+                    If adimlar.Count > 0 Then zamanlayici.Start()
+                End Sub
+            zamanlayici.Start()
+            Application.Run(dongu)
+        End Using
+        Assert.Equal({#1/10/2024#, #3/27/2024#}, {frm.dtDonemBasi.EditValue, frm.dtDonemSonu.EditValue})
+        Assert.Equal({Ortam.Kaydedilsin, Ortam.Kaydedildi}, metinler)
+        Dim t = Ortam.Tablo("SELECT SABITDATE FROM ELNOTIX..TSABITLER WHERE SABITMODUL=@p0 AND SABITKONU IN (1, 2) ORDER BY SABITKONU", Modul)
+        Assert.Equal({#1/10/2024#, #3/27/2024#}, t.Rows.Cast(Of DataRow).Select(Function(r) CDate(r(0))))
+        Ortam.Kapat(frm)
+    End Sub
+
+    ''' <summary>Clicks with the X server's mouse (xdotool), as a user does, at this point of the control.</summary>
+    Private Shared Sub Tikla(kontrol As Control, x As Integer, y As Integer)
+        Dim p = kontrol.PointToScreen(New Drawing.Point(x, y))
+        Diagnostics.Process.Start("xdotool", String.Format("mousemove {0} {1} click 1", p.X, p.Y)).WaitForExit()
+    End Sub
+
+    ''' <summary>Clicks the box's calendar button (▼).</summary>
+    Private Shared Sub TakvimAc(kutu As DevExpress.XtraEditors.DateEdit)
+        Tikla(kutu, kutu.Width - 11, kutu.Height \ 2)
+    End Sub
+
+    ''' <summary>Clicks the day in the calendar that the box's button opened.</summary>
+    Private Shared Sub GunSec(kutu As DevExpress.XtraEditors.DateEdit, gun As Date)
+        Using takvim As New MonthCalendar With {.Font = Drawing.SystemFonts.MenuFont} ' lays its days out as the box's calendar in its popup, on the box's month
+            takvim.SetDate(CDate(kutu.EditValue))
+            Dim noktalar = (From x In Enumerable.Range(0, takvim.Width) From y In Enumerable.Range(0, takvim.Height)
+                            Let h = takvim.HitTest(x, y) Where h.HitArea = MonthCalendar.HitArea.Date AndAlso h.Time = gun).ToList
+            Tikla(kutu, CInt(noktalar.Average(Function(n) n.x)), kutu.Height + CInt(noktalar.Average(Function(n) n.y)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Varsayilan_onaylaninca_secili_sekmeyi_temizler()
         Ortam.Giris()
         Dim frm = Ac()
