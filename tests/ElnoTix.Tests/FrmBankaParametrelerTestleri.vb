@@ -62,7 +62,7 @@ Public Class FrmBankaParametrelerTestleri
             Sub() TakvimAc(frm.dtDonemSonu), Sub() GunSec(frm.dtDonemSonu, #3/27/2024#),
             Sub() metinler.AddRange(Ortam.Kaydet(frm.btnKaydet)),
             Sub() dongu.ExitThread()})
-        ' The clicks reach the screen through the program's own message loop, as a user's do.
+        ' The clicks reach the screen through a WinForms message loop, as a user's do.
         Using zamanlayici As New Timer With {.Interval = 400}
             AddHandler zamanlayici.Tick,
                 Sub()
