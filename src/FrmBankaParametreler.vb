@@ -58,6 +58,8 @@ Public Class FrmBankaParametreler
 			dr.Close()
 		Catch ex As Exception
 			Msg.Hata(ex)
+		Finally
+			Baglan.Close()
 		End Try
 	End Sub
 	Private Sub FrmDepoParametreler_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
@@ -87,7 +89,7 @@ Public Class FrmBankaParametreler
 	Private Sub Kaydet()
 		Try
 			XtraTabControl1.Focus()
-			If dtDonemBasi.EditValue > dtDonemSonu.EditValue Then
+			If dtDonemBasi.Text.Trim.Length > 0 AndAlso dtDonemSonu.Text.Trim.Length > 0 AndAlso dtDonemBasi.EditValue > dtDonemSonu.EditValue Then
 				Msg.Mesaj("Dönem Başı Tarihi Dönem Sonu Tarihinden İleri Bir Tarih Olamaz ...", True)
 			Else
 				If Msg.Sor(Msg.AskSave, False) = DialogResult.OK Then
@@ -203,6 +205,7 @@ Public Class FrmBankaParametreler
 						Catch ex_Rollback As Exception
 							Msg.Hata(ex_Rollback)
 						End Try
+						Msg.Hata(ex)
 					End Try
 					Baglan.Close()
 				End If
@@ -299,10 +302,11 @@ Public Class FrmBankaParametreler
 
     Private Sub txtFisOzelKod1_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtFisOzelKod3.ButtonClick, txtFisOzelKod2.ButtonClick, txtFisOzelKod1.ButtonClick
 		Try
-			Dim frm As New ObredexForms.FrmListOzkod(CInt(TryCast(sender, DevExpress.XtraEditors.ButtonEdit).Tag), Moduller.GenelParametreler)
-			If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
-				TryCast(sender, DevExpress.XtraEditors.ButtonEdit).Text = frm.Result(0).OzKod
-			End If
+			Using frm As New ObredexForms.FrmListOzkod(CInt(TryCast(sender, DevExpress.XtraEditors.ButtonEdit).Tag), Moduller.GenelParametreler)
+				If frm.ShowDialog = Windows.Forms.DialogResult.OK Then
+					TryCast(sender, DevExpress.XtraEditors.ButtonEdit).Text = frm.Result(0).OzKod
+				End If
+			End Using
 		Catch ex As Exception
 			Msg.Hata(ex)
 		End Try
