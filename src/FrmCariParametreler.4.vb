@@ -67,12 +67,13 @@ Partial Public Class FrmCariParametreler
         Try
             ' Each button edit's Tag holds the number of the code field it fills, so one handler
             ' serves all eight.
-            Dim x As New FrmListOzkod(CInt((TryCast(sender, ButtonEdit)).Tag), Enums.Moduller.Cari_Parametreler)
-            If x.ShowDialog = DialogResult.OK Then
-                ' Only the first returned row's code is copied into the field that raised the
-                ' click.
-                TryCast(sender, ButtonEdit).Text = x.Result(0).OzKod
-            End If
+            Using x As New FrmListOzkod(CInt((TryCast(sender, ButtonEdit)).Tag), Enums.Moduller.Cari_Parametreler)
+                If x.ShowDialog = DialogResult.OK Then
+                    ' Only the first returned row's code is copied into the field that raised the
+                    ' click.
+                    TryCast(sender, ButtonEdit).Text = x.Result(0).OzKod
+                End If
+            End Using
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
