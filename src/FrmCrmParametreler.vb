@@ -57,6 +57,8 @@ Public Class FrmCrmParametreler
 
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            Baglan.Close()
         End Try
 
     End Sub
@@ -121,6 +123,7 @@ Public Class FrmCrmParametreler
                     Catch ex2 As Exception
                         Msg.Hata(ex2)
                     End Try
+                    Msg.Hata(ex)
                 End Try
 
                 Baglan.Close()
