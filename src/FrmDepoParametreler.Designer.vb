@@ -553,13 +553,13 @@ Partial Class FrmDepoParametreler
         '
         'rgKarsiDepoBosOlabilir
         '
-        Me.rgKarsiDepoBosOlabilir.EditValue = 0
+        Me.rgKarsiDepoBosOlabilir.EditValue = CType(0, Short)
         Me.rgKarsiDepoBosOlabilir.EnterMoveNextControl = True
         Me.rgKarsiDepoBosOlabilir.Location = New System.Drawing.Point(461, 61)
         Me.rgKarsiDepoBosOlabilir.Name = "rgKarsiDepoBosOlabilir"
         Me.rgKarsiDepoBosOlabilir.Properties.Appearance.Options.UseTextOptions = True
         Me.rgKarsiDepoBosOlabilir.Properties.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
-        Me.rgKarsiDepoBosOlabilir.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(CType(0, Short), "0 - Hayır"), New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "1 - Evet")})
+        Me.rgKarsiDepoBosOlabilir.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(CType(0, Short), "0 - Hayır"), New DevExpress.XtraEditors.Controls.RadioGroupItem(CType(1, Short), "1 - Evet")})
         Me.rgKarsiDepoBosOlabilir.Size = New System.Drawing.Size(164, 28)
         Me.rgKarsiDepoBosOlabilir.TabIndex = 8
         Me.rgKarsiDepoBosOlabilir.Tag = "21"
@@ -593,13 +593,13 @@ Partial Class FrmDepoParametreler
         '
         'rgAnaDepoBosOlabilir
         '
-        Me.rgAnaDepoBosOlabilir.EditValue = 0
+        Me.rgAnaDepoBosOlabilir.EditValue = CType(0, Short)
         Me.rgAnaDepoBosOlabilir.EnterMoveNextControl = True
         Me.rgAnaDepoBosOlabilir.Location = New System.Drawing.Point(461, 26)
         Me.rgAnaDepoBosOlabilir.Name = "rgAnaDepoBosOlabilir"
         Me.rgAnaDepoBosOlabilir.Properties.Appearance.Options.UseTextOptions = True
         Me.rgAnaDepoBosOlabilir.Properties.Appearance.TextOptions.VAlignment = DevExpress.Utils.VertAlignment.Center
-        Me.rgAnaDepoBosOlabilir.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(CType(0, Short), "0 - Hayır"), New DevExpress.XtraEditors.Controls.RadioGroupItem(1, "1 - Evet")})
+        Me.rgAnaDepoBosOlabilir.Properties.Items.AddRange(New DevExpress.XtraEditors.Controls.RadioGroupItem() {New DevExpress.XtraEditors.Controls.RadioGroupItem(CType(0, Short), "0 - Hayır"), New DevExpress.XtraEditors.Controls.RadioGroupItem(CType(1, Short), "1 - Evet")})
         Me.rgAnaDepoBosOlabilir.Size = New System.Drawing.Size(164, 28)
         Me.rgAnaDepoBosOlabilir.TabIndex = 1
         Me.rgAnaDepoBosOlabilir.Tag = "21"
