@@ -87,6 +87,8 @@ Public Class FrmDepoParametreler
             Bekle = False
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         End Try
     End Sub
     Public Sub Kaydet()
