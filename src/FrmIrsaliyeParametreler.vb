@@ -110,6 +110,8 @@ Public Class FrmIrsaliyeParametreler
 
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         End Try
     End Sub
     ''' <summary>
@@ -139,7 +141,7 @@ Public Class FrmIrsaliyeParametreler
             End If
 
             ' Equal start and end dates pass; only a start later than the end is refused.
-            If dtDonemBasi.EditValue > dtDonemSonu.EditValue Then
+            If dtDonemBasi.Text.Trim.Length > 0 AndAlso dtDonemSonu.Text.Trim.Length > 0 AndAlso dtDonemBasi.EditValue > dtDonemSonu.EditValue Then
                 Msg.Mesaj("Dönem Başı Tarihi Dönem Sonu Tarihinden İleri Bir Tarih Olamaz ...", True)
                 Exit Sub
             End If
@@ -158,6 +160,7 @@ Public Class FrmIrsaliyeParametreler
                 If sayi4 = 0 Then
                     Msg.Mesaj("Geçersiz Alış Fiş Tipi Girdiniz ...", True)
                     txtAlisFisTipi.Focus()
+                    Baglan.Close()
                     Exit Sub
                 End If
                 If Baglan.State = ConnectionState.Open Then Baglan.Close()
@@ -174,6 +177,7 @@ Public Class FrmIrsaliyeParametreler
                 If sayi7 = 0 Then
                     Msg.Mesaj("Geçersiz Satış Fiş Tipi Girdiniz ...", True)
                     txtSatisFisTipi.Focus()
+                    Baglan.Close()
                     Exit Sub
                 End If
                 If Baglan.State = ConnectionState.Open Then Baglan.Close()
@@ -297,6 +301,7 @@ Public Class FrmIrsaliyeParametreler
         If Dialog.DialogResult = System.Windows.Forms.DialogResult.OK Then
             CType(sender, ButtonEdit).Text = Dialog.Result(0).CarKod
         End If
+        Dialog.Dispose()
 
     End Sub
 
