@@ -33,8 +33,7 @@ Public Class FrmKasaParametreler
 
     Private Sub ParametreGetir()
         Try
-            ' The connection is kept for the form's lifetime and is reopened for each load or
-            ' save.
+            ' The connection is opened for each load or save and closed after it.
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Baglan.Open()
 
@@ -76,6 +75,8 @@ Public Class FrmKasaParametreler
             DR.Close()
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            Baglan.Close()
         End Try
     End Sub
 
@@ -154,6 +155,7 @@ Public Class FrmKasaParametreler
                     Catch ex2 As Exception
                         Msg.Hata(ex2)
                     End Try
+                    Msg.Hata(ex)
                 End Try
                 Baglan.Close()
             End If
@@ -267,11 +269,12 @@ Public Class FrmKasaParametreler
         Try
             ' The editor's Tag (6, 7 or 8 in the designer) is passed to the list form. A
             ' non-numeric Tag would make CInt throw.
-            Dim Frm As New ObredexForms.FrmListOzkod(CInt(TryCast(sender, DevExpress.XtraEditors.ButtonEdit).Tag), Obredex.Enums.Moduller.KasaParametre)
-            If Frm.ShowDialog = DialogResult.OK Then
-                ' Takes the first selected item's code, and only when the dialog returns OK.
-                TryCast(sender, DevExpress.XtraEditors.ButtonEdit).Text = Frm.Result.Item(0).OzKod
-            End If
+            Using Frm As New ObredexForms.FrmListOzkod(CInt(TryCast(sender, DevExpress.XtraEditors.ButtonEdit).Tag), Obredex.Enums.Moduller.KasaParametre)
+                If Frm.ShowDialog = DialogResult.OK Then
+                    ' Takes the first selected item's code, and only when the dialog returns OK.
+                    TryCast(sender, DevExpress.XtraEditors.ButtonEdit).Text = Frm.Result.Item(0).OzKod
+                End If
+            End Using
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
