@@ -308,6 +308,8 @@ ORDER BY BASTANITEMNO"
             dr.Close()
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         End Try
     End Sub
 
