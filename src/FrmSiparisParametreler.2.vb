@@ -23,9 +23,9 @@ Partial Public Class FrmSiparisParametreler
             komut.Connection = Baglan
             ' Rows with an empty SABITKULKOD are shared by all users. If a shared row and a user
             ' row have the same SABITKONU, both are read and the later one sets the control. The
-            ' ORDER BY does not decide which of the two comes last. NOLOCK reads without shared
-            ' locks, so uncommitted values can be shown.
-            komut.CommandText = "select  * from " & SirketName & "..TSABITLER WITH(NOLOCK) WHERE( SABITKULKOD =@KulKod  OR SABITKULKOD ='') AND SABITMODUL='" & modul & "' order by SABITKONU "
+            ' ORDER BY puts the shared row first, so the user row wins. NOLOCK reads without
+            ' shared locks, so uncommitted values can be shown.
+            komut.CommandText = "select  * from " & SirketName & "..TSABITLER WITH(NOLOCK) WHERE( SABITKULKOD =@KulKod  OR SABITKULKOD ='') AND SABITMODUL='" & modul & "' order by SABITKONU, SABITKULKOD "
             ' A Nothing user code becomes an empty string, so only shared rows match.
             komut.Parameters.AddWithValue("@KulKod", If(KulKod, ""))
             Dim r As SqlClient.SqlDataReader = komut.ExecuteReader
@@ -165,15 +165,16 @@ Partial Public Class FrmSiparisParametreler
                     txtPlasiyerKodu.Text = r("SABITSTR").ToString
                 End If
             End While
-            ' Only the reader is closed; the connection stays open until the next call closes it.
             r.Close()
             ' Bekle is cleared only after every row loads. On an exception it keeps its earlier
             ' value.
             Bekle = False
         Catch ex As Exception
             ' Controls set before the failing row keep their new values, and the rest keep
-            ' whatever they showed before. The reader is not closed on this path.
+            ' whatever they showed before.
             Msg.Hata(ex)
+        Finally
+            Baglan.Close()
         End Try
     End Sub
 End Class
