@@ -193,15 +193,16 @@ Partial Public Class FrmSiparisParametreler
 
     Private Sub txtPlasiyerKodu_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtPlasiyerKodu.ButtonClick
         Try
-            Dim frmList As New ObredexForms.FrmListKulKart
-            frmList.ShowDialog()
-            ' Only an OK result from the picker copies a code, and any other result leaves the
-            ' field unchanged.
-            If frmList.DialogResult = Windows.Forms.DialogResult.OK Then
-                ' Takes KulKod from the first selected row only. An empty result throws here, goes
-                ' to Msg.Hata, and the field keeps its old text.
-                txtPlasiyerKodu.Text = frmList.Result.Item(0).KulKod
-            End If
+            Using frmList As New ObredexForms.FrmListKulKart
+                frmList.ShowDialog()
+                ' Only an OK result from the picker copies a code, and any other result leaves the
+                ' field unchanged.
+                If frmList.DialogResult = Windows.Forms.DialogResult.OK Then
+                    ' Takes KulKod from the first selected row only. An empty result throws here, goes
+                    ' to Msg.Hata, and the field keeps its old text.
+                    txtPlasiyerKodu.Text = frmList.Result.Item(0).KulKod
+                End If
+            End Using
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
