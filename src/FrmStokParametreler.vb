@@ -116,7 +116,7 @@ Public Class FrmStokParametreler
             XtraTabControl1.Focus()
             ' The check runs before the confirmation and before any delete, so a reversed period
             ' changes nothing in the table.
-            If dtDonemBasi.EditValue > dtDonemSonu.EditValue Then
+            If dtDonemBasi.Text.Trim.Length > 0 AndAlso dtDonemSonu.Text.Trim.Length > 0 AndAlso dtDonemBasi.EditValue > dtDonemSonu.EditValue Then
                 Msg.Mesaj("Dönem Başı Tarihi Dönem Sonu Tarihinden İleri Bir Tarih Olamaz ...", True)
                 Exit Sub
             End If
@@ -206,6 +206,7 @@ Public Class FrmStokParametreler
                     Catch ex2 As Exception
                         Msg.Hata(ex2)
                     End Try
+                    Msg.Hata(ex)
                 End Try
                 ' Runs whether the commit succeeded or was rolled back.
                 Baglan.Close()
