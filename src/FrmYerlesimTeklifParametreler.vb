@@ -89,6 +89,8 @@ Public Class FrmYerlesimTeklifParametreler
             drp.Close()
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            Baglan.Close()
         End Try
     End Sub
     Private Sub Kaydet()
@@ -213,6 +215,7 @@ Public Class FrmYerlesimTeklifParametreler
                     Try
                         ' If the rollback itself throws, that error is the one shown.
                         tran.Rollback()
+                        Msg.Hata(ex)
                     Catch ex2 As Exception
                         Msg.Hata(ex2)
                     End Try
