@@ -220,6 +220,7 @@ Partial Public Class FrmSiparisParametreler
         If frm.DialogResult = DialogResult.OK Then
             TryCast(sender, ButtonEdit).Text = frm.Result(0).CarKod
         End If
+        frm.Dispose()
     End Sub
     Private Sub txtAlisFisTipi_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtAlisFisTipi.ButtonClick
         Try
@@ -227,6 +228,7 @@ Partial Public Class FrmSiparisParametreler
             If frm.ShowDialog = DialogResult.OK Then
                 TryCast(sender, ButtonEdit).Text = frm.Result(0).FisTipNo
             End If
+            frm.Dispose()
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
@@ -237,6 +239,7 @@ Partial Public Class FrmSiparisParametreler
             If frm.ShowDialog = DialogResult.OK Then
                 TryCast(sender, ButtonEdit).Text = frm.Result(0).FisTipNo
             End If
+            frm.Dispose()
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
@@ -249,6 +252,7 @@ Partial Public Class FrmSiparisParametreler
             If frm.ShowDialog = DialogResult.OK Then
                 TryCast(sender, ButtonEdit).Text = frm.Result(0).OzKod
             End If
+            frm.Dispose()
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
@@ -264,6 +268,7 @@ Partial Public Class FrmSiparisParametreler
             If frm.ShowDialog = DialogResult.OK Then
                 txt.Text = frm.Result(0).EvrSiraNo
             End If
+            frm.Dispose()
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
