@@ -29,7 +29,7 @@ Public Class FrmBankaParametreler
 			Komut.Connection = Baglan
 			Komut.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) " &
 								"WHERE (SABITKULKOD = @KulKod  OR SABITKULKOD ='')" &
-								" AND SABITMODUL='" & modul & "' order by SABITKONU "
+								" AND SABITMODUL='" & modul & "' order by SABITKONU, SABITKULKOD "
 			Komut.Parameters.AddWithValue("@KulKod", If(KulKod, ""))
 			Dim dr As SqlClient.SqlDataReader
 			dr = Komut.ExecuteReader

@@ -47,7 +47,7 @@ Partial Public Class FrmCariParametreler
             ' Shared rows have an empty SABITKULKOD and are read alongside the user's own rows. If
             ' both exist for one SABITKONU, the later row read sets the control, and ordering by
             ' SABITKONU alone leaves that choice open.
-            ComParam.CommandText = "select  * from " + SirketName + "..TSABITLER WITH(NOLOCK) WHERE (SABITKULKOD = @KulKod  OR SABITKULKOD ='') AND SABITMODUL= @SabitModul order by SABITKONU "
+            ComParam.CommandText = "select  * from " + SirketName + "..TSABITLER WITH(NOLOCK) WHERE (SABITKULKOD = @KulKod  OR SABITKULKOD ='') AND SABITMODUL= @SabitModul order by SABITKONU, SABITKULKOD "
             ' A Nothing user code becomes an empty string, which makes the query match only the
             ' shared rows.
             ComParam.Parameters.AddWithValue("@KulKod", If(KulKod, ""))

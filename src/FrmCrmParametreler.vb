@@ -35,7 +35,7 @@ Public Class FrmCrmParametreler
             Dim sorgu As New SqlCommand
             sorgu.Connection = Baglan
             ' Reads both the current user's rows and shared rows, which have an empty SABITKULKOD.
-            sorgu.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE (SABITKULKOD =@KulKod  OR SABITKULKOD ='') AND SABITMODUL='" & modul & "' ORDER BY SABITKONU "
+            sorgu.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE (SABITKULKOD =@KulKod  OR SABITKULKOD ='') AND SABITMODUL='" & modul & "' ORDER BY SABITKONU, SABITKULKOD "
             sorgu.Parameters.AddWithValue("@KulKod", If(KulKod, ""))
             Dim reader As SqlDataReader
             reader = sorgu.ExecuteReader

@@ -56,7 +56,7 @@ Public Class FrmDepoParametreler
             CmdInfo.Connection = Baglan
             ' Reads this user's rows and the shared rows with an empty user code. If both exist
             ' for one SABITKONU, the row read last sets the control.
-            CmdInfo.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE( SABITKULKOD =@KulKod  OR SABITKULKOD ='') AND SABITMODUL='" & modul & "' order by SABITKONU "
+            CmdInfo.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE( SABITKULKOD =@KulKod  OR SABITKULKOD ='') AND SABITMODUL='" & modul & "' order by SABITKONU, SABITKULKOD "
             CmdInfo.Parameters.AddWithValue("@KulKod", If(KulKod, ""))
             Dim ReaderInfo As SqlDataReader = CmdInfo.ExecuteReader
             Do While ReaderInfo.Read

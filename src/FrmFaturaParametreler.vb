@@ -36,7 +36,7 @@ Public Class FrmFaturaParametreler
             KomutParametre.Connection = Baglan
             ' Reads this user's rows together with the shared rows (empty SABITKULKOD) for the
             ' module. A KulKod of Nothing becomes '', so only the shared rows match.
-            KomutParametre.CommandText = "select  * from " + Islemler.SirketName + "..TSABITLER WITH(NOLOCK) WHERE( SABITKULKOD =@KulKod  OR SABITKULKOD ='') AND SABITMODUL=@Modul order by SABITKONU "
+            KomutParametre.CommandText = "select  * from " + Islemler.SirketName + "..TSABITLER WITH(NOLOCK) WHERE( SABITKULKOD =@KulKod  OR SABITKULKOD ='') AND SABITMODUL=@Modul order by SABITKONU, SABITKULKOD "
             KomutParametre.Parameters.AddWithValue("@KulKod", If(KulKod, ""))
             ' The module is passed as its number in text form, as in the save commands.
             KomutParametre.Parameters.AddWithValue("@Modul", CStr(CInt(modul)))

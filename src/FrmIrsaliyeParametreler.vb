@@ -49,9 +49,9 @@ Public Class FrmIrsaliyeParametreler
 
     End Sub
     ''' <summary>
-    ''' Loads the user's rows and the shared rows for this module into the controls. Shared and user
-    ''' rows with the same SABITKONU come back in no fixed order between them, and the last one read
-    ''' sets the control.
+    ''' Loads the user's rows and the shared rows for this module into the controls. Of shared and
+    ''' user rows with the same SABITKONU, the shared row is read first, so the user row sets the
+    ''' control.
     ''' </summary>
     Private Sub ParametreGetir()
         Try
@@ -60,7 +60,7 @@ Public Class FrmIrsaliyeParametreler
             Baglan.Open()
             Dim Komut1 As New SqlCommand
             Komut1.Connection = Baglan
-            Komut1.CommandText = "select  * from " & ObredexCommon.Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE( SABITKULKOD =@KulKod" & "  OR SABITKULKOD ='') AND SABITMODUL=@Modul" & " order by SABITKONU "
+            Komut1.CommandText = "select  * from " & ObredexCommon.Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE( SABITKULKOD =@KulKod" & "  OR SABITKULKOD ='') AND SABITMODUL=@Modul" & " order by SABITKONU, SABITKULKOD "
             Komut1.Parameters.AddWithValue("@KulKod", If(KulKod, ""))
             Komut1.Parameters.AddWithValue("@Modul", CStr(CInt(modul)))
             Dim Okuyucu1 As SqlDataReader = Komut1.ExecuteReader()

@@ -42,7 +42,7 @@ Public Class FrmKasaParametreler
             Komut.Connection = Baglan
             ' Reads the current user's rows and the shared rows, which have an empty SABITKULKOD,
             ' for this module only.
-            Komut.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE (SABITKULKOD =@KulKod  OR SABITKULKOD ='') AND SABITMODUL='" & modul & "' order by SABITKONU "
+            Komut.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE (SABITKULKOD =@KulKod  OR SABITKULKOD ='') AND SABITMODUL='" & modul & "' order by SABITKONU, SABITKULKOD "
             ' A missing user code becomes an empty string, so only the shared rows match.
             Komut.Parameters.AddWithValue("@KulKod", If(KulKod, ""))
             Dim DR As SqlDataReader = Komut.ExecuteReader

@@ -292,7 +292,7 @@ ORDER BY BASTANITEMNO"
             End If
             'PARAMETRELER
 
-            cmd.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE (SABITKULKOD =@KulKod  OR SABITKULKOD ='') AND SABITMODUL='" & modul & "' order by SABITKONU "
+            cmd.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE (SABITKULKOD =@KulKod  OR SABITKULKOD ='') AND SABITMODUL='" & modul & "' order by SABITKONU, SABITKULKOD "
             cmd.Parameters.AddWithValue("@KulKod", If(KulKod, ""))
             Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader
             Do While dr.Read

@@ -49,7 +49,7 @@ Public Class FrmStokParametreler
             ' Rows whose SABITKULKOD is empty are shared by every user of the module, while rows
             ' carrying the user code belong to that user alone. A null user code becomes '' here,
             ' so only the shared rows match.
-            Cmd.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE (SABITKULKOD = @KulKod  OR SABITKULKOD ='') AND SABITMODUL='" & modul & "' order by SABITKONU "
+            Cmd.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE (SABITKULKOD = @KulKod  OR SABITKULKOD ='') AND SABITMODUL='" & modul & "' order by SABITKONU, SABITKULKOD "
             Cmd.Parameters.AddWithValue("@KulKod", If(KulKod, ""))
             Dim Dr As SqlDataReader = Cmd.ExecuteReader
             While Dr.Read

@@ -53,7 +53,7 @@ Public Class FrmTeklifParametreler
             Baglan.Open()
             Dim CmdGnl As New SqlClient.SqlCommand
             CmdGnl.Connection = Baglan
-            CmdGnl.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE (SABITKULKOD =@KulKod " & " OR SABITKULKOD ='')" & " AND SABITMODUL=@Modul" & " " & "order by SABITKONU "
+            CmdGnl.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE (SABITKULKOD =@KulKod " & " OR SABITKULKOD ='')" & " AND SABITMODUL=@Modul" & " " & "order by SABITKONU, SABITKULKOD "
             CmdGnl.Parameters.AddWithValue("@KulKod", If(KulKod, ""))
             CmdGnl.Parameters.AddWithValue("@Modul", CStr(CInt(modul)))
             Dim RdGnl As SqlClient.SqlDataReader

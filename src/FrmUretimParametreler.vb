@@ -44,7 +44,7 @@ Public Class FrmUretimParametreler
             Command.Connection = Baglan
             ' This reads the current user's rows and the shared rows (empty SABITKULKOD) for this
             ' module, ordered by SABITKONU.
-            Command.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE (SABITKULKOD =@KulKod  OR SABITKULKOD ='') AND SABITMODUL='" & modul & "' order by SABITKONU "
+            Command.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE (SABITKULKOD =@KulKod  OR SABITKULKOD ='') AND SABITMODUL='" & modul & "' order by SABITKONU, SABITKULKOD "
             Command.Parameters.AddWithValue("@KulKod", If(KulKod, ""))
             Dim oku As SqlClient.SqlDataReader = Command.ExecuteReader
             While oku.Read = True

@@ -53,8 +53,8 @@ Public Class FrmYerlesimTeklifParametreler
             Dim Komutp As New SqlCommand
             Komutp.Connection = Baglan
             ' Reads both the user's own rows and the shared rows. If a key appears more than once,
-            ' the last row read sets the control.
-            Komutp.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE (SABITKULKOD =@KulKod  OR SABITKULKOD ='') AND SABITMODUL='" & modul & "' order by SABITKONU "
+            ' the last row read, the user's, sets the control.
+            Komutp.CommandText = "select  * from " & Islemler.SirketName & "..TSABITLER WITH(NOLOCK) WHERE (SABITKULKOD =@KulKod  OR SABITKULKOD ='') AND SABITMODUL='" & modul & "' order by SABITKONU, SABITKULKOD "
             Komutp.Parameters.AddWithValue("@KulKod", If(KulKod, ""))
             Dim drp As SqlDataReader = Komutp.ExecuteReader
             While drp.Read
