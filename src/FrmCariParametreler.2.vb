@@ -126,6 +126,8 @@ Partial Public Class FrmCariParametreler
             ' Any failure, such as a non-numeric SABITKONU or SABITINT, stops loading at that row.
             ' Controls set from earlier rows keep their new values.
             Msg.Hata(ex)
+        Finally
+            Baglan.Close()
         End Try
 
     End Sub

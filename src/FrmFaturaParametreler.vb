@@ -83,6 +83,8 @@ Public Class FrmFaturaParametreler
             Bekle = False
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            Baglan.Close()
         End Try
     End Sub
     Sub Kaydet()

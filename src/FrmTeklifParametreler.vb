@@ -106,6 +106,8 @@ Public Class FrmTeklifParametreler
             RdGnl.Close()
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            Baglan.Close()
         End Try
     End Sub
 

@@ -92,6 +92,8 @@ Public Class FrmUretimParametreler
             oku.Close()
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            Baglan.Close()
         End Try
     End Sub
 
