@@ -15,7 +15,7 @@ Partial Public Class FrmCariParametreler
 
             ' A start date later than the end date stops the save before any connection is opened
             ' or any row is deleted.
-            If dtDonemBasi.EditValue > dtDonemSonu.EditValue Then
+            If dtDonemBasi.Text.Trim.Length > 0 AndAlso dtDonemSonu.Text.Trim.Length > 0 AndAlso dtDonemBasi.EditValue > dtDonemSonu.EditValue Then
                 Msg.Mesaj("Dönem Başı Tarihi Dönem Sonu Tarihinden İleri Bir Tarih Olamaz ...", True)
                 Return
             End If

@@ -99,7 +99,7 @@ Public Class FrmFaturaParametreler
 
 
             ' A start date later than the end date stops the save before anything is written.
-            If dtDonemBasi.EditValue > dtDonemSonu.EditValue Then
+            If dtDonemBasi.Text.Trim.Length > 0 AndAlso dtDonemSonu.Text.Trim.Length > 0 AndAlso dtDonemBasi.EditValue > dtDonemSonu.EditValue Then
                 Msg.Mesaj("Dönem Başı Tarihi Dönem Sonu Tarihinden İleri Bir Tarih Olamaz ...", True)
                 Exit Sub
             End If

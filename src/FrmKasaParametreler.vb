@@ -93,7 +93,7 @@ Public Class FrmKasaParametreler
             ' Moves focus off the active editor so its typed text is posted to EditValue before
             ' the values are read.
             XtraTabControl1.Focus()
-            If dtDonemBasi.EditValue > dtDonemSonu.EditValue Then
+            If dtDonemBasi.Text.Trim.Length > 0 AndAlso dtDonemSonu.Text.Trim.Length > 0 AndAlso dtDonemBasi.EditValue > dtDonemSonu.EditValue Then
                 Msg.Mesaj("Dönem Başı Tarihi Dönem Sonu Tarihinden İleri Bir Tarih Olamaz ...", True)
                 Exit Sub
             End If
