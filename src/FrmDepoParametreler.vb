@@ -249,6 +249,7 @@ Public Class FrmDepoParametreler
             If frm.ShowDialog() = DialogResult.OK Then
                 TryCast(sender, ButtonEdit).Text = frm.Result(0).DepKod
             End If
+            frm.Dispose()
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
@@ -372,6 +373,7 @@ Public Class FrmDepoParametreler
             If frm.ShowDialog() = DialogResult.OK Then
                 Target.Text = frm.Result(0).EvrSiraNo
             End If
+            frm.Dispose()
         Catch ex As Exception
             Msg.Hata(ex)
         End Try

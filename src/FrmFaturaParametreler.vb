@@ -232,18 +232,21 @@ Public Class FrmFaturaParametreler
         If frm.DialogResult = Windows.Forms.DialogResult.OK Then
             TryCast(sender, ButtonEdit).Text = frm.Result(0).CarKod
         End If
+        frm.Dispose()
     End Sub
     Private Sub txtAlisFisTipi_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtAlisFisTipi.ButtonClick
         Dim frm As New ObredexFaturaForms.FrmFatFisTipList
         If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
             TryCast(sender, ButtonEdit).Text = frm.Result(0).FisTipNo
         End If
+        frm.Dispose()
     End Sub
     Private Sub txtSatisFisTipi_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtSatisFisTipi.ButtonClick
         Dim frm As New ObredexFaturaForms.FrmFatFisTipList
         If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
             TryCast(sender, ButtonEdit).Text = frm.Result(0).FisTipNo
         End If
+        frm.Dispose()
     End Sub
     Private Sub txtFisOzelKod1_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtFisOzelKod1.ButtonClick, txtFisOzelKod2.ButtonClick, txtFisOzelKod3.ButtonClick
         Try
@@ -253,6 +256,7 @@ Public Class FrmFaturaParametreler
             If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 TryCast(sender, ButtonEdit).Text = frm.Result(0).OzKod
             End If
+            frm.Dispose()
         Catch ex As Exception
             Msg.Hata(ex)
 

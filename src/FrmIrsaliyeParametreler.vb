@@ -310,12 +310,14 @@ Public Class FrmIrsaliyeParametreler
         If Dialog.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             CType(sender, ButtonEdit).Text = Dialog.Result(0).FisTipNo
         End If
+        Dialog.Dispose()
     End Sub
     Private Sub txtSatisFisTipi_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtSatisFisTipi.ButtonClick
         Dim Dialog As FrmIrsFisTipList = New FrmIrsFisTipList()
         If Dialog.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             CType(sender, ButtonEdit).Text = Dialog.Result(0).FisTipNo
         End If
+        Dialog.Dispose()
     End Sub
 
     ''' <summary>
@@ -331,6 +333,7 @@ Public Class FrmIrsaliyeParametreler
                 CType(sender, ButtonEdit).Text = Dialog2.Result(0).OzKod
 
             End If
+            Dialog2.Dispose()
         Catch ex As Exception
             Msg.Hata(ex)
 

@@ -368,6 +368,7 @@ Public Class FrmStokParametreler
             If frmSecOzKod.ShowDialog() = DialogResult.OK Then
                 TryCast(sender, DevExpress.XtraEditors.ButtonEdit).Text = frmSecOzKod.Result(0).OzKod
             End If
+            frmSecOzKod.Dispose()
         Catch ex As Exception
             Msg.Hata(ex)
         End Try

@@ -219,6 +219,7 @@ Public Class FrmTeklifParametreler
             If Frm.DialogResult = DialogResult.OK Then
                 TryCast(sender, ButtonEdit).Text = Frm.Result(0).CarKod
             End If
+            Frm.Dispose()
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
@@ -230,6 +231,7 @@ Public Class FrmTeklifParametreler
             If Frm.ShowDialog = DialogResult.OK Then
                 TryCast(sender, ButtonEdit).Text = Frm.Result(0).FisTipNo
             End If
+            Frm.Dispose()
 
         Catch ex As Exception
             Msg.Hata(ex)
@@ -244,6 +246,7 @@ Public Class FrmTeklifParametreler
             If Frm.ShowDialog() = DialogResult.OK Then
                 TryCast(sender, ButtonEdit).Text = Frm.Result.Item(0).OzKod
             End If
+            Frm.Dispose()
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
@@ -410,6 +413,7 @@ Public Class FrmTeklifParametreler
             If Frm.DialogResult = DialogResult.OK Then
                 txtPlasiyerKodu.Text = Frm.Result(0).KulKod
             End If
+            Frm.Dispose()
         Catch ex As Exception
             Msg.Hata(ex)
         End Try

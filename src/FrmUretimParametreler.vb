@@ -334,6 +334,7 @@ Public Class FrmUretimParametreler
                 TryCast(sender, DevExpress.XtraEditors.ButtonEdit).Text = frmL.Result(0).OzKod
 
             End If
+            frmL.Dispose()
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
@@ -350,6 +351,7 @@ Public Class FrmUretimParametreler
             If frmL.ShowDialog = DialogResult.OK Then
                 Btn.Text = frmL.Result(0).EvrSiraNo
             End If
+            frmL.Dispose()
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
@@ -364,6 +366,7 @@ Public Class FrmUretimParametreler
             If frmL.ShowDialog = DialogResult.OK Then
                 txtIsEmriAcmaFisTipi.Text = frmL.Result(0).FisTipNo
             End If
+            frmL.Dispose()
         Catch ex As Exception
 
         End Try
@@ -376,6 +379,7 @@ Public Class FrmUretimParametreler
             If frmL.ShowDialog = DialogResult.OK Then
                 txtUretimEmirAcmaFisTipi.Text = frmL.Result(0).FisTipNo
             End If
+            frmL.Dispose()
         Catch ex As Exception
 
         End Try
@@ -386,6 +390,7 @@ Public Class FrmUretimParametreler
             If frmL.ShowDialog = DialogResult.OK Then
                 txtIsEmriKapamaFisTipi.Text = frmL.Result(0).FisTipNo
             End If
+            frmL.Dispose()
         Catch ex As Exception
 
         End Try

@@ -240,6 +240,7 @@ Public Class FrmYerlesimTeklifParametreler
                 ' Only the first selected entry is used.
                 TryCast(sender, DevExpress.XtraEditors.ButtonEdit).Text = frm.Result(0).OzKod
             End If
+            frm.Dispose()
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
@@ -350,6 +351,7 @@ Public Class FrmYerlesimTeklifParametreler
             If frm.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 txtTevfikatKod.Text = frm.Result(0).TevKod
             End If
+            frm.Dispose()
         Catch ex As Exception
 
         End Try
