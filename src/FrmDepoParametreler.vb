@@ -166,6 +166,7 @@ Public Class FrmDepoParametreler
                 If varmi = 0 Then
                     Msg.Mesaj("Geçersiz Alış Siparişi Takip No Girdiniz ...", True)
                     txtDepoTalepTakipNo.Focus()
+                    Baglan.Close()
                     Exit Sub
                 End If
                 If Baglan.State = ConnectionState.Open Then Baglan.Close()

@@ -117,7 +117,7 @@ Public Class FrmFaturaParametreler
                 Dim VarOlanKullaniciAdi As Integer = Komut.ExecuteScalar()
                 If VarOlanKullaniciAdi = 0 Then
                     Msg.Mesaj("Geçersiz Alış Fiş Tipi Girdiniz ...", True)
-                    txtAlisFisTipi.Focus() : Exit Sub
+                    txtAlisFisTipi.Focus() : Baglan.Close() : Exit Sub
                 End If
                 If Baglan.State = ConnectionState.Open Then Baglan.Close()
             End If
@@ -131,7 +131,7 @@ Public Class FrmFaturaParametreler
                 Dim VarOlanKullaniciAdi As Integer = Komut.ExecuteScalar()
                 If VarOlanKullaniciAdi = 0 Then
                     Msg.Mesaj("Geçersiz Satış Fiş Tipi Girdiniz ...", True)
-                    txtSatisFisTipi.Focus() : Exit Sub
+                    txtSatisFisTipi.Focus() : Baglan.Close() : Exit Sub
                 End If
                 If Baglan.State = ConnectionState.Open Then Baglan.Close()
             End If

@@ -17,8 +17,7 @@ Partial Public Class FrmSiparisParametreler
             XtraTabControl1.Focus()
             If txtAlisSipNoTakip.Text <> "" Then
                 ' Every check closes any open connection before opening it, because opening an
-                ' open connection throws. An earlier step that left through Exit Sub may have left
-                ' it open.
+                ' open connection throws.
                 If Baglan.State = ConnectionState.Open Then Baglan.Close()
                 Baglan.Open()
                 Dim cmd As New SqlCommand
@@ -31,6 +30,7 @@ Partial Public Class FrmSiparisParametreler
                 If varmid = 0 Then
                     Msg.Mesaj("Geçersiz Alış Siparişi Takip No Girdiniz ...", True)
                     txtAlisSipNoTakip.Focus()
+                    Baglan.Close()
                     Exit Sub
                 End If
                 If Baglan.State = ConnectionState.Open Then Baglan.Close()
@@ -46,6 +46,7 @@ Partial Public Class FrmSiparisParametreler
                 If varmid = 0 Then
                     Msg.Mesaj("Geçersiz Satış Siparişi Takip No Girdiniz ...", True)
                     txtSatisSipNoTakip.Focus()
+                    Baglan.Close()
                     Exit Sub
                 End If
                 If Baglan.State = ConnectionState.Open Then Baglan.Close()
@@ -83,6 +84,7 @@ Partial Public Class FrmSiparisParametreler
                 If sipAdet = 0 Then
                     Msg.Mesaj("Geçersiz Alış Fiş Tipi Girdiniz ...", True)
                     txtAlisFisTipi.Focus()
+                    Baglan.Close()
                     Exit Sub
                 End If
                 If Baglan.State = ConnectionState.Open Then Baglan.Close()
@@ -98,6 +100,7 @@ Partial Public Class FrmSiparisParametreler
                 If sipAdet = 0 Then
                     Msg.Mesaj("Geçersiz Satış Fiş Tipi Girdiniz ...", True)
                     txtSatisFisTipi.Focus()
+                    Baglan.Close()
                     Exit Sub
                 End If
                 If Baglan.State = ConnectionState.Open Then Baglan.Close()
