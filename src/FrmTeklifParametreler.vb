@@ -204,6 +204,7 @@ Public Class FrmTeklifParametreler
                     Catch ex1 As Exception
                         Msg.Hata(ex1)
                     End Try
+                    Msg.Hata(ex)
                 End Try
                 Baglan.Close()
             End If
