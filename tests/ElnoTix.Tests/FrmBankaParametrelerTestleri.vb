@@ -158,12 +158,16 @@ Public Class FrmBankaParametrelerTestleri
     End Sub
 
     <Fact>
-    Public Sub Donem_basi_sonundan_ileriyse_kaydetmez()
+    Public Sub Donem_basi_sonundan_ileriyse_kaydetmez_sonu_bos_donem_kaydedilir()
         Ortam.Giris()
         Dim frm = Ac()
         frm.dtDonemBasi.EditValue = #2/1/2024# : frm.dtDonemSonu.EditValue = #1/1/2024#
         Assert.Equal({Ortam.TersDonem}, Ortam.Kaydet(frm.btnKaydet))
         Assert.Empty(Ortam.Satirlar(Modul))
+        frm.dtDonemSonu.EditValue = ""
+        Assert.Equal({Ortam.Kaydedilsin, Ortam.Kaydedildi}, Ortam.Kaydet(frm.btnKaydet))
+        Dim t = Ortam.Tablo("SELECT SABITDATE FROM ELNOTIX..TSABITLER WHERE SABITMODUL=@p0 AND SABITKONU=1", Modul)
+        Assert.Equal(#2/1/2024#, CDate(t.Rows(0)(0)))
         Ortam.Kapat(frm)
     End Sub
 

@@ -36,11 +36,13 @@ Public Class FrmSiparisParametrelerTestleri
 
         Ortam.KullaniciGiris()
         Ortam.Ekle(Modul, "", 8, 5)
+        Ortam.Ekle(Modul, "KULL", 1027, 6)
+        Ortam.Ekle(Modul, "", 1027, 3)
         Ortam.Ekle(Modul, "", 1029, 0, "ORTAK")
         Ortam.Ekle(Modul, "KULL", 1031, 0, "BENIM")
         frm = Ac()
         Assert.False(frm.tabGenel.PageVisible)
-        Assert.Equal({"0", "ORTAK", "BENIM"}, {frm.txtAlisSipNoTakip.Text, frm.txtSatisDefaultCari.Text, frm.txtPlasiyerKodu.Text})
+        Assert.Equal({"0", "6", "ORTAK", "BENIM"}, {frm.txtAlisSipNoTakip.Text, frm.txtAlisFisTipi.Text, frm.txtSatisDefaultCari.Text, frm.txtPlasiyerKodu.Text})
         Ortam.Kapat(frm)
     End Sub
 
