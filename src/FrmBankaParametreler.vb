@@ -62,7 +62,7 @@ Public Class FrmBankaParametreler
 			Baglan.Close()
 		End Try
 	End Sub
-	Private Sub FrmDepoParametreler_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+	Private Sub FrmBankaParametreler_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 		Try
 			If Bekle Then
 				'Bekleyen Bir Kayıt Var mı
@@ -292,7 +292,7 @@ Public Class FrmBankaParametreler
         End Try
     End Sub
 
-    Private Sub RbgAlisEvrakKontrol_EditValueChanged(sender As Object, e As EventArgs) Handles RgbDonemOncesiIslem.EditValueChanged, RgbDonemSonrasiIslem.EditValueChanged
+    Private Sub RgbDonemOncesiIslem_EditValueChanged(sender As Object, e As EventArgs) Handles RgbDonemOncesiIslem.EditValueChanged, RgbDonemSonrasiIslem.EditValueChanged
 		Try
 			Bekle = True
 		Catch ex As Exception

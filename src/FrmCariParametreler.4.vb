@@ -53,7 +53,7 @@ Partial Public Class FrmCariParametreler
     ''' <summary>
     ''' Changing either period option counts as a change, same as the checkboxes.
     ''' </summary>
-    Private Sub RbgAlisEvrakKontrol_EditValueChanged(sender As Object, e As EventArgs) Handles RgbDonemSonrasiIslem.EditValueChanged, RgbDonemOncesiIslem.EditValueChanged
+    Private Sub RgbDonemOncesiIslem_EditValueChanged(sender As Object, e As EventArgs) Handles RgbDonemSonrasiIslem.EditValueChanged, RgbDonemOncesiIslem.EditValueChanged
         Try
 
 

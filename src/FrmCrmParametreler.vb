@@ -168,7 +168,7 @@ Public Class FrmCrmParametreler
             Msg.Hata(ex)
         End Try
     End Sub
-    Private Sub FrmDepoParametreler_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FrmCrmParametreler_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             If Bekle Then
                 ' OK closes and discards unsaved changes. Any other answer keeps the form open.

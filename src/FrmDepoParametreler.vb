@@ -365,7 +365,7 @@ Public Class FrmDepoParametreler
         End Try
     End Sub
 
-    Private Sub txtAlisSipNoTakip_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtDepoTalepTakipNo.ButtonClick
+    Private Sub txtDepoTalepTakipNo_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtDepoTalepTakipNo.ButtonClick
         Try
             Dim Target As ButtonEdit = (TryCast(sender, ButtonEdit))
             ' Lists document numbers for the current module. The chosen sequence number is what

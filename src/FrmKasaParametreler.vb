@@ -239,7 +239,7 @@ Public Class FrmKasaParametreler
         End Try
     End Sub
 
-    Private Sub FrmDepoParametreler_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FrmKasaParametreler_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' Confirming closes the form without saving. Any other answer cancels the close.
             If Bekle Then
@@ -257,7 +257,7 @@ Public Class FrmKasaParametreler
         End Try
     End Sub
 
-    Private Sub RbgAlisEvrakKontrol_EditValueChanged(sender As Object, e As EventArgs) Handles RgbDonemSonrasiIslem.EditValueChanged, RgbDonemOncesiIslem.EditValueChanged
+    Private Sub RgbDonemOncesiIslem_EditValueChanged(sender As Object, e As EventArgs) Handles RgbDonemSonrasiIslem.EditValueChanged, RgbDonemOncesiIslem.EditValueChanged
         Try
             Bekle = True
         Catch ex As Exception

@@ -57,7 +57,7 @@ Public Class FrmSatinalmaParametreler
     ''' Page visibility must be set before ParametreGetir runs, because the switches are applied
     ''' only when the page is visible.
     ''' </summary>
-    Private Sub FrmSatinalmaTanimlari_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmSatinalmaParametreler_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             If Islemler.KulInfo.KULADMIN = 1 Then
                 tabGenel.PageVisible = True

@@ -351,7 +351,7 @@ Public Class FrmStokParametreler
         End Try
     End Sub
 
-    Private Sub RbgAlisEvrakKontrol_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RgbDonemOncesiIslem.EditValueChanged, RgbDonemSonrasiIslem.EditValueChanged, chkDepoKartBakiyeKontrol.EditValueChanged
+    Private Sub RgbDonemOncesiIslem_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles RgbDonemOncesiIslem.EditValueChanged, RgbDonemSonrasiIslem.EditValueChanged, chkDepoKartBakiyeKontrol.EditValueChanged
         Try
             Bekle = True
         Catch ex As Exception

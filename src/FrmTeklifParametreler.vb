@@ -213,7 +213,7 @@ Public Class FrmTeklifParametreler
         End Try
     End Sub
 
-    Private Sub txtAlisDefaultCari_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtDefaultCari.ButtonClick
+    Private Sub txtDefaultCari_ButtonClick(sender As Object, e As DevExpress.XtraEditors.Controls.ButtonPressedEventArgs) Handles txtDefaultCari.ButtonClick
         Try
             Dim Frm As New ObredexCariForms.FrmListCarKart(True)
             Frm.ShowDialog()
@@ -399,7 +399,7 @@ Public Class FrmTeklifParametreler
         End Try
     End Sub
 
-    Private Sub RbgAlisEvrakKontrol_EditValueChanged(sender As Object, e As EventArgs) Handles rbgIhracKayitli.EditValueChanged, RgbDonemSonrasiIslem.EditValueChanged, RgbDonemOncesiIslem.EditValueChanged, RbgEvrakKontrol.EditValueChanged, txtTeslimatSekli.EditValueChanged
+    Private Sub RgbDonemOncesiIslem_EditValueChanged(sender As Object, e As EventArgs) Handles rbgIhracKayitli.EditValueChanged, RgbDonemSonrasiIslem.EditValueChanged, RgbDonemOncesiIslem.EditValueChanged, RbgEvrakKontrol.EditValueChanged, txtTeslimatSekli.EditValueChanged
         Try
             Bekle = True
         Catch ex As Exception

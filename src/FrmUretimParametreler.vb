@@ -302,7 +302,7 @@ Public Class FrmUretimParametreler
         End Try
     End Sub
 
-    Private Sub FrmStokParametreler_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FrmUretimParametreler_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' A confirmed answer (1) lets the form close. Any other answer keeps it open.
             If Bekle = True Then
@@ -320,7 +320,7 @@ Public Class FrmUretimParametreler
         End Try
     End Sub
 
-    Private Sub RbgAlisEvrakKontrol_EditValueChanged(sender As Object, e As EventArgs) Handles RgbDonemOncesiIslem.EditValueChanged, RgbDonemSonrasiIslem.EditValueChanged
+    Private Sub RgbDonemOncesiIslem_EditValueChanged(sender As Object, e As EventArgs) Handles RgbDonemOncesiIslem.EditValueChanged, RgbDonemSonrasiIslem.EditValueChanged
         Try
             Bekle = True
         Catch ex As Exception
@@ -360,7 +360,7 @@ Public Class FrmUretimParametreler
     ''' <summary>
     ''' The first selected row's FisTipNo is written into the field.
     ''' </summary>
-    Private Sub txtIsEmriFisTipi_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtIsEmriAcmaFisTipi.ButtonClick
+    Private Sub txtIsEmriAcmaFisTipi_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtIsEmriAcmaFisTipi.ButtonClick
         Try
             Dim frmL As New FrmUrtFisTipList()
             If frmL.ShowDialog = DialogResult.OK Then
@@ -384,7 +384,7 @@ Public Class FrmUretimParametreler
 
         End Try
     End Sub
-    Private Sub ButtonEdit1_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtIsEmriKapamaFisTipi.ButtonClick
+    Private Sub txtIsEmriKapamaFisTipi_ButtonClick(sender As Object, e As ButtonPressedEventArgs) Handles txtIsEmriKapamaFisTipi.ButtonClick
         Try
             Dim frmL As New FrmUrtFisTipList()
             If frmL.ShowDialog = DialogResult.OK Then

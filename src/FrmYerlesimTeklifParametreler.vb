@@ -43,7 +43,7 @@ Public Class FrmYerlesimTeklifParametreler
         Yeni()
         ParametreGetir()
     End Sub
-    Private Sub FrmTeklifParametreler_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub FrmYerlesimTeklifParametreler_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
     Private Sub ParametreGetir()
@@ -313,21 +313,21 @@ Public Class FrmYerlesimTeklifParametreler
     ''' <summary>
     ''' A change to any editor sets Bekle, so closing with unsaved changes asks.
     ''' </summary>
-    Private Sub dtDonemBasi_TextChanged(sender As Object, e As EventArgs) Handles txtFisOzelKod3.TextChanged, txtFisOzelKod2.TextChanged, txtFisOzelKod1.TextChanged, txtTevfikatKod.TextChanged, txtlazerfiyat.TextChanged, txtBukumFiyat.TextChanged, txtOksijenFiyat.TextChanged, txtFirefiyat.TextChanged
+    Private Sub txtFisOzelKod1_TextChanged(sender As Object, e As EventArgs) Handles txtFisOzelKod3.TextChanged, txtFisOzelKod2.TextChanged, txtFisOzelKod1.TextChanged, txtTevfikatKod.TextChanged, txtlazerfiyat.TextChanged, txtBukumFiyat.TextChanged, txtOksijenFiyat.TextChanged, txtFirefiyat.TextChanged
         Try
             Bekle = True
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
     End Sub
-    Private Sub chkAlisTeklifMiktarsizGiris_CheckedChanged(sender As Object, e As EventArgs) Handles chkFisOzelKod3Zorunlu.CheckedChanged, chkFisOzelKod1Zorunlu.CheckedChanged, chkFisOzelKod2Zorunlu.CheckedChanged, chkFisOzelKod1Giris.CheckedChanged, chkFisOzelKod2Giris.CheckedChanged, chkFisOzelKod3Giris.CheckedChanged
+    Private Sub chkFisOzelKod1Zorunlu_CheckedChanged(sender As Object, e As EventArgs) Handles chkFisOzelKod3Zorunlu.CheckedChanged, chkFisOzelKod1Zorunlu.CheckedChanged, chkFisOzelKod2Zorunlu.CheckedChanged, chkFisOzelKod1Giris.CheckedChanged, chkFisOzelKod2Giris.CheckedChanged, chkFisOzelKod3Giris.CheckedChanged
         Try
             Bekle = True
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
     End Sub
-    Private Sub FrmTeklifParametreler_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub FrmYerlesimTeklifParametreler_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
             If Bekle = True Then
                 ' OK lets the form close. Any other answer cancels the close.
