@@ -1,4 +1,0 @@
-Partial Class FrmSiparisParametreler
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
