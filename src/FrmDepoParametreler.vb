@@ -88,7 +88,7 @@ Public Class FrmDepoParametreler
         Catch ex As Exception
             Msg.Hata(ex)
         Finally
-            If Baglan.State = ConnectionState.Open Then Baglan.Close()
+            Baglan.Close()
         End Try
     End Sub
     Public Sub Kaydet()

@@ -111,7 +111,7 @@ Public Class FrmIrsaliyeParametreler
         Catch ex As Exception
             Msg.Hata(ex)
         Finally
-            If Baglan.State = ConnectionState.Open Then Baglan.Close()
+            Baglan.Close()
         End Try
     End Sub
     ''' <summary>

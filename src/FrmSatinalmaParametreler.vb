@@ -309,7 +309,7 @@ ORDER BY BASTANITEMNO"
         Catch ex As Exception
             Msg.Hata(ex)
         Finally
-            If Baglan.State = ConnectionState.Open Then Baglan.Close()
+            Baglan.Close()
         End Try
     End Sub
 
